@@ -1,0 +1,11 @@
+Public Class DataTableDialog
+
+    Private Sub DataTableDialog_FormClosing(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.FormClosing
+
+        ' Only a top-level window is turned into a non-top-level one and hidden here.
+        If Me.TopLevel Then
+            Me.TopLevel = False
+            Me.Visible = False
+        End If
+    End Sub
+End Class

@@ -1,0 +1,359 @@
+Imports welvidor
+Imports System.Data.OleDb
+Imports System.Drawing.Drawing2D
+Imports Microsoft.VisualBasic.FileIO
+Namespace Global.关联自动切片生成DivCss软件数据库版
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Public Class mainfrm
+    Inherits System.Windows.Forms.Form
+#Region "变量"
+
+    ''' <summary>
+    ''' This is Public, so any code holding the form can read or replace it. It is Nothing until
+    ''' assigned, and callers must check for that before use.
+    ''' </summary>
+    Public dlg_out As welvidor.dlg_out
+    ''' <summary>
+    ''' Like dlg_out, this is Public and stays Nothing until something assigns it.
+    ''' </summary>
+    Public dlg_out_edit As welvidor.dlg_out_edit
+    ''' <summary>
+    ''' This is Nothing until assigned. Member access before then throws NullReferenceException.
+    ''' </summary>
+    Private _createCodeDialog As welvidor.dlg_create_code
+    ''' <summary>
+    ''' A Boolean field starts as False, so code that tests it before any assignment treats the form
+    ''' as not loading.
+    ''' </summary>
+    Private _isLoading As Boolean
+    ''' <summary>
+    ''' Point is a structure that defaults to (0,0). A read before the first assignment looks the
+    ''' same as a real point at the top-left corner.
+    ''' </summary>
+    Private _originPoint As Point
+    ''' <summary>
+    ''' Point is a structure, so assigning it copies the X and Y values. Later changes to the source
+    ''' do not reach this field.
+    ''' </summary>
+    Private _lastPoint As Point
+    ''' <summary>
+    ''' Decimal defaults to 0, and Decimal division by zero throws DivideByZeroException rather than
+    ''' giving infinity. Any division by _ratioX or _ratioY before it is assigned will fail.
+    ''' </summary>
+    Private _ratioX As Decimal
+    ''' <summary>
+    ''' The same zero default applies here as for _ratioX, so dividing by this before it is assigned
+    ''' throws.
+    ''' </summary>
+    Private _ratioY As Decimal
+    ''' <summary>
+    ''' Integer defaults to 0. If this is used as an index before it is set, 0 is already out of
+    ''' range for an empty collection.
+    ''' </summary>
+    Private _sliceIndex As Integer
+    ''' <summary>
+    ''' This also starts at 0, so a loop bounded by it runs no times until something sets it.
+    ''' </summary>
+    Private _sliceCount As Integer
+    ''' <summary>
+    ''' This is Nothing until assigned. Member access before then throws NullReferenceException.
+    ''' </summary>
+    Private _findReplaceDialog As welvidor.dlg_find_replace
+#End Region
+#Region "设计器生成的代码"
+
+    ''' <summary>
+    ''' This container holds only components, not controls, and it is Nothing until created.
+    ''' </summary>
+    Private _components As System.ComponentModel.IContainer
+    ''' <summary>
+    ''' Handles clauses can only bind to WithEvents fields. Renaming one of these fields breaks
+    ''' every Handles clause that names it. Assigning a new object to a WithEvents field moves its
+    ''' handlers to the new object, and assigning Nothing detaches them.
+    ''' </summary>
+    Friend WithEvents MenuStrip主菜单 As System.Windows.Forms.MenuStrip
+    Friend WithEvents 文件FToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 打开OToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents toolStripSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 保存SToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents toolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 打印PToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 打印预览VToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents toolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 退出XToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 编辑EToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 撤消UToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 重复RToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents toolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 剪切TToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 复制CToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 粘贴PToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents toolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 全选AToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 工具TToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 自定义CToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 选项OToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 帮助HToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 内容CToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 索引IToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 搜索SToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents toolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 关于AToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 导入图片ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    ''' <summary>
+    ''' Each SaveFileDialog keeps its own Filter and FileName between showings, so the two dialogs
+    ''' do not share them.
+    ''' </summary>
+    Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents 视图VToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 图层ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 工具条ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 新建NToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents 打开OToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents 保存SToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents toolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 帮助LToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    ''' <summary>
+    ''' A Splitter resizes the control docked just before it in the z-order. Changing the docking
+    ''' order changes which panel it resizes.
+    ''' </summary>
+    Friend WithEvents Splitter1 As System.Windows.Forms.Splitter
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    ''' <summary>
+    ''' This Splitter follows the same z-order rule, so reordering docked controls changes what it
+    ''' resizes.
+    ''' </summary>
+    Friend WithEvents Splitter2 As System.Windows.Forms.Splitter
+    Friend WithEvents TreeView1 As System.Windows.Forms.TreeView
+    Friend WithEvents 导出ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 导出divcssToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage_picture As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage_code As System.Windows.Forms.TabPage
+    Friend WithEvents 生成 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsb显示切片层 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsb显示图片 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsb显示背景 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator11 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ColorDialog1 As System.Windows.Forms.ColorDialog
+    Friend WithEvents 背景全部不选择ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents file_name As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 全部锁定ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 全部不锁定ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 批量更新多个设计文档ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    ''' <summary>
+    ''' The name says TextBox, but the type is RichTextBox. The two share only what they inherit
+    ''' from TextBoxBase.
+    ''' </summary>
+    Friend WithEvents TextBox1 As System.Windows.Forms.RichTextBox
+    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripSeparator
+    ''' <summary>
+    ''' A ContextMenuStrip appears only when it is assigned to a control's ContextMenuStrip property
+    ''' or shown explicitly.
+    ''' </summary>
+    Friend WithEvents cm_richtext As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents tmi_cut As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tmi_copy As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cm_tree As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents tmi_del As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 更新ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 我要提意见ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 导出 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents 删除ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 设计区最大ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 设计区还原ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 刷新ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 注册ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 语言ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 使用教程ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    ''' <summary>
+    ''' One ToolTip component serves many controls, and each control gets its own text through
+    ''' SetToolTip.
+    ''' </summary>
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    ''' <summary>
+    ''' Clicking a LinkLabel does nothing by itself. Any action comes from a LinkClicked handler.
+    ''' </summary>
+    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel2 As System.Windows.Forms.LinkLabel
+    Friend WithEvents 锁定ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 全选ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    ''' <summary>
+    ''' A Windows Forms Timer raises Tick on the UI thread. The handler can touch controls directly,
+    ''' but a slow handler freezes the form and delays the next tick rather than overlapping with
+    ''' it.
+    ''' </summary>
+    Friend WithEvents Timer_picture As System.Windows.Forms.Timer
+    Friend WithEvents 清空切片层ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 背景全选择ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 图片全不选择ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 图片全选择ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Ctl_cut1 As welvidor.CutControl
+    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 清空辅助线ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 显示辅助线ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 隐藏辅助线ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 更新效果图ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog
+    Friend WithEvents ToolStripMenuItem8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 切片全部显示ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 切片全部不显示ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem11 As System.Windows.Forms.ToolStripSeparator
+    ''' <summary>
+    ''' This dialog's settings are separate from those of SaveFileDialog1.
+    ''' </summary>
+    Friend WithEvents SaveFileDialog2 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents ContextMenuStrip切片 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents file_ext As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents ToolStripMenuItem9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents SjToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 包含文件ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem12 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 背景ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 图片ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 数据DToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 连接到数据库ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem13 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TabPage_dataset As System.Windows.Forms.TabPage
+    Friend WithEvents 保存数据库设计文件ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsb显示数据源 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripMenuItem14 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripButton3 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents 还原位置ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 删除切片ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Uc_data_set1 As welvidor.uc_data_set
+    Friend WithEvents ToolStripMenuItem15 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 批量生成文件ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 批量生成列表添加修改ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 批量生成修改文件ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 版本转换ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextMenuStrip_toolbar As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents 显示文本ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 隐藏文本ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem16 As System.Windows.Forms.ToolStripSeparator
+    ''' <summary>
+    ''' This is also a Windows Forms Timer, so its Tick runs on the UI thread. A long-running
+    ''' handler blocks input while it runs.
+    ''' </summary>
+    Friend WithEvents Timer_自动保存 As System.Windows.Forms.Timer
+    ''' <summary>
+    ''' This Tick also runs on the UI thread. It never runs at the same time as the other timers'
+    ''' handlers.
+    ''' </summary>
+    Friend WithEvents Timer_清空 As System.Windows.Forms.Timer
+    Friend WithEvents 重新计算字段长度ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem17 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 批量生成前台文件ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 粘贴ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 横向重复背景ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 纵向重复背景ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 选中名称转为小写ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 选中名称转为大写ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem18 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 生成添加修改代码ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 根据页面控件生成创建表语句ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 根据效果图更新数据库设置ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem19 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsb显示控件 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripMenuItem20 As System.Windows.Forms.ToolStripSeparator
+    ''' <summary>
+    ''' Controls that use ImageIndex refer to images by position. Inserting or removing an image
+    ''' shifts every later index.
+    ''' </summary>
+    Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
+    Friend WithEvents 生成模板代码ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem21 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 数据字段和所选切片名称一致ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsb显示字段 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents 智能规划ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TabPage_program_code As System.Windows.Forms.TabPage
+    Friend WithEvents codes As System.Windows.Forms.RichTextBox
+    Friend WithEvents 插入ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 插入图片ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 插入FLASH动画ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 转换ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 转换为DIVToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 转换为ULToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 转换为LIToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem23 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 生成前台列表ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 生成前台详细内容ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 刷新ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripButton2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents 模板ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContentToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TitleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem25 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem24 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 导出并编辑ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 查找替换ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Uc_property1 As welvidor.uc_property
+    Friend WithEvents ToolStripMenuItem26 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 复制滑动门ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 粘贴滑动门ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 生成静态ToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents 选中下面所有的ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 重新分配所有广告名称ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LinkLabel_网站建设 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel_代为切片 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel_域名空间 As System.Windows.Forms.LinkLabel
+    Friend WithEvents ToolStripMenuItem27 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 统计表ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem28 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 显示样式编辑器ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 转换为SPANToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 转换为FROMToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TabPage_css As System.Windows.Forms.TabPage
+    Friend WithEvents rtb_css As System.Windows.Forms.RichTextBox
+    Friend WithEvents tsm_剪切 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsm_复制 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsm_粘贴 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 切片框架ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 自动规划当前切片ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 自动划分纵向小栏目ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 自动划分横向小栏目ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 文字识别ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 缩放效果图和设计区ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 自动生成水平方向指定大小和数量的切片ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 自动生成包含顶部底部包含文件ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 复制属性ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 自动划分纵向小栏目1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem29 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 查找替换属性ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 所有图片不自动缩放ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 所有图片自动缩放ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem30 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 刷新数据库设计文件ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 生成ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 按控件生成WEB20JS验证ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 自动生成垂直方向指定大小和数量的切片ToolStripMenuItem31 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 最近打开ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 自动识别表格ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 批量增加文本ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 查找替换文本ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 实时备份ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 历史备份ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem22 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 查找ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    ''' <summary>
+    ''' The WebBrowser control must be created and called on the STA UI thread. Calls from a worker
+    ''' thread fail.
+    ''' </summary>
+    Friend WithEvents WebBrowser1 As System.Windows.Forms.WebBrowser
+#End Region
+End Class
+End Namespace

@@ -1,0 +1,41 @@
+Public Class clsMysql
+    Public dt As DataTable
+    Public ip As String
+    Public port As String
+    Public username As String
+    Public password As String
+    Public database As String
+    Public codetype As String
+    Public mulLanguage As Boolean
+
+    ''' <summary>
+    ''' The database parameter hides the field of the same name; use Me.database for the field.
+    ''' </summary>
+    Public Function Query(ByVal ds1 As DataSet, ByVal sql As String, ByVal database As String, ByVal tableName As String) As DataTable
+        Return Nothing
+    End Function
+
+    Public Function Query(ByVal sql As String) As DataTable
+        Return Nothing
+    End Function
+
+    Private Function findTableFirstColumnDataType(ByVal table As String) As String
+        Return ""
+    End Function
+
+    Private Function getTableColumnDataType(ByVal table As String) As DataTable
+        Return Nothing
+    End Function
+
+    ''' <summary>
+    ''' ByVal still lets this change ds_tmp's contents; only reassigning it stays local.
+    ''' </summary>
+    Public Sub getAllTablesFields(ByVal ds_tmp As DataSet)
+
+    End Sub
+
+    Public Sub createDataset(ByVal ds_tmp As DataSet)
+
+    End Sub
+
+End Class

@@ -1,0 +1,23 @@
+Public Class codeAdd
+    Public flag As String
+    Public id As Integer
+    Dim column1 As String
+    Dim column1_list As DataTable
+    Public init_cataid As String
+
+    ''' <summary>
+    ''' bt_save carries DialogResult.OK, so the form closes with OK after this handler returns.
+    ''' </summary>
+    Private Sub bt_save_Click(ByVal a As Object, ByVal b As EventArgs) Handles bt_save.Click
+
+    End Sub
+
+    Private Sub codeAdd_Load(ByVal a As Object, ByVal b As EventArgs) Handles MyBase.Load
+
+    End Sub
+
+    Private Sub Label7_Click(ByVal a As Object, ByVal b As EventArgs) Handles Label7.Click
+
+    End Sub
+
+End Class

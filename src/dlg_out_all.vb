@@ -1,0 +1,40 @@
+''' <summary>
+''' Confirm follows only the text box edited last, so another box left empty does not keep Confirm
+''' disabled.
+''' </summary>
+Public Class dlg_out_all
+
+    Private Sub txt_new_view_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' Only an exact empty string disables Confirm; spaces count as a name, and the checkbox is
+        ' ignored.
+        If txt_new_view.Text = "" Then
+            OK_Button.Enabled = False
+        Else
+            OK_Button.Enabled = True
+        End If
+    End Sub
+
+    Private Sub txt_news_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If txt_news.Text = "" Then
+            OK_Button.Enabled = False
+        Else
+            OK_Button.Enabled = True
+        End If
+    End Sub
+
+    Private Sub txt_pics_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If txt_pics.Text = "" Then
+            OK_Button.Enabled = False
+        Else
+            OK_Button.Enabled = True
+        End If
+    End Sub
+
+    Private Sub txt_inner_page_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If txt_inner_page.Text = "" Then
+            OK_Button.Enabled = False
+        Else
+            OK_Button.Enabled = True
+        End If
+    End Sub
+End Class

@@ -1,0 +1,48 @@
+Namespace html
+''' <summary>
+''' Typed list of Column objects. Count, Clear and RemoveAt come from CollectionBase, which keeps
+''' the items in its inner list.
+''' </summary>
+Public Class Columns
+    Inherits System.Collections.CollectionBase
+
+#Region "Public Methods"
+
+    Public Sub Add(ByVal obj As Column)
+    End Sub
+    Public Sub Add()
+    End Sub
+    ''' <summary>
+    ''' Default property, so a Columns value can be indexed directly as cols(i).
+    ''' </summary>
+    Public Default Property Item(ByVal Index As Integer) As Column
+        Get
+            Return Nothing
+        End Get
+
+        Set(ByVal Value As Column)
+        End Set
+    End Property
+
+    Public Sub Insert(ByVal Index As Integer, ByVal obj As Column)
+    End Sub
+
+    Public Sub Remove(ByVal obj As Column)
+    End Sub
+    Public Function IndexOf(ByVal obj As Column) As Integer
+        Return 0
+    End Function
+
+    Public Function Contains(ByVal obj As Column) As Boolean
+        Return True
+    End Function
+
+    Public Function CurrentIndex(ByVal obj As Column) As Integer
+        Return 0
+    End Function
+
+
+#End Region
+
+End Class
+End Namespace

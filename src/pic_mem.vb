@@ -1,0 +1,2 @@
+Public Class pic_mem
+End Class

@@ -1,0 +1,857 @@
+Imports System.Data.SqlClient
+Imports JalriNixHtml
+Imports welvidor.html
+Imports System.Security.Permissions
+Imports System.Drawing.Imaging
+Imports System.IO
+Imports System.IO.Directory
+Imports System.Data.OleDb
+
+''' <summary>
+''' Every member of this module is shared across the whole application, with a single copy. Any form
+''' can read or change this state, so the order in which forms set these fields matters.
+''' </summary>
+Public Module power
+    Public property_ok As Boolean = False
+    ''' <summary>
+    ''' PicSize is a value type. Assigning ps to another variable copies both fields, so changes
+    ''' made through the copy do not reach ps.
+    ''' </summary>
+    Structure PicSize
+        Dim direct As String
+        Dim id As String
+    End Structure
+    Public repeat_level As Integer = -1
+
+    Public is_create_static As Boolean = False
+    Public is_create_data_banner_admin As Boolean = False
+    Public all_path_is_absolute As String = ""
+    ''' <summary>
+    ''' ArrayList holds items as Object, so each item must be cast back to its real type when it is
+    ''' read.
+    ''' </summary>
+    Public _names_array As New ArrayList
+    Public site_path As String = ""
+    Public init_ok As Boolean = False
+    Public is_select_color As Boolean = False
+    Public is_picture_refresh As Boolean = False
+    ''' <summary>
+    ''' Unlike the string fields set to "" above, this field and the other strings with no
+    ''' initializer start as Nothing. Comparing one with = "" is fine in VB, but calling a method
+    ''' such as Length on it throws NullReferenceException until a value is assigned.
+    ''' </summary>
+    Public design_file_name As String
+    Public iniPath As String = ""
+    Public copyright As String = ""
+    Public copyright1 As String = ""
+    Public sub_copyright As String = ""
+    Public copyright_type As String = ""
+    Public out_css_in As String
+    Public update_url As String = ""
+    Public pic_edit_soft As String = ""
+    ''' <summary>
+    ''' Evaluated once when the module initializes; on Windows this is a carriage return followed by
+    ''' a line feed.
+    ''' </summary>
+    Public NL As String = Environment.NewLine
+    Public show_news As String
+    Public open_new As String
+    Public operation_flag As String = ""
+    Public div_static_content As String = ""
+    Public div_static_code As String = ""
+    Public div_content As String = ""
+    Public css As String = ""
+    Public code_cs As String = ""
+    Public js As String = ""
+    Public js_file As String = ""
+    Public flag_select As String = ""
+    Public flag_select_all As Boolean = False
+    Public flag_select_id As String
+    Public flag_select_index As String
+    Public select_shift As Boolean = False
+    Public _property_select_tab_index As Integer = 0
+
+    ''' <summary>
+    ''' Each table is created empty when the module initializes, so reading one before anything is
+    ''' loaded gives zero rows rather than Nothing. Reassigning one of these fields replaces the
+    ''' table for every caller that reads the field afterwards.
+    ''' </summary>
+    Public ds As New DataSet
+    Public dt As New DataTable
+    Public dt_tmp_use As New DataTable
+    Public dt_help_line As New DataTable
+    Public dt_system_set As New DataTable
+    Public dt_div_css As New DataTable
+
+
+    Public sql As String = ""
+    Public _err As String = ""
+    Public div_name As String = ""
+    Public _color_cut As String
+    Public _color_ul As String
+    Public _color_li As String
+    Public _color_help_line As String
+    Public _color_area_select As String
+    Public _color_cut_selected As String
+    Public _color_cut_normal As String
+    Public old_width As Integer
+    Public old_height As Integer
+    ''' <summary>
+    ''' These dialogs are created once and reused. Settings made on them, such as a chosen folder or
+    ''' file filter, carry over to the next time they are shown.
+    ''' </summary>
+    Public ofd_img_select As New OpenFileDialog
+    Public rc As New recent_file_menu
+    Public rc1 As New history_file_menu
+    Public rc2 As New history_file_menu
+    Public fb As New FolderBrowserDialog
+    
+    ''' <summary>
+    ''' These dialog forms are built while the module initializes. If any constructor throws, the
+    ''' module's initializer fails, and every later access to any member of power throws
+    ''' TypeInitializationException.
+    ''' </summary>
+    Public _dlg_files As New dlg_files
+    Public _dlg_data_tj As New dlg_data_tj
+    Public _dlg_data_table As New dlg_table
+    Public _dlg_create_cut As New dlg_create_cut
+    Public _dlg_create_cut_h As New welvidor.dlg_create_cut_h
+    Public _dlg_set_subject As New dlg_set_subject
+
+
+    Public level1 As Boolean = True
+    Public level2 As Boolean = True
+    Public level3 As Boolean = True
+    Public level4 As Boolean = True
+    Public level5 As Boolean = True
+    Public level6 As Boolean = True
+    Public level7 As Boolean = True
+    Public level8 As Boolean = True
+    Public level9 As Boolean = True
+    ''' <summary>
+    ''' New on a structure gives its default value, so both string fields of ps start as Nothing.
+    ''' </summary>
+    Public ps As New PicSize
+    Public old_x As Integer
+    Public old_y As Integer
+    Public pic_file As String
+    Public newImage As Image
+    Public old_percent As Integer
+    ''' <summary>
+    ''' Decimal keeps repeated scaling steps exact in base ten, which Double does not. Mixing it
+    ''' with the Integer old_percent needs explicit conversion under Option Strict.
+    ''' </summary>
+    Public percent As Decimal = 1
+
+    Public node_select_status As Boolean = False
+    Public is_create_edit_code As Boolean = False
+    ''' <summary>
+    ''' These two dialogs are private, so they can only be shown from inside this module.
+    ''' </summary>
+    Private _dlg_out_set As New dlg_out_set
+    Private _dlg_out_set1 As New dlg_out_set1
+    Public _dlg_out_all As New dlg_out_all
+    Public _is_out_all As Boolean = False
+
+     'API声明
+    Private Declare Function GetPrivateProfileString Lib "kernel32" Alias "GetPrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpDefault As String, ByVal lpReturnedString As String, ByVal nSize As Integer, ByVal lpFileName As String) As Integer
+    ''' <summary>
+    ''' Like the GetPrivateProfileStringA declaration just above, this uses the ANSI entry point.
+    ''' Characters outside the system code page are lost in both directions. For the read call, the
+    ''' caller must pre-size lpReturnedString, for example with Space(n), and keep nSize no larger
+    ''' than that length; its result is the number of characters copied, not counting the
+    ''' terminating null. Passing Nothing as lpString deletes the key, and Nothing as lpKeyName
+    ''' deletes the whole section. A zero result means the write failed.
+    ''' </summary>
+    Private Declare Function WritePrivateProfileString Lib "kernel32" Alias "WritePrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpString As String, ByVal lpFileName As String) As Integer
+    ''' <summary>
+    ''' lpBuffer must already hold nBufferLength characters. The result is the length of the path,
+    ''' which ends in a backslash. If the buffer is too small, the result is instead the size the
+    ''' buffer needs to be.
+    ''' </summary>
+    Private Declare Function GetTempPath Lib "kernel32" Alias "GetTempPathA" (ByVal nBufferLength As Long, ByVal lpBuffer As String) As Long
+    ''' <summary>
+    ''' A nonzero result means a connection could be made. With FLAG_ICC_FORCE_CONNECTION, a real
+    ''' connection to the host in lpszUrl is attempted, instead of only checking for an existing
+    ''' connection.
+    ''' </summary>
+    Public Declare Function InternetCheckConnection Lib "wininet.dll" Alias "InternetCheckConnectionA" (ByVal lpszUrl As String, ByVal dwFlags As Long, ByVal dwReserved As Long) As Long
+    ''' <summary>
+    ''' Passed as dwFlags; the Integer value widens to the declared parameter type.
+    ''' </summary>
+    Public Const FLAG_ICC_FORCE_CONNECTION As Integer = &H1
+
+    Public Sub AutoSizeTable(ByVal datagrid As DataGrid)
+
+    End Sub
+
+    Private Sub ResizeDataGridColumns(ByVal datagrid As DataGrid, ByVal width As Integer)
+    End Sub
+
+    Public Sub init_con(ByVal filename As String)
+       
+    End Sub
+
+    Public Function GetDataTable(ByVal con As OleDbConnection, ByVal sql As String) As DataTable
+        Return Nothing
+    End Function
+
+    Public Function GetDataTableFromDataTable(ByVal old_dt As DataTable, ByVal condition As String, ByVal orderby As String) As DataTable
+        Return Nothing
+    End Function
+
+    Public Function GetDataTableFromDataTable(ByVal top_num As Integer, ByVal old_dt As DataTable, ByVal condition As String, ByVal orderby As String) As DataTable
+        Return Nothing
+    End Function
+
+    Public Function ExecuteSql(ByVal conn As OleDbConnection, ByVal sql As String) As Boolean
+        Return True
+
+    End Function
+
+    Public Function filterHtml(ByVal tmpstr As String) As String
+        
+        Return ""
+    End Function
+
+    Public Sub WriteErr(ByVal ex As Exception, ByVal sql As String)
+    End Sub
+
+    Public Function subStr(ByVal str As String, ByVal len As Integer) As String
+
+
+        Return ""
+    End Function
+
+    Public Function IsDateTime(ByVal strValue As String) As Boolean
+
+        Return True
+    End Function
+
+    Public Function count_field_len(ByVal w As Integer, ByVal h As Integer, ByVal bold As Object, ByVal font_size As String) As Integer
+
+        Return 0
+    End Function
+
+    Sub init_dt_start_num()
+
+        
+   End Sub
+
+    Sub check_dt_start_num()
+
+
+    End Sub
+
+    Public Function add(ByVal Ctl_cut1 As CutControl, ByVal x As Integer, ByVal y As Integer, ByVal w As Integer, ByVal h As Integer, ByVal is_tab_item As String, ByVal is_html_tab_item_father As String, ByVal is_html_tab_item_caption As String) As String
+        
+
+        Return ""
+    End Function
+
+    Public Function add(ByVal Ctl_cut1 As CutControl, ByVal x As Integer, ByVal y As Integer, ByVal w As Integer, ByVal h As Integer, ByVal is_tab_item As String, ByVal is_html_tab_item_father As String, ByVal is_html_tab_item_caption As String, ByVal fields() As String, ByVal values() As String) As String
+
+
+        Return ""
+    End Function
+    Sub init_old_position()
+
+    End Sub
+
+    Public Sub area_select(ByVal p1 As Point, ByVal p2 As Point, ByVal cut As CutControl)
+
+    End Sub
+
+    Public Function refresh_div(ByVal pic As Image, ByVal dt As DataTable, ByVal flag As Boolean, ByVal div_name As String, ByVal lbl As Label, ByVal pb As ProgressBar) As String
+
+        Return ""
+    End Function
+
+    Public Function create_css(ByVal pic As Image, ByVal tmp_dt As DataTable, ByVal lbl As Label, ByVal pb As ProgressBar) As String
+
+        Return ""
+    End Function
+
+    Public Function get_count(ByVal old_dt As DataTable, ByVal tj As String) As Object
+
+       Return Nothing
+    End Function
+
+
+    Public Function top_div_data_top_num_not_is_zero(ByVal dt As DataTable, ByVal upid As String) As Boolean
+        
+
+        Return True
+    End Function
+
+    Public Function check_direct(ByVal dt As DataTable, ByVal a As DataRow) As String
+
+        Return ""
+    End Function
+
+    Public Function check_sub_direct(ByVal dt As DataTable, ByVal a As DataRow) As String
+
+        Return ""
+    End Function
+
+    Public Function get_up_is_width_100(ByVal dt As DataTable, ByVal a As DataRow) As Boolean
+
+        Return True
+    End Function
+    Public Function get_margin_left(ByVal dt As DataTable, ByVal dr As DataRow, ByVal upid As String, ByVal direct As String) As String
+
+        Return ""
+    End Function
+    Public Function get_margin(ByVal dt As DataTable, ByVal dr As DataRow, ByVal upid As String, ByVal direct As String) As String
+
+        Return ""
+    End Function
+
+    Public Function getSubject(ByVal dt As DataTable, ByVal returnField As String, ByVal tj As String) As String
+
+        Return ""
+    End Function
+
+    Public Sub refresh_structure()
+
+    End Sub
+    Public Sub update_dt_by_id_deal(ByVal dt As DataTable, ByVal id As String, ByVal upid As String, ByVal level As String, ByVal rootid As String)
+
+        
+    End Sub
+    Public Sub update_dt_by_id_deal(ByVal dt As DataTable, ByVal id As String)
+
+    End Sub
+
+    Public Sub update_dt(ByVal dt As DataTable, ByVal id As String, ByVal field As String, ByVal field_value As String)
+
+       
+    End Sub
+
+    Public Sub fillTree(ByVal dt As DataTable, ByVal node As TreeNode, ByVal upid As String, ByVal lbl As Label)
+
+       
+    End Sub
+    Public Sub tree_node_select(ByVal tv As TreeView, ByVal node As TreeNode)
+
+       
+    End Sub
+    Public Function fill_div(ByVal dt As DataTable, ByVal old_space_level As String, ByVal level As Integer, ByVal upid As String, ByVal sub_direct As String, ByVal div_name As String, ByVal lbl As Label, ByVal pb As ProgressBar) As String
+
+
+        Return ""
+    End Function
+
+    Public Sub update_cut_position(ByVal i As Integer)
+
+       
+    End Sub
+    Public Sub update_cute_size(ByVal Ctl_cut1 As CutControl, ByVal x As Integer, ByVal y As Integer)
+
+     
+    End Sub
+
+    Public Function GetEncoderInfo(ByVal mimeType As String) As ImageCodecInfo
+
+        Return Nothing
+    End Function
+
+    Public Sub deal_png(ByVal filename As String, ByVal new_filename As String)
+
+
+    End Sub
+
+    Public Sub del_tree_node(ByVal TreeView1 As TreeView, ByVal nodes As TreeNodeCollection, ByVal id As String)
+
+        
+    End Sub
+
+    Sub del_tab_item(ByVal father As String)
+
+
+    End Sub
+
+    Public Sub DeleteTreeDiv(ByVal TreeView1 As TreeView)
+
+
+    End Sub
+ 
+    Public Function ExecuteCmd(ByVal infile As String, ByVal outfile As String)
+
+
+        Return Nothing
+    End Function
+    Public Function out_pic(ByVal dr As DataRow, ByVal pic As Image, ByVal file_path As String, ByVal filename As String)
+
+
+        Return Nothing
+    End Function
+
+    Public Function out_pics(ByVal dt As DataTable, ByVal pic As Image, ByVal file_path As String, ByVal tmp As String, ByVal lbl As Label, ByVal pb As ProgressBar)
+
+
+        Return Nothing
+    End Function
+
+    Public Function out_div(ByVal dt As DataTable, ByVal pic As Image, ByVal filename As String, ByVal lbl As Label, ByVal fb As FolderBrowserDialog, ByVal pb As ProgressBar) As Boolean
+
+       
+        Return True
+    End Function
+
+    Public Function create_all_inner_page(ByVal dt As DataTable, ByVal pic As Image, ByVal dlg As dlg_out_set, ByVal tmp As String, ByVal lbl As Label, ByVal pb As ProgressBar)
+
+        Return Nothing
+    End Function
+
+    Public Function out_div1(ByVal dt As DataTable, ByVal pic As Image, ByVal dlg As dlg_out_set, ByVal file_path As String, ByVal tmp As String, ByVal lbl As Label, ByVal num As Integer, ByVal pb As ProgressBar) As Boolean
+
+        
+        Return True
+    End Function
+
+    Public Function out_div2(ByVal dt As DataTable, ByVal pic As Image, ByVal file_name As String, ByVal dlg As dlg_out_set1, ByVal out_file_name As String, ByVal out_file_name1 As String, ByVal file_path As String, ByVal code_path As String, ByVal copy_path As String, ByVal tmp As String, ByVal lbl As Label, ByVal pb As ProgressBar) As Boolean
+
+        
+        Return True
+    End Function
+
+    Public Sub out_swf(ByVal file_path As String)
+
+
+    End Sub
+
+    Public Sub out_js(ByVal file_path As String)
+
+
+    End Sub
+    Public Function isInSelectArea(ByVal Ctl_cut1 As CutControl, ByVal p1 As Point) As Boolean
+
+       
+        Return True
+    End Function
+
+
+    Public Function check_is_in_div(ByVal cut As CutControl, ByVal m As Point) As Boolean
+
+       
+        Return True
+    End Function
+
+    Public Function select_cut(ByVal cut As CutControl, ByVal m As Point, ByVal is_dlg As Boolean) As String
+
+        Return ""
+    End Function
+    Public Sub select_down(ByVal id As String)
+
+       
+    End Sub
+
+    Public Function is_more_cut() As Boolean
+
+        
+        Return True
+    End Function
+    Public Sub setCombox(ByVal cbx As ComboBox, ByVal value As String)
+
+        
+    End Sub
+
+    Public Sub setCombox(ByVal cbx As ComboBox, ByVal ValueMember As String, ByVal value As String)
+
+      
+    End Sub
+
+    Public Function get_string_char_num(ByVal instr As String, ByVal flag As Char) As Integer
+
+
+        Return 0
+    End Function
+
+#Region "代码编辑器"
+    Public Sub SeekColorRow(ByVal str1 As String, ByVal color As System.Drawing.Color, ByVal code As RichTextBox)
+
+    End Sub
+
+
+    Public Sub SeekColorWord(ByVal str1 As String, ByVal color As System.Drawing.Color, ByVal code As RichTextBox)
+
+       
+    End Sub
+    Public Sub SeekColorIt(ByVal str1 As String, ByVal str2 As String, ByVal color As System.Drawing.Color, ByVal code As RichTextBox)
+
+       
+    End Sub
+    Public Sub colorCode(ByVal code As RichTextBox)
+
+      
+
+    End Sub
+
+#End Region
+
+#Region "下载"
+
+
+    Public Function GetINI(ByVal Section As String, ByVal AppName As String, ByVal lpDefault As String, ByVal FileName As String) As String
+
+
+        Return ""
+    End Function
+
+    
+    Public Function WriteINI(ByVal Section As String, ByVal AppName As String, ByVal lpDefault As String, ByVal FileName As String) As Long
+
+       
+        Return 0
+    End Function
+
+    Public Sub GetPowerINI()
+
+      
+    End Sub
+
+    Public Sub DownFile(ByVal URL As String, ByVal Filename As String, ByVal Prog As ProgressBar)
+
+
+    End Sub
+
+    
+    Public Sub DownFile(ByVal URL As String, ByVal Filename As String)
+
+
+    End Sub
+
+
+#End Region
+
+    Public Function ToHexColor(ByVal color As System.Drawing.Color) As String
+
+        Return ""
+    End Function
+
+    Public Function ReadTextFile(ByVal path As String)
+
+
+        Return Nothing
+    End Function
+ 
+
+    Public Sub CreateTextFile(ByVal out_file_name As String)
+
+       
+    End Sub
+
+    Public Function writeText(ByVal path As String, ByVal opi As Integer, ByVal msg As String)
+
+      
+        Return Nothing
+    End Function
+
+    Public Sub check_data_systemset(ByVal conn As OleDbConnection)
+
+
+    End Sub
+
+    Public Sub check_new_data_field(ByVal tmp_dt As DataTable, ByVal field As String, ByVal field_type As String, ByVal DefaultValue As String)
+
+      
+    End Sub
+
+    Public Function check_data_field(ByVal conn As OleDbConnection, ByVal tmp_dt As DataTable, ByVal table As String, ByVal field As String, ByVal field_type As String) As Boolean
+
+
+        Return True
+    End Function
+
+    Public Sub update_data_field(ByVal conn As OleDbConnection, ByVal table As String, ByVal field As String, ByVal field_type As String)
+
+
+    End Sub
+
+    Public Sub check_data_structure(ByVal database As String)
+
+       
+    End Sub
+
+    Public Sub check_new_data_structure()
+
+   
+    End Sub
+
+    Public Sub save_dt1()
+
+
+    End Sub
+
+    Public Sub save_dt2(ByVal fn As String)
+
+
+    End Sub
+
+    Public Function convert_color(ByVal color) As System.Drawing.Color
+
+        Return Nothing
+    End Function
+
+    Public Sub get_system_set(ByVal file_name As ToolStripTextBox, ByVal file_ext As ToolStripComboBox, ByVal Ctl_cut1 As CutControl, ByVal SaveFileDialog1 As SaveFileDialog, ByVal SaveFileDialog2 As SaveFileDialog, ByVal FolderBrowserDialog1 As FolderBrowserDialog, ByVal rtb_div As RichTextBox, ByVal rtb_css As RichTextBox)
+
+
+    End Sub
+
+    Public Sub new_design(ByVal Ctl_cut1 As CutControl, ByVal TreeView1 As TreeView)
+
+      
+    End Sub
+
+    Public Sub save_design(ByVal frm As Form)
+
+
+    End Sub
+
+    Public Sub autoSave()
+
+       
+    End Sub
+
+    Public Sub open_design1(ByVal fn As String, ByVal frm As Form, ByVal tv As TreeView, ByVal Ctl_cut1 As CutControl, ByVal lbl_tip As Label, ByVal SaveFileDialog1 As SaveFileDialog, ByVal SaveFileDialog2 As SaveFileDialog, ByVal FolderBrowserDialog1 As FolderBrowserDialog, ByVal textbox1 As RichTextBox, ByVal rtb_css As RichTextBox, ByVal file_name As ToolStripTextBox, ByVal file_ext As ToolStripComboBox)
+
+      
+    End Sub
+    Public Sub open_design(ByVal frm As Form, ByVal tv As TreeView, ByVal Ctl_cut1 As CutControl, ByVal lbl_tip As Label, ByVal SaveFileDialog1 As SaveFileDialog, ByVal SaveFileDialog2 As SaveFileDialog, ByVal FolderBrowserDialog1 As FolderBrowserDialog, ByVal textbox1 As RichTextBox, ByVal rtb_css As RichTextBox, ByVal file_name As ToolStripTextBox, ByVal file_ext As ToolStripComboBox)
+
+
+    End Sub
+    Public Sub new_design(ByVal Ctl_cut1 As CutControl, ByVal TreeView1 As TreeView, ByVal frm As Form)
+
+       
+    End Sub
+ 
+#Region "============层============"
+    Public Sub add_node(ByVal node As TreeNode, ByVal upid As String, ByVal id As String)
+       
+    End Sub
+
+    Public Function PastDiv(ByVal Ctl_cut1 As CutControl) As Boolean
+        
+        Return True
+    End Function
+
+    Public Function PastDiv(ByVal is_html_tab_item_caption As String, ByVal is_html_tab_item_father As String) As Boolean
+
+
+        Return True
+    End Function
+
+    Sub copyDiv()
+
+
+    End Sub
+
+    Public Sub cutDiv()
+
+
+    End Sub
+
+    Public Function seek_up_layer_data_table(ByVal upid As String) As String
+
+        Return ""
+    End Function
+
+#End Region
+
+    Public Function CheckNetWork() As String
+
+        Return ""
+    End Function
+
+    Public Function CheckInetConnection(ByVal sUrlOfInterest As String) As Boolean
+
+        
+
+        Return True
+    End Function
+
+    Public Function IsValidEmail(ByVal email As String) As Boolean
+        
+
+        Return True
+    End Function
+
+    Public Function InsertStr2Textbox(ByVal InsertString As String, ByVal curtextbox As TextBox) As Integer
+
+        Return 0
+    End Function
+
+    Public Sub ChangeColor(ByVal filename As String)
+
+
+    End Sub
+
+#Region "图片编辑"
+
+    Public Sub picEdit(ByVal filename As String)
+
+        
+
+    End Sub
+
+    Public Function RunPicEdit(ByVal psi As System.Diagnostics.ProcessStartInfo) As Boolean
+
+
+        Return True
+    End Function
+
+#End Region
+
+
+#Region "生成层"
+  
+    Public Sub refresh_tree(ByVal dt As DataTable, ByVal lb As Label, ByVal tv As TreeView, ByVal pb As ProgressBar)
+
+
+    End Sub
+
+    Public Function create_div_css(ByVal pic As Image, ByVal dt As DataTable, ByVal lb As Label, ByVal pb As ProgressBar, ByVal tv As TreeView) As String
+
+
+        Return ""
+    End Function
+
+ 
+    Public Function out_pic(ByVal dt As DataTable, ByVal Ctl_cut1 As CutControl, ByVal div_name As String, ByVal is_edit As Boolean) As Boolean
+
+
+        Return True
+    End Function
+#End Region
+
+
+    Public Sub run(ByVal file_name As ToolStripTextBox, ByVal Uc_property1 As uc_property, ByVal TextBox1 As RichTextBox, ByVal TreeView1 As TreeView, ByVal Ctl_cut1 As CutControl)
+
+
+    End Sub
+    Public Sub key_deal(ByVal form As Form, ByVal Ctl_cut1 As CutControl, ByVal TreeView1 As TreeView, ByVal e As KeyEventArgs, ByVal file_name As ToolStripTextBox, ByVal Uc_property1 As uc_property, ByVal TextBox1 As RichTextBox)
+
+
+    End Sub
+    Public Sub tree_node_selected(ByVal TreeView1 As TreeView, ByVal Ctl_cut1 As CutControl)
+
+
+    End Sub
+
+    Public Function de_str(ByVal oldstr As String) As String
+
+
+        Return ""
+    End Function
+    Public Sub createDir(ByVal path As String)
+
+       
+    End Sub
+
+#Region "保存属性"
+
+    ''' <summary>
+    ''' The overload is chosen at compile time from the declared type of the third argument. A
+    ''' control held in a variable typed only as Control matches none of these overloads. The
+    ''' CheckBox overload needs the extra isBoolean argument. Passing a CheckBox's Checked value
+    ''' directly selects the Boolean overload instead.
+    ''' </summary>
+    Public Sub save_property_item(ByVal op_field As String, ByVal field As String, ByVal o As ICSharpCode.TextEditor.TextEditorControl)
+
+        
+    End Sub
+    Public Sub save_property_item(ByVal op_field As String, ByVal field As String, ByVal o As RichTextBox)
+        
+    End Sub
+    Public Sub save_property_item(ByVal op_field As String, ByVal field As String, ByVal o As uc_select_color)
+        
+    End Sub
+    Public Sub save_property_item(ByVal op_field As String, ByVal field As String, ByVal o As uc_img_select)
+
+
+    End Sub
+ 
+    Public Sub save_property_item(ByVal op_field As String, ByVal field As String, ByVal o As ListBox)
+
+        
+
+    End Sub
+
+    Public Sub save_property_item(ByVal op_field As String, ByVal field As String, ByVal o As TextBox)
+       
+    End Sub
+    Public Sub save_property_item(ByVal op_field As String, ByVal field As String, ByVal o As System.Windows.Forms.CheckBox, ByVal isBoolean As Boolean)
+
+       
+    End Sub
+    Public Sub save_property_item(ByVal op_field As String, ByVal field As String, ByVal o As RadioButton)
+
+       
+    End Sub
+    Public Sub save_property_item(ByVal op_field As String, ByVal field As String, ByVal bool_value As Boolean)
+       
+    End Sub
+    Public Sub save_property_item(ByVal op_field As String, ByVal field As String, ByVal o As NumericUpDown)
+
+       
+    End Sub
+  
+    Public Sub save_property_item(ByVal op_field As String, ByVal field As String, ByVal o As ComboBox)
+
+        
+
+    End Sub
+
+#End Region
+
+   
+#Region "解压缩文件"
+
+    Public Sub un_rar()
+       
+    End Sub
+
+    Public Sub Unpacked(ByVal r As RARNET.Decompressor.RAREntry)
+
+       
+    End Sub
+    ''' <summary>
+    ''' Disposition is ByRef, so a value assigned to it here is seen by the caller after this
+    ''' handler returns.
+    ''' </summary>
+    Public Sub InProgress(ByVal fTotalFileSize As Long, ByVal fUnpacked As Long, ByRef Disposition As RARNET.Decompressor.RarDisposition)
+
+        
+    End Sub
+
+
+#End Region
+
+    Public Sub init_ofd_img()
+
+      
+    End Sub
+#Region "init file menu"
+  
+  
+    Private Function is_exists_design_file() As Boolean
+
+        Return True
+    End Function
+
+    Private Function init_file_history() As Boolean
+
+
+        Return True
+    End Function
+#End Region
+ 
+    Public Function get_table_from_str() As welvidor.html.Table
+
+
+        Return Nothing
+    End Function
+
+End Module

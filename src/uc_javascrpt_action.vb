@@ -1,0 +1,69 @@
+Imports System.Windows.Forms
+
+Public Class uc_javascrpt_action
+    Public Event SelectChanged(ByVal html As String, ByVal innerhtml As String, ByVal selectList As ListBox)
+
+    Private Sub Button28_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button28.Click
+        ' Only one click action may be in the list.
+        If action_click.Items.Contains("点击事件") Then
+            Exit Sub
+        End If
+        action_click.Items.Add("点击事件")
+    End Sub
+
+    Private Sub Button30_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button30.Click
+        Me.action_click.Items.Add("添加行")
+    End Sub
+
+    Private Sub Button29_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button29.Click
+        Dim index As Integer = Me.action_click.SelectedIndex
+        ' Index 0 is already at the top and -1 means nothing is selected, so both are skipped.
+        If index > 0 Then
+            Me.ShiftList(action_click, index, index - 1)
+        End If
+    End Sub
+
+    Private Sub Button5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button5.Click
+        Me.action_click.Items.Clear()
+    End Sub
+
+    Private Sub Button42_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button42.Click
+        ' SelectedIndex is -1 with no selection, where RemoveAt would throw.
+        If Me.action_click.SelectedIndex >= 0 Then
+            Me.action_click.Items.RemoveAt(Me.action_click.SelectedIndex)
+        End If
+    End Sub
+
+    Private Sub Button16_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    ''' <summary>
+    ''' Removes at m before inserting at n, so n counts positions after the removal; m=3, n=2 moves
+    ''' the fourth entry to third. Reselecting n lets repeated clicks keep moving it up.
+    ''' </summary>
+    Private Sub ShiftList(ByVal lb As ListBox, ByVal m As Integer, ByVal n As Integer)
+        Dim temp As String
+        temp = lb.Items(m)
+        lb.Items.RemoveAt(m)
+        lb.Items.Insert(n, temp)
+        lb.SetSelected(n, True)
+    End Sub
+
+    Private Sub Button16_Click_1(ByVal sender As Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    Private Sub Button17_Click_1(ByVal sender As Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    Private Sub Button18_Click_1(ByVal sender As Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    Private Sub Button19_Click_1(ByVal sender As Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+End Class

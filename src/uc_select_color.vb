@@ -1,0 +1,53 @@
+Public Class uc_select_color
+    ''' <summary>
+    ''' changeType 0 means changedColor is Color.ToArgb as a decimal string; 1 means the "#" text
+    ''' exactly as typed.
+    ''' </summary>
+    Public Event ColorChange(ByVal changedColor As String, ByVal changeType As Integer)
+    Public Property color As String
+        Get
+            Return ""
+        End Get
+        Set(ByVal Value As String)
+
+        End Set
+    End Property
+    Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button26.Click
+        If Me.ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            Me.txt_color.Text = ColorTranslator.ToHtml(Me.ColorDialog1.Color)
+            RaiseEvent ColorChange(Me.ColorDialog1.Color.ToArgb.ToString, 0)
+        End If
+    End Sub
+
+    Private Sub Button27_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button27.MouseDown
+        CheckTalents.ShowDropDown(Me.Button27, Me)
+    End Sub
+
+    ''' <summary>
+    ''' Colour applies only when focus leaves the box; text starting with neither "#" nor "r" raises
+    ''' nothing.
+    ''' </summary>
+    Private Sub txt_color_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_color.Leave
+        If Me.txt_color.Text.StartsWith("#") Then
+            Me.BackColor = System.Drawing.ColorTranslator.FromHtml(Me.txt_color.Text)
+            Me.Button26.BackColor = System.Drawing.ColorTranslator.FromHtml(Me.txt_color.Text)
+            Me.Button27.BackColor = System.Drawing.ColorTranslator.FromHtml(Me.txt_color.Text)
+            RaiseEvent ColorChange(Me.txt_color.Text, 1)
+        End If
+        If Me.txt_color.Text.StartsWith("r") Then
+            Dim start As Integer = Me.txt_color.Text.IndexOf("(") + 1
+            ' Takes the text between the first "(" and first ")", split on commas: "rgb(255,0,0)"
+            ' gives "255", "0", "0".
+            Dim str1 As String() = Me.txt_color.Text.Substring(start, Me.txt_color.Text.IndexOf(")") - start).Split(",")
+            Me.BackColor = System.Drawing.Color.FromArgb(str1(0), str1(1), str1(2))
+            Me.Button26.BackColor = System.Drawing.Color.FromArgb(str1(0), str1(1), str1(2))
+            Me.Button27.BackColor = System.Drawing.Color.FromArgb(str1(0), str1(1), str1(2))
+            ' Alpha is always 255, so "rgb(255,0,0)" is sent as "-65536" (0xFFFF0000).
+            RaiseEvent ColorChange(System.Drawing.Color.FromArgb(str1(0), str1(1), str1(2)).ToArgb.ToString, 0)
+        End If
+    End Sub
+
+    Private Sub txt_color_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt_color.KeyDown
+
+    End Sub
+End Class
