@@ -1,6 +1,14 @@
 Imports System.Drawing.Imaging
 Imports System.Drawing.Drawing2D
 
+Public Delegate Sub _update_panel_propertyEventHandler()
+Public Delegate Sub _update_cut_sizeEventHandler()
+Public Delegate Sub _update_cut_moveEventHandler()
+Public Delegate Sub _import_picEventHandler()
+Public Delegate Sub _add_cutEventHandler()
+Public Delegate Sub _select_cutEventHandler()
+Public Delegate Sub _del_cutEventHandler()
+
 Partial Public Class CutControl
     Inherits System.Windows.Forms.UserControl
 
@@ -38,6 +46,15 @@ Partial Public Class CutControl
     ''' This also defaults to True, so it stays on unless the host turns it off.
     ''' </summary>
     Public Property AutoAlign As Boolean = True
+
+    Public Property BackColor_edit As Color
+    Public Property border_color As Color
+    Public Property is_show_layout As Boolean
+    Public Property currentSel_cutbox As Object
+    Public Property currentSel_comp As Object
+    Public Property currentSel_cutbox_after_adjust As Object
+    Public Property currentSel_cutbox_before_adjust As Object
+    Public Property currentSel_cutbox_before_delta As Object
 #End Region
 
     Public Sub check_picturebox(ByVal e As System.Windows.Forms.MouseEventArgs)

@@ -329,6 +329,7 @@ Partial Public Class CutControl
     Private _selectedRow As System.Data.DataRow
 
     Public Sub New()
+        InitializeComponent()
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -341,7 +342,25 @@ Partial Public Class CutControl
     '不要使用代码编辑器修改它。
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-
+        Me.PictureBox1 = New System.Windows.Forms.PictureBox
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'PictureBox1
+        '
+        Me.PictureBox1.Location = New System.Drawing.Point(0, 0)
+        Me.PictureBox1.Name = "PictureBox1"
+        Me.PictureBox1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
+        Me.PictureBox1.TabStop = False
+        '
+        'CutControl
+        '
+        Me.AutoScroll = True
+        Me.BackColor = System.Drawing.Color.White
+        Me.Controls.Add(Me.PictureBox1)
+        Me.Name = "CutControl"
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
     End Sub
 
 End Class

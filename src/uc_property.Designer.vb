@@ -14,10 +14,10 @@ Partial Public Class uc_property
     Friend WithEvents _urlTargetCombo As System.Windows.Forms.ComboBox
     Friend WithEvents _titleBox As System.Windows.Forms.TextBox
     Friend WithEvents _heightAutoCheck As System.Windows.Forms.CheckBox
-    Friend WithEvents _backgroundColorPicker As dnd_java.uc_select_color
+    Friend WithEvents _backgroundColorPicker As welvidor.uc_select_color
     Friend WithEvents _borderStyleCombo As System.Windows.Forms.ComboBox
     Friend WithEvents _borderWidthUpDown As System.Windows.Forms.NumericUpDown
-    Friend WithEvents _borderColorPicker As dnd_java.uc_select_color
+    Friend WithEvents _borderColorPicker As welvidor.uc_select_color
     Friend WithEvents _isOutDivCheck As System.Windows.Forms.CheckBox
     Friend WithEvents _thBox As System.Windows.Forms.TextBox
     Friend WithEvents _tyBox As System.Windows.Forms.TextBox
@@ -80,10 +80,10 @@ Partial Public Class uc_property
     Friend WithEvents _label65 As System.Windows.Forms.Label
     Friend WithEvents _label64 As System.Windows.Forms.Label
     Friend WithEvents _groupBox10 As System.Windows.Forms.GroupBox
-    Friend WithEvents _linkActiveColor As dnd_java.uc_select_color
-    Friend WithEvents _linkHoverColor As dnd_java.uc_select_color
-    Friend WithEvents _linkVisitedColor As dnd_java.uc_select_color
-    Friend WithEvents _linkNormalColor As dnd_java.uc_select_color
+    Friend WithEvents _linkActiveColor As welvidor.uc_select_color
+    Friend WithEvents _linkHoverColor As welvidor.uc_select_color
+    Friend WithEvents _linkVisitedColor As welvidor.uc_select_color
+    Friend WithEvents _linkNormalColor As welvidor.uc_select_color
     Friend WithEvents _label61 As System.Windows.Forms.Label
     Friend WithEvents _label59 As System.Windows.Forms.Label
     Friend WithEvents _label60 As System.Windows.Forms.Label
@@ -100,7 +100,7 @@ Partial Public Class uc_property
     Friend WithEvents _label11 As System.Windows.Forms.Label
     Friend WithEvents _label9 As System.Windows.Forms.Label
     Friend WithEvents _label10 As System.Windows.Forms.Label
-    Friend WithEvents _fontColorPicker As dnd_java.uc_select_color
+    Friend WithEvents _fontColorPicker As welvidor.uc_select_color
     Friend WithEvents _dataSourceTab As System.Windows.Forms.TabPage
     Friend WithEvents _panel11 As System.Windows.Forms.Panel
     Friend WithEvents _isPagesContentCheck As System.Windows.Forms.CheckBox
@@ -153,7 +153,7 @@ Partial Public Class uc_property
     Friend WithEvents _label17 As System.Windows.Forms.Label
     Friend WithEvents _isSubstringCheck As System.Windows.Forms.CheckBox
     Friend WithEvents _dropdownTab As System.Windows.Forms.TabPage
-    Friend WithEvents _menuBgColorPicker As dnd_java.uc_select_color
+    Friend WithEvents _menuBgColorPicker As welvidor.uc_select_color
     Friend WithEvents _menuFontBoldCheck As System.Windows.Forms.CheckBox
     Friend WithEvents _menuFontSizeUpDown As System.Windows.Forms.NumericUpDown
     Friend WithEvents _label45 As System.Windows.Forms.Label
@@ -171,11 +171,11 @@ Partial Public Class uc_property
     Friend WithEvents _effectsTab As System.Windows.Forms.TabPage
     Friend WithEvents _tabControl3 As System.Windows.Forms.TabControl
     Friend WithEvents _tabPage1 As System.Windows.Forms.TabPage
-    Friend WithEvents _javascriptAction1 As dnd_java.uc_javascrpt_action
+    Friend WithEvents _javascriptAction1 As welvidor.uc_javascrpt_action
     Friend WithEvents _tabPage2 As System.Windows.Forms.TabPage
-    Friend WithEvents _javascriptAction2 As dnd_java.uc_javascrpt_action
+    Friend WithEvents _javascriptAction2 As welvidor.uc_javascrpt_action
     Friend WithEvents _tabPage3 As System.Windows.Forms.TabPage
-    Friend WithEvents _javascriptAction3 As dnd_java.uc_javascrpt_action
+    Friend WithEvents _javascriptAction3 As welvidor.uc_javascrpt_action
     Friend WithEvents _positionCombo As System.Windows.Forms.ComboBox
     Friend WithEvents _groupBox4 As System.Windows.Forms.GroupBox
     Friend WithEvents _displayHideRadio As System.Windows.Forms.RadioButton
@@ -244,13 +244,13 @@ Partial Public Class uc_property
     Friend WithEvents _label97 As System.Windows.Forms.Label
     Friend WithEvents _menuWidthUpDown As System.Windows.Forms.NumericUpDown
     Friend WithEvents _label99 As System.Windows.Forms.Label
-    Friend WithEvents _menuColorPicker As dnd_java.uc_select_color
+    Friend WithEvents _menuColorPicker As welvidor.uc_select_color
     Friend WithEvents _label100 As System.Windows.Forms.Label
-    Friend WithEvents _menuSpaceBgSelector As dnd_java.uc_img_select
+    Friend WithEvents _menuSpaceBgSelector As welvidor.uc_img_select
     Friend WithEvents _label101 As System.Windows.Forms.Label
     Friend WithEvents _panel2 As System.Windows.Forms.Panel
     Friend WithEvents _menuBorderWidthUpDown As System.Windows.Forms.NumericUpDown
-    Friend WithEvents _menuBorderColorPicker As dnd_java.uc_select_color
+    Friend WithEvents _menuBorderColorPicker As welvidor.uc_select_color
     Friend WithEvents _label103 As System.Windows.Forms.Label
     Friend WithEvents _label104 As System.Windows.Forms.Label
     Friend WithEvents _label105 As System.Windows.Forms.Label
@@ -265,10 +265,10 @@ Partial Public Class uc_property
     Friend WithEvents _label111 As System.Windows.Forms.Label
     Friend WithEvents _label110 As System.Windows.Forms.Label
     Friend WithEvents _label112 As System.Windows.Forms.Label
-    Friend WithEvents _colorPicker2 As dnd_java.uc_select_color
+    Friend WithEvents _colorPicker2 As welvidor.uc_select_color
     Friend WithEvents _panel12 As System.Windows.Forms.Panel
     Friend WithEvents _numericUpDown2 As System.Windows.Forms.NumericUpDown
-    Friend WithEvents _colorPicker1 As dnd_java.uc_select_color
+    Friend WithEvents _colorPicker1 As welvidor.uc_select_color
     Friend WithEvents _label114 As System.Windows.Forms.Label
     Friend WithEvents _label115 As System.Windows.Forms.Label
     Friend WithEvents _label116 As System.Windows.Forms.Label
@@ -322,7 +322,7 @@ Partial Public Class uc_property
     Friend WithEvents _label23 As System.Windows.Forms.Label
     Friend WithEvents _controlCaptionBox As System.Windows.Forms.TextBox
     Friend WithEvents _label30 As System.Windows.Forms.Label
-    Friend WithEvents _isTextboxColorPicker As dnd_java.uc_select_color
+    Friend WithEvents _isTextboxColorPicker As welvidor.uc_select_color
     Friend WithEvents _isTextboxTipBox As System.Windows.Forms.TextBox
     Friend WithEvents _label123 As System.Windows.Forms.Label
     Friend WithEvents _label124 As System.Windows.Forms.Label
@@ -342,7 +342,7 @@ Partial Public Class uc_property
     Friend WithEvents _propertyTab1 As welvidor.uc_property_tab
     Friend WithEvents _noHtmlCheck As System.Windows.Forms.CheckBox
     Friend WithEvents _calcCallCountButton As System.Windows.Forms.Button
-    Friend WithEvents _menuBgSelector As dnd_java.uc_img_select
+    Friend WithEvents _menuBgSelector As welvidor.uc_img_select
     Friend WithEvents _label33 As System.Windows.Forms.Label
     Friend WithEvents _label34 As System.Windows.Forms.Label
     Friend WithEvents _panel13 As System.Windows.Forms.Panel
@@ -350,7 +350,7 @@ Partial Public Class uc_property
     Friend WithEvents _label35 As System.Windows.Forms.Label
     Friend WithEvents _menuContentHtmlButton As System.Windows.Forms.Button
     Friend WithEvents _menuDirectionCombo As System.Windows.Forms.ComboBox
-    Friend WithEvents _bannerPlayer1 As GHC.Web.Bcastr41.bcastr4
+    Friend WithEvents _bannerPlayer1 As welvidor.bcastr4
     Friend WithEvents _swfSwitchTypeCombo As System.Windows.Forms.ComboBox
     Friend WithEvents _picSwfSwitchBox As System.Windows.Forms.PictureBox
     Friend WithEvents _label38 As System.Windows.Forms.Label
@@ -363,7 +363,7 @@ Partial Public Class uc_property
     Friend WithEvents _label76 As System.Windows.Forms.Label
     Friend WithEvents _label75 As System.Windows.Forms.Label
     Friend WithEvents _label79 As System.Windows.Forms.Label
-    Friend WithEvents _formJsSubmitAction As dnd_java.uc_javascrpt_action
+    Friend WithEvents _formJsSubmitAction As welvidor.uc_javascrpt_action
     Friend WithEvents _formActionBox As System.Windows.Forms.TextBox
     Friend WithEvents _formEnctypeCombo As CSUST.Data.MultiColumnComboBoxEx
     Friend WithEvents _formMethodCombo As CSUST.Data.MultiColumnComboBoxEx
@@ -378,7 +378,7 @@ Partial Public Class uc_property
     Friend WithEvents _pasteMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents _selectAllMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents _label80 As System.Windows.Forms.Label
-    Friend WithEvents _formServerSubmitAction As dnd_java.uc_server_action
+    Friend WithEvents _formServerSubmitAction As welvidor.uc_server_action
     Friend WithEvents _label81 As System.Windows.Forms.Label
     Friend WithEvents _ctlBindFieldCombo As CSUST.Data.MultiColumnComboBoxEx
     Friend WithEvents _isHiddenRadio As System.Windows.Forms.RadioButton
@@ -451,5 +451,33 @@ Partial Public Class uc_property
 
     Private _statusBar As StatusBar
     Private _nameDialog As dlg_name
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me._tabControl2 = New System.Windows.Forms.TabControl
+        Me._normalPropertiesTab = New System.Windows.Forms.TabPage
+        Me._tabControl2.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        '_tabControl2
+        '
+        Me._tabControl2.Controls.Add(Me._normalPropertiesTab)
+        Me._tabControl2.Dock = System.Windows.Forms.DockStyle.Fill
+        Me._tabControl2.Name = "_tabControl2"
+        '
+        '_normalPropertiesTab
+        '
+        Me._normalPropertiesTab.AutoScroll = True
+        Me._normalPropertiesTab.Name = "_normalPropertiesTab"
+        Me._normalPropertiesTab.Text = "常规"
+        '
+        'uc_property
+        '
+        Me.Controls.Add(Me._tabControl2)
+        Me.Name = "uc_property"
+        Me.Size = New System.Drawing.Size(260, 400)
+        Me._tabControl2.ResumeLayout(False)
+        Me.ResumeLayout(False)
+    End Sub
 
 End Class

@@ -1,4 +1,6 @@
 Imports System.Windows.Forms
+Public Delegate Sub SelectChangedEventHandler(ByVal html As String, ByVal innerhtml As String, ByVal selectList As ListBox)
+
 Public Class uc_server_action
 
     Public Event SelectChanged As SelectChangedEventHandler '当控件状态发生变化时，引发事件

@@ -12,15 +12,15 @@ Partial Public Class mainfrm
     ''' This is Public, so any code holding the form can read or replace it. It is Nothing until
     ''' assigned, and callers must check for that before use.
     ''' </summary>
-    Public dlg_out As welvidor.dlg_out
+    Public dlg_out As welvidor.dlg_out_set
     ''' <summary>
     ''' Like dlg_out, this is Public and stays Nothing until something assigns it.
     ''' </summary>
-    Public dlg_out_edit As welvidor.dlg_out_edit
+    Public dlg_out_edit As welvidor.dlg_out_set1
     ''' <summary>
     ''' This is Nothing until assigned. Member access before then throws NullReferenceException.
     ''' </summary>
-    Private _createCodeDialog As welvidor.dlg_create_code
+    Private _createCodeDialog As welvidor.codeAdd
     ''' <summary>
     ''' A Boolean field starts as False, so code that tests it before any assignment treats the form
     ''' as not loading.
@@ -58,7 +58,7 @@ Partial Public Class mainfrm
     ''' <summary>
     ''' This is Nothing until assigned. Member access before then throws NullReferenceException.
     ''' </summary>
-    Private _findReplaceDialog As welvidor.dlg_find_replace
+    Private _findReplaceDialog As welvidor.dlg_seek_replace
 #End Region
 #Region "设计器生成的代码"
 
@@ -355,5 +355,8 @@ Partial Public Class mainfrm
     ''' </summary>
     Friend WithEvents WebBrowser1 As System.Windows.Forms.WebBrowser
 #End Region
+    Private Sub 退出XToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 退出XToolStripMenuItem.Click
+        Me.Close()
+    End Sub
 End Class
 End Namespace
