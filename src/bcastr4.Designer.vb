@@ -42,6 +42,7 @@ Partial Class bcastr4
         'is_swf_switch_button_color
         '
         Me.is_swf_switch_button_color.Name = "is_swf_switch_button_color"
+        Me.is_swf_switch_button_color.Location = New System.Drawing.Point(80, 30)
         '
         'Panel1
         '
@@ -54,10 +55,15 @@ Partial Class bcastr4
         'Label38
         '
         Me.Label38.Name = "Label38"
+        Me.Label38.Location = New System.Drawing.Point(3, 6)
+        Me.Label38.AutoSize = True
+        Me.Label38.Text = "图片文件:"
         '
         'is_swf_files
         '
         Me.is_swf_files.Name = "is_swf_files"
+        Me.is_swf_files.Location = New System.Drawing.Point(80, 3)
+        Me.is_swf_files.Size = New System.Drawing.Size(164, 21)
         '
         'GroupBox2
         '
@@ -66,26 +72,40 @@ Partial Class bcastr4
         'is_swf_switch_bg_color
         '
         Me.is_swf_switch_bg_color.Name = "is_swf_switch_bg_color"
+        Me.is_swf_switch_bg_color.Location = New System.Drawing.Point(80, 57)
         '
         'Label107
         '
         Me.Label107.Name = "Label107"
+        Me.Label107.Location = New System.Drawing.Point(3, 33)
+        Me.Label107.AutoSize = True
+        Me.Label107.Text = "按钮颜色:"
         '
         'is_swf_switch_color
         '
         Me.is_swf_switch_color.Name = "is_swf_switch_color"
+        Me.is_swf_switch_color.Location = New System.Drawing.Point(80, 84)
         '
         'Label108
         '
         Me.Label108.Name = "Label108"
+        Me.Label108.Location = New System.Drawing.Point(3, 60)
+        Me.Label108.AutoSize = True
+        Me.Label108.Text = "背景颜色:"
         '
         'Label109
         '
         Me.Label109.Name = "Label109"
+        Me.Label109.Location = New System.Drawing.Point(3, 87)
+        Me.Label109.AutoSize = True
+        Me.Label109.Text = "文字颜色:"
         '
         'is_swf_show_title
         '
         Me.is_swf_show_title.Name = "is_swf_show_title"
+        Me.is_swf_show_title.Location = New System.Drawing.Point(80, 110)
+        Me.is_swf_show_title.AutoSize = True
+        Me.is_swf_show_title.Text = "显示标题"
         '
         'TabControl1
         '
@@ -102,10 +122,16 @@ Partial Class bcastr4
         'Label1
         '
         Me.Label1.Name = "Label1"
+        Me.Label1.Location = New System.Drawing.Point(3, 139)
+        Me.Label1.AutoSize = True
+        Me.Label1.Text = "内容类型:"
         '
         'is_swf_switch_content_type
         '
         Me.is_swf_switch_content_type.Name = "is_swf_switch_content_type"
+        Me.is_swf_switch_content_type.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.is_swf_switch_content_type.Items.AddRange(New Object() {"图片", "数据"})
+        Me.is_swf_switch_content_type.Location = New System.Drawing.Point(80, 136)
         '
         'Uc_data1
         '
@@ -114,6 +140,8 @@ Partial Class bcastr4
         'bcastr4
         '
         Me.Name = "bcastr4"
+        Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label38, Me.is_swf_files, Me.Label107, Me.is_swf_switch_button_color, Me.Label108, Me.is_swf_switch_bg_color, Me.Label109, Me.is_swf_switch_color, Me.is_swf_show_title, Me.Label1, Me.is_swf_switch_content_type})
+        Me.Size = New System.Drawing.Size(250, 165)
         Me.ResumeLayout(False)
     End Sub
 

@@ -456,12 +456,28 @@ Partial Public Class uc_property
     Private Sub InitializeComponent()
         Me._tabControl2 = New System.Windows.Forms.TabControl
         Me._normalPropertiesTab = New System.Windows.Forms.TabPage
+        Me._backgroundColorPicker = New welvidor.uc_select_color
+        Me._dropdownTab = New System.Windows.Forms.TabPage
+        Me._menuBgSelector = New welvidor.uc_img_select
+        Me._slidingDoorTab = New System.Windows.Forms.TabPage
+        Me._propertyTab1 = New welvidor.uc_property_tab
+        Me._flashSwitchTab = New System.Windows.Forms.TabPage
+        Me._bannerPlayer1 = New welvidor.bcastr4
+        Me._effectsTab = New System.Windows.Forms.TabPage
+        Me._javascriptAction1 = New welvidor.uc_javascrpt_action
+        Me._serverEventTab = New System.Windows.Forms.TabPage
+        Me._formServerSubmitAction = New welvidor.uc_server_action
         Me._tabControl2.SuspendLayout()
         Me.SuspendLayout()
         '
         '_tabControl2
         '
         Me._tabControl2.Controls.Add(Me._normalPropertiesTab)
+        Me._tabControl2.Controls.Add(Me._dropdownTab)
+        Me._tabControl2.Controls.Add(Me._slidingDoorTab)
+        Me._tabControl2.Controls.Add(Me._flashSwitchTab)
+        Me._tabControl2.Controls.Add(Me._effectsTab)
+        Me._tabControl2.Controls.Add(Me._serverEventTab)
         Me._tabControl2.Dock = System.Windows.Forms.DockStyle.Fill
         Me._tabControl2.Name = "_tabControl2"
         '
@@ -470,6 +486,49 @@ Partial Public Class uc_property
         Me._normalPropertiesTab.AutoScroll = True
         Me._normalPropertiesTab.Name = "_normalPropertiesTab"
         Me._normalPropertiesTab.Text = "常规"
+        Me._normalPropertiesTab.Controls.Add(Me._backgroundColorPicker)
+        Me._backgroundColorPicker.Location = New System.Drawing.Point(6, 6)
+        Me._backgroundColorPicker.Name = "_backgroundColorPicker"
+        '
+        '_dropdownTab
+        '
+        Me._dropdownTab.Controls.Add(Me._menuBgSelector)
+        Me._dropdownTab.Name = "_dropdownTab"
+        Me._dropdownTab.Text = "下拉菜单"
+        Me._menuBgSelector.Location = New System.Drawing.Point(6, 6)
+        Me._menuBgSelector.Name = "_menuBgSelector"
+        '
+        '_slidingDoorTab
+        '
+        Me._slidingDoorTab.AutoScroll = True
+        Me._slidingDoorTab.Controls.Add(Me._propertyTab1)
+        Me._slidingDoorTab.Name = "_slidingDoorTab"
+        Me._slidingDoorTab.Text = "滑动门"
+        Me._propertyTab1.Name = "_propertyTab1"
+        '
+        '_flashSwitchTab
+        '
+        Me._flashSwitchTab.AutoScroll = True
+        Me._flashSwitchTab.Controls.Add(Me._bannerPlayer1)
+        Me._flashSwitchTab.Name = "_flashSwitchTab"
+        Me._flashSwitchTab.Text = "幻灯片"
+        Me._bannerPlayer1.Name = "_bannerPlayer1"
+        '
+        '_effectsTab
+        '
+        Me._effectsTab.Controls.Add(Me._javascriptAction1)
+        Me._effectsTab.Name = "_effectsTab"
+        Me._effectsTab.Text = "JS动作"
+        Me._javascriptAction1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me._javascriptAction1.Name = "_javascriptAction1"
+        '
+        '_serverEventTab
+        '
+        Me._serverEventTab.Controls.Add(Me._formServerSubmitAction)
+        Me._serverEventTab.Name = "_serverEventTab"
+        Me._serverEventTab.Text = "服务器事件"
+        Me._formServerSubmitAction.Dock = System.Windows.Forms.DockStyle.Fill
+        Me._formServerSubmitAction.Name = "_formServerSubmitAction"
         '
         'uc_property
         '

@@ -230,4 +230,8 @@ Public Class uc_property_tab
 
     End Sub
 
+    '首次显示时以各编辑器的值作为当前设置
+    Private Sub uc_property_tab_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        save_property("")
+    End Sub
 End Class

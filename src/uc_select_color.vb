@@ -4,17 +4,50 @@ Public Class uc_select_color
     ''' exactly as typed.
     ''' </summary>
     Public Event ColorChange(ByVal changedColor As String, ByVal changeType As Integer)
+    Public Event ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Public Event esc_change(ByVal sender As Object, ByVal e As System.EventArgs)
+    Public Property selected_color As System.Drawing.Color
+
+    ''' <summary>The colour as typed or chosen (#rrggbb or rgb(r,g,b)); setting it applies it.</summary>
     Public Property color As String
         Get
-            Return ""
+            Return Me.txt_color.Text
         End Get
         Set(ByVal Value As String)
-
+            Me.txt_color.Text = Value
+            txt_color_Leave(Me.txt_color, System.EventArgs.Empty)
         End Set
     End Property
+
+    ''' <summary>The box that shows the chosen colour as its BackColor.</summary>
+    Public ReadOnly Property text_color As Control
+        Get
+            Return Me.txt_color
+        End Get
+    End Property
+
+    Public Property ButtonText As String
+        Get
+            Return Me.Button26.Text
+        End Get
+        Set(ByVal Value As String)
+            Me.Button26.Text = Value
+        End Set
+    End Property
+
+    Private Sub uc_select_color_ColorChange(ByVal changedColor As String, ByVal changeType As Integer) Handles Me.ColorChange
+        If changeType = 0 Then
+            Me.selected_color = System.Drawing.Color.FromArgb(CInt(changedColor))
+        Else
+            Me.selected_color = System.Drawing.ColorTranslator.FromHtml(changedColor)
+        End If
+        Me.txt_color.BackColor = Me.selected_color
+        RaiseEvent ValueChanged(Me, System.EventArgs.Empty)
+        RaiseEvent esc_change(Me, System.EventArgs.Empty)
+    End Sub
     Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button26.Click
         If Me.ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            Me.txt_color.Text = ColorTranslator.ToHtml(Me.ColorDialog1.Color)
+            Me.txt_color.Text = ColorTranslator.ToHtml(System.Drawing.Color.FromArgb(Me.ColorDialog1.Color.ToArgb))
             RaiseEvent ColorChange(Me.ColorDialog1.Color.ToArgb.ToString, 0)
         End If
     End Sub

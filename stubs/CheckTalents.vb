@@ -12,7 +12,7 @@ Public Class CheckTalents
             swatch.Size = New Size(18, 18)
             swatch.BackColor = c
             swatch.ToolTipText = ColorTranslator.ToHtml(c)
-            AddHandler swatch.Click, Sub() picker.color = ColorTranslator.ToHtml(c)
+            AddHandler swatch.Click, Sub() picker.color = String.Format("#{0:X2}{1:X2}{2:X2}", c.R, c.G, c.B)
             drop.Items.Add(swatch)
         Next
         drop.Show(button, New Point(0, button.Height))

@@ -1,0 +1,128 @@
+Imports 关联自动切片生成DivCss软件数据库版
+
+Public Class PropertyPanelTests
+    Private Shared Function Panel(ByVal frm As mainfrm, ByVal page As TabPage) As welvidor.uc_property
+        frm.Uc_property1._tabControl2.SelectedTab = page
+        Application.DoEvents()
+        Return frm.Uc_property1
+    End Function
+
+    <Fact>
+    Public Sub ColourPickerAppliesHexAndRgbInput()
+        Dim frm = MainWindowTests.StartMainWindow()
+        Try
+            Dim picker = frm.Uc_property1._backgroundColorPicker
+            Dim changes As New List(Of String), values As Integer
+            AddHandler picker.ColorChange, Sub(c, t) changes.Add(c & "/" & t)
+            AddHandler picker.ValueChanged, Sub(s, e) values += 1
+            picker.txt_color.Text = "#FF0000"
+            Raise(picker.txt_color, "OnLeave")
+            Assert.Equal(Color.Red.ToArgb, picker.text_color.BackColor.ToArgb)
+            picker.txt_color.Text = "rgb(0,128,0)"
+            Raise(picker.txt_color, "OnLeave")
+            Assert.Equal(New String() {"#FF0000/1", Color.FromArgb(0, 128, 0).ToArgb & "/0"}, changes)
+            Assert.Equal(Color.FromArgb(0, 128, 0).ToArgb, picker.selected_color.ToArgb)
+            Assert.Equal(2, values)
+        Finally
+            frm.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ImagePickerReportsAChangedPath()
+        Dim frm = MainWindowTests.StartMainWindow()
+        Try
+            Dim picker = frm.Uc_property1._menuBgSelector
+            Dim raised As New List(Of String)
+            AddHandler picker.path_changed, Sub(s, e) raised.Add("path")
+            AddHandler picker.ValueChanged, Sub(s, e) raised.Add("value")
+            picker.img_path.Text = "images/bg.png"
+            Assert.Equal(New String() {"path", "value"}, raised)
+        Finally
+            frm.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub TabSettingsStoreChangesAndReloadThem()
+        Dim frm = MainWindowTests.StartMainWindow()
+        Try
+            Dim tab = Panel(frm, frm.Uc_property1._slidingDoorTab)._propertyTab1
+            tab.deal_show()
+            tab.is_html_tab_caption_width.Value = 60
+            Assert.Equal(60D, welvidor.gclass.getHash("is_html_tab_caption_width"))
+            tab.is_html_tab.Checked = False
+            Assert.Equal("否", welvidor.gclass.getHash("is_html_tab"))
+            welvidor.gclass.setHash("is_html_tab_caption_width", 77D)
+            welvidor.gclass.setHash("is_html_tab", "是")
+            tab.deal_show()
+            Assert.Equal(77D, tab.is_html_tab_caption_width.Value)
+            Assert.True(tab.is_html_tab.Checked)
+        Finally
+            frm.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SlideshowSettingsAreWrittenToBcastr4Xml()
+        Dim frm = MainWindowTests.StartMainWindow()
+        Try
+            Dim player = Panel(frm, frm.Uc_property1._flashSwitchTab)._bannerPlayer1
+            Dim file = IO.Path.Combine(Application.StartupPath, "div+css工具3", "divcsstool", "save", "bcastr4.xml")
+            If IO.File.Exists(file) Then IO.File.Delete(file)
+            player.is_swf_files.Text = "a.jpg|b.jpg"
+            Raise(player.is_swf_files, "OnLostFocus")
+            player.is_swf_switch_color.color = "#00FF00"
+            Dim doc As New Xml.XmlDocument
+            doc.Load(file)
+            Assert.Equal("bcastr4", doc.DocumentElement.Name)
+            Assert.Equal("a.jpg|b.jpg", doc.DocumentElement("is_swf_files").InnerText)
+            Assert.Equal("#00FF00", doc.DocumentElement("is_swf_switch_color").InnerText)
+            Assert.Equal(5, doc.DocumentElement.ChildNodes.Count)
+        Finally
+            frm.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub JavascriptActionListAddsMovesAndRemovesLines()
+        Dim frm = MainWindowTests.StartMainWindow()
+        Try
+            Dim js = Panel(frm, frm.Uc_property1._effectsTab)._javascriptAction1
+            js.Button28.PerformClick()
+            js.Button28.PerformClick()
+            js.Button30.PerformClick()
+            Assert.Equal(New Object() {"点击事件", "添加行"}, js.action_click.Items.Cast(Of Object).ToArray)
+            js.action_click.SelectedIndex = 1
+            js.Button29.PerformClick()
+            Assert.Equal(New Object() {"添加行", "点击事件"}, js.action_click.Items.Cast(Of Object).ToArray)
+            js.Button42.PerformClick()
+            Assert.Equal(New Object() {"点击事件"}, js.action_click.Items.Cast(Of Object).ToArray)
+            js.Button5.PerformClick()
+            Assert.Empty(js.action_click.Items)
+        Finally
+            frm.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ServerActionListCopiesRemovesAndAsksForASelection()
+        Dim frm = MainWindowTests.StartMainWindow()
+        Try
+            Dim server = Panel(frm, frm.Uc_property1._serverEventTab)._formServerSubmitAction
+            server.action_click.Items.AddRange(New Object() {"点击：a.aspx", "点击：b.aspx"})
+            Assert.Equal("请选择一个动作！", AnswerMessage(Sub() server.Button42.PerformClick()))
+            Assert.Equal(2, server.action_click.Items.Count)
+            server.action_click.SelectedIndex = 0
+            server.Button1.PerformClick()
+            Assert.Equal(New Object() {"点击：a.aspx", "点击：b.aspx", "点击：a.aspx"}, server.action_click.Items.Cast(Of Object).ToArray)
+            server.action_click.SelectedIndex = 1
+            server.Button29.PerformClick()
+            Assert.Equal(New Object() {"点击：a.aspx", "点击：a.aspx"}, server.action_click.Items.Cast(Of Object).ToArray)
+            server.Button28.PerformClick()
+            Assert.Empty(server.action_click.Items)
+        Finally
+            frm.Dispose()
+        End Try
+    End Sub
+End Class
