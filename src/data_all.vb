@@ -27,7 +27,7 @@ Public Module data_all
     Public _data_codeType As String
 #End Region
 
-    Public dlg_out As dlg_out, dlg_out_edit As dlg_out_edit
+    Public dlg_out As dlg_out_set, dlg_out_edit As dlg_out_set1
 
 #Region "初始化"
     ''' <summary>
@@ -41,10 +41,10 @@ Public Module data_all
         IsInitialized()
         If HasValidConfig() Then
             _data_view = False
-            dlg_out = New dlg_out
+            dlg_out = New dlg_out_set
         End If
         ' Created whether or not the config check passes.
-        dlg_out_edit = New dlg_out_edit
+        dlg_out_edit = New dlg_out_set1
     End Sub
 
     Friend Sub ResetState()

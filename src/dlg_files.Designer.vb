@@ -28,6 +28,7 @@ Partial Class dlg_files
         Me.OK_Button = New System.Windows.Forms.Button
         Me.Cancel_Button = New System.Windows.Forms.Button
         Me.TreeView1 = New System.Windows.Forms.TreeView
+        Me.ContextMenuStrip2 = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.FolderBrowserDialog1 = New System.Windows.Forms.FolderBrowserDialog
         Me.ImageList1 = New System.Windows.Forms.ImageList(Me.components)
         Me.Label25 = New System.Windows.Forms.Label
@@ -428,4 +429,5 @@ Partial Class dlg_files
     Friend WithEvents template_item_field_id As CSUST.Data.MultiColumnComboBoxEx
     Friend WithEvents data_table As CSUST.Data.MultiColumnComboBoxEx
 
+    Friend WithEvents ContextMenuStrip2 As System.Windows.Forms.ContextMenuStrip
 End Class

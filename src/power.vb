@@ -115,7 +115,7 @@ Public Module power
     Public _dlg_data_tj As New dlg_data_tj
     Public _dlg_data_table As New dlg_table
     Public _dlg_create_cut As New dlg_create_cut
-    Public _dlg_create_cut_h As New welvidor.dlg_create_cut_h
+    Public _dlg_create_cut_h As New welvidor.dlg_create_cut
     Public _dlg_set_subject As New dlg_set_subject
 
 

@@ -1,15 +1,20 @@
 Imports System.Reflection
 
-''' <summary>Answers the message box that an action shows, as a user would, and tells its text.</summary>
+''' <summary>Answers the modal windows that an action opens, as a user would.</summary>
 Friend Module Dialogs
-    Friend Function AnswerMessage(ByVal action As Action, Optional ByVal answer As DialogResult = DialogResult.OK) As String
-        Dim text As String = Nothing
+    ''' <summary>
+    ''' Runs action; when a modal window of the type named opens, runs inspect on it (if given) and
+    ''' closes it with answer. Returns the window, or Nothing when none opened.
+    ''' </summary>
+    Friend Function AnswerModal(ByVal action As Action, ByVal typeName As String, Optional ByVal answer As DialogResult = DialogResult.OK, Optional ByVal inspect As Action(Of Form) = Nothing) As Form
+        Dim found As Form = Nothing
         Dim t As New Timer With {.Interval = 50}
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms
-                                   If f.GetType().Name = "MessageBoxForm" Then
+                                   If f.GetType().Name = typeName AndAlso f.Visible Then
                                        t.Stop()
-                                       text = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)
+                                       found = f
+                                       If inspect IsNot Nothing Then inspect(f)
                                        f.DialogResult = answer
                                        Exit For
                                    End If
@@ -18,7 +23,14 @@ Friend Module Dialogs
         t.Start()
         action()
         t.Stop()
-        Return text
+        Return found
+    End Function
+
+    ''' <summary>The text of the message box that action shows, answered with answer.</summary>
+    Friend Function AnswerMessage(ByVal action As Action, Optional ByVal answer As DialogResult = DialogResult.OK) As String
+        Dim box = AnswerModal(action, "MessageBoxForm", answer)
+        If box Is Nothing Then Return Nothing
+        Return box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(box)
     End Function
 
     ''' <summary>Raises a control's protected On... event method, as focus changes would.</summary>

@@ -358,5 +358,17 @@ Partial Public Class mainfrm
     Private Sub 退出XToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 退出XToolStripMenuItem.Click
         Me.Close()
     End Sub
+    Private Sub 导出ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 导出ToolStripMenuItem.Click
+        dlg_out = data_all.dlg_out
+        dlg_out.out_filename = If(String.IsNullOrEmpty(design_file_name), Application.StartupPath, IO.Path.GetDirectoryName(design_file_name))
+        dlg_out.ShowDialog()
+    End Sub
+    Private Sub 导出并编辑ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 导出并编辑ToolStripMenuItem.Click
+        dlg_out_edit = data_all.dlg_out_edit
+        dlg_out_edit.ShowDialog()
+    End Sub
+    Private Sub 批量生成文件ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 批量生成文件ToolStripMenuItem.Click
+        _dlg_out_all.ShowDialog()
+    End Sub
 End Class
 End Namespace
