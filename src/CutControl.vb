@@ -330,6 +330,7 @@ Partial Public Class CutControl
 
     Public Sub New()
         InitializeComponent()
+        Me.view_percent = 100
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()> _

@@ -23,6 +23,13 @@ Partial Class dlg_select_layer
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
+        Me.CutControl = New welvidor.CutControl
+        Me.CutControl.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.CutControl.Name = "CutControl"
+        Me.ClientSize = New System.Drawing.Size(600, 400)
+        Me.Controls.Add(Me.CutControl)
+        Me.Name = "dlg_select_layer"
+        Me.Text = "图层"
     End Sub
     Friend WithEvents CutControl As welvidor.CutControl
 End Class

@@ -41,10 +41,10 @@ Public Class pic_Distinguish
     End Function
 
     ''' <summary>
-    ''' Always returns an empty string, whatever bitmap is passed in.
+    ''' The text read in the bitmap.
     ''' </summary>
     Public Function word_ocr(ByVal big_bitmap As Bitmap) As String
-        Dim reval As String = ""
+        Dim reval As String = OcrReader.Read(big_bitmap)
 
         Return reval
     End Function

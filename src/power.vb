@@ -48,7 +48,7 @@ Public Module power
     Public copyright_type As String = ""
     Public out_css_in As String
     Public update_url As String = ""
-    Public pic_edit_soft As String = ""
+    Public pic_edit_soft As String = System.Configuration.ConfigurationManager.AppSettings("pic_edit_soft")
     ''' <summary>
     ''' Evaluated once when the module initializes; on Windows this is a carriage return followed by
     ''' a line feed.
@@ -244,9 +244,13 @@ Public Module power
     End Sub
 
     Public Function add(ByVal Ctl_cut1 As CutControl, ByVal x As Integer, ByVal y As Integer, ByVal w As Integer, ByVal h As Integer, ByVal is_tab_item As String, ByVal is_html_tab_item_father As String, ByVal is_html_tab_item_caption As String) As String
-        
-
-        Return ""
+        '新切片：下一个编号，名称 div+编号，放在顶层
+        Dim id As Integer = 1
+        For Each r As DataRow In dt.Rows
+            id = Math.Max(id, r("id") + 1)
+        Next
+        dt.Rows.Add(id, 0, "div" & id, x, y, w, h, False, w, h, "1", "", "0", "", Color.Black.ToArgb, 0, "")
+        Return id.ToString
     End Function
 
     Public Function add(ByVal Ctl_cut1 As CutControl, ByVal x As Integer, ByVal y As Integer, ByVal w As Integer, ByVal h As Integer, ByVal is_tab_item As String, ByVal is_html_tab_item_father As String, ByVal is_html_tab_item_caption As String, ByVal fields() As String, ByVal values() As String) As String
@@ -329,8 +333,11 @@ Public Module power
     End Sub
 
     Public Sub fillTree(ByVal dt As DataTable, ByVal node As TreeNode, ByVal upid As String, ByVal lbl As Label)
-
-       
+        For Each r As DataRow In dt.Select("upid = " & upid, "id")
+            Dim n As TreeNode = node.Nodes.Add(r("name") & If(r("lock"), " (锁定)", ""))
+            n.Tag = r("id").ToString
+            fillTree(dt, n, r("id").ToString, lbl)
+        Next
     End Sub
     Public Sub tree_node_select(ByVal tv As TreeView, ByVal node As TreeNode)
 
@@ -382,9 +389,14 @@ Public Module power
         Return Nothing
     End Function
     Public Function out_pic(ByVal dr As DataRow, ByVal pic As Image, ByVal file_path As String, ByVal filename As String)
-
-
-        Return Nothing
+        Dim file As String = Path.Combine(file_path, filename)
+        Using part As New Bitmap(CInt(dr("w")), CInt(dr("h")))
+            Using g As Graphics = Graphics.FromImage(part)
+                g.DrawImage(pic, New Rectangle(0, 0, part.Width, part.Height), New Rectangle(dr("x"), dr("y"), dr("w"), dr("h")), GraphicsUnit.Pixel)
+            End Using
+            part.Save(file, ImageFormat.Png)
+        End Using
+        Return file
     End Function
 
     Public Function out_pics(ByVal dt As DataTable, ByVal pic As Image, ByVal file_path As String, ByVal tmp As String, ByVal lbl As Label, ByVal pb As ProgressBar)
@@ -439,7 +451,11 @@ Public Module power
     End Function
 
     Public Function select_cut(ByVal cut As CutControl, ByVal m As Point, ByVal is_dlg As Boolean) As String
-
+        '最上面（最后添加）的包含该点的切片
+        For i As Integer = dt.Rows.Count - 1 To 0 Step -1
+            Dim r As DataRow = dt.Rows(i)
+            If New Rectangle(r("x"), r("y"), r("w"), r("h")).Contains(m) Then Return r("id").ToString
+        Next
         Return ""
     End Function
     Public Sub select_down(ByVal id As String)
@@ -600,8 +616,29 @@ Public Module power
     End Sub
 
     Public Sub new_design(ByVal Ctl_cut1 As CutControl, ByVal TreeView1 As TreeView)
-
-      
+        '切片表与系统设置表（效果图）组成设计文件的数据集
+        If dt.Columns.Count = 0 Then
+            dt.TableName = "div"
+            For Each c As Object() In New Object()() {New Object() {"id", GetType(Integer)}, New Object() {"upid", GetType(Integer)}, New Object() {"name", GetType(String)}, _
+                    New Object() {"x", GetType(Integer)}, New Object() {"y", GetType(Integer)}, New Object() {"w", GetType(Integer)}, New Object() {"h", GetType(Integer)}, _
+                    New Object() {"lock", GetType(Boolean)}, New Object() {"div_new_width", GetType(Integer)}, New Object() {"div_new_height", GetType(Integer)}, _
+                    New Object() {"columCount", GetType(String)}, New Object() {"columnMode", GetType(String)}, New Object() {"columRule", GetType(String)}, _
+                    New Object() {"link", GetType(String)}, New Object() {"column_rule_color", GetType(Integer)}, New Object() {"is_Export", GetType(Integer)}, New Object() {"text", GetType(String)}}
+                dt.Columns.Add(c(0), c(1))
+            Next
+            dt_system_set.TableName = "system_set"
+            dt_system_set.Columns.Add("pic_file")
+            ds.Tables.Add(dt)
+            ds.Tables.Add(dt_system_set)
+        End If
+        dt.Clear()
+        dt_system_set.Clear()
+        dt_system_set.Rows.Add("")
+        pic_file = ""
+        design_file_name = ""
+        Ctl_cut1.pic_image = Nothing
+        Ctl_cut1.PictureBox1.Image = Nothing
+        TreeView1.Nodes.Clear()
     End Sub
 
     Public Sub save_design(ByVal frm As Form)
@@ -691,15 +728,16 @@ Public Module power
 #Region "图片编辑"
 
     Public Sub picEdit(ByVal filename As String)
-
-        
-
+        RunPicEdit(New ProcessStartInfo(pic_edit_soft, """" & filename & """"))
     End Sub
 
     Public Function RunPicEdit(ByVal psi As System.Diagnostics.ProcessStartInfo) As Boolean
-
-
-        Return True
+        Try
+            Process.Start(psi)
+            Return True
+        Catch ex As Exception
+            Return False
+        End Try
     End Function
 
 #End Region
@@ -830,8 +868,7 @@ Public Module power
 #End Region
 
     Public Sub init_ofd_img()
-
-      
+        ofd_img_select.Filter = "图片文件|*.jpg;*.jpeg;*.gif;*.png;*.bmp|所有文件|*.*"
     End Sub
 #Region "init file menu"
   

@@ -92,6 +92,7 @@ Partial Class uc_div_edit
         '
         Me.Ctl_cut1.BackColor_edit = System.Drawing.Color.Black
         Me.Ctl_cut1.border_color = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Ctl_cut1.ContextMenuStrip = Me.ContextMenuStrip切片
         Me.Ctl_cut1.currentSel_cutbox = Nothing
         Me.Ctl_cut1.currentSel_comp = Nothing
         Me.Ctl_cut1.currentSel_cutbox_after_adjust = Nothing

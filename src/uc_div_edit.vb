@@ -52,7 +52,17 @@ Public Class uc_div_edit
 
     End Sub
     Public Sub refresh_tree()
+        Me.TreeView1.Nodes.Clear()
+        fillTree(dt, Me.TreeView1.Nodes.Add("切片"), "0", Nothing)
+        Me.TreeView1.ExpandAll()
+    End Sub
 
+    Private Sub Ctl_cut1__select_cut() Handles Ctl_cut1._select_cut
+        Me.update_property_panel()
+    End Sub
+
+    Private Sub Ctl_cut1_slices_changed() Handles Ctl_cut1._add_cut, Ctl_cut1._del_cut
+        Me.refresh_tree()
     End Sub
     Private Sub 锁定ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 锁定ToolStripMenuItem.Click
 

@@ -452,11 +452,30 @@ Partial Public Class uc_property
     Private _statusBar As StatusBar
     Private _nameDialog As dlg_name
 
+    Friend WithEvents tb_name As System.Windows.Forms.TextBox
+    Friend WithEvents lb_DIV_width As System.Windows.Forms.Label
+    Friend WithEvents lb_div_height As System.Windows.Forms.Label
+    Friend WithEvents tb_column As System.Windows.Forms.TextBox
+    Friend WithEvents combo_column_model As System.Windows.Forms.ComboBox
+    Friend WithEvents clr_column As welvidor.uc_select_color
+    Friend WithEvents lbColumRule As System.Windows.Forms.Label
+    Friend WithEvents sldColumRule As System.Windows.Forms.TrackBar
+    Friend WithEvents combo_link As System.Windows.Forms.ComboBox
+
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me._tabControl2 = New System.Windows.Forms.TabControl
         Me._normalPropertiesTab = New System.Windows.Forms.TabPage
         Me._backgroundColorPicker = New welvidor.uc_select_color
+        Me.tb_name = New System.Windows.Forms.TextBox
+        Me.lb_DIV_width = New System.Windows.Forms.Label
+        Me.lb_div_height = New System.Windows.Forms.Label
+        Me.tb_column = New System.Windows.Forms.TextBox
+        Me.combo_column_model = New System.Windows.Forms.ComboBox
+        Me.clr_column = New welvidor.uc_select_color
+        Me.lbColumRule = New System.Windows.Forms.Label
+        Me.sldColumRule = New System.Windows.Forms.TrackBar
+        Me.combo_link = New System.Windows.Forms.ComboBox
         Me._dropdownTab = New System.Windows.Forms.TabPage
         Me._menuBgSelector = New welvidor.uc_img_select
         Me._slidingDoorTab = New System.Windows.Forms.TabPage
@@ -489,6 +508,29 @@ Partial Public Class uc_property
         Me._normalPropertiesTab.Controls.Add(Me._backgroundColorPicker)
         Me._backgroundColorPicker.Location = New System.Drawing.Point(6, 6)
         Me._backgroundColorPicker.Name = "_backgroundColorPicker"
+        Me._normalPropertiesTab.Controls.AddRange(New System.Windows.Forms.Control() {Me.tb_name, Me.lb_DIV_width, Me.lb_div_height, Me.tb_column, Me.combo_column_model, Me.clr_column, Me.lbColumRule, Me.sldColumRule, Me.combo_link})
+        Me.tb_name.Location = New System.Drawing.Point(6, 33)
+        Me.tb_name.Name = "tb_name"
+        Me.lb_DIV_width.Location = New System.Drawing.Point(6, 60)
+        Me.lb_DIV_width.Name = "lb_DIV_width"
+        Me.lb_DIV_width.AutoSize = True
+        Me.lb_div_height.Location = New System.Drawing.Point(100, 60)
+        Me.lb_div_height.Name = "lb_div_height"
+        Me.lb_div_height.AutoSize = True
+        Me.tb_column.Location = New System.Drawing.Point(6, 84)
+        Me.tb_column.Name = "tb_column"
+        Me.combo_column_model.Location = New System.Drawing.Point(6, 111)
+        Me.combo_column_model.Name = "combo_column_model"
+        Me.clr_column.Location = New System.Drawing.Point(6, 138)
+        Me.clr_column.Name = "clr_column"
+        Me.lbColumRule.Location = New System.Drawing.Point(6, 168)
+        Me.lbColumRule.Name = "lbColumRule"
+        Me.lbColumRule.AutoSize = True
+        Me.sldColumRule.Location = New System.Drawing.Point(60, 163)
+        Me.sldColumRule.Name = "sldColumRule"
+        Me.sldColumRule.Maximum = 20
+        Me.combo_link.Location = New System.Drawing.Point(6, 210)
+        Me.combo_link.Name = "combo_link"
         '
         '_dropdownTab
         '

@@ -26,6 +26,26 @@ Public Class uc_select_color
         End Get
     End Property
 
+    Public Property NewColor As System.Drawing.Color
+        Get
+            Return Me.selected_color
+        End Get
+        Set(ByVal Value As System.Drawing.Color)
+            Me.selected_color = Value
+            Me.txt_color.Text = ColorTranslator.ToHtml(System.Drawing.Color.FromArgb(Value.ToArgb))
+            Me.txt_color.BackColor = Value
+        End Set
+    End Property
+
+    Public Property Value As System.Drawing.Color
+        Get
+            Return Me.NewColor
+        End Get
+        Set(ByVal Value As System.Drawing.Color)
+            Me.NewColor = Value
+        End Set
+    End Property
+
     Public Property ButtonText As String
         Get
             Return Me.Button26.Text

@@ -8,7 +8,7 @@ Friend Module Dialogs
     ''' </summary>
     Friend Function AnswerModal(ByVal action As Action, ByVal typeName As String, Optional ByVal answer As DialogResult = DialogResult.OK, Optional ByVal inspect As Action(Of Form) = Nothing) As Form
         Dim found As Form = Nothing
-        Dim t As New Timer With {.Interval = 50}
+        Dim t As New Timer With {.Interval = 300}
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms
                                    If f.GetType().Name = typeName AndAlso f.Visible Then
@@ -36,5 +36,22 @@ Friend Module Dialogs
     ''' <summary>Raises a control's protected On... event method, as focus changes would.</summary>
     Friend Sub Raise(ByVal c As Control, ByVal method As String)
         GetType(Control).GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, New Object() {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Clicks the button of a window whose text (without its &amp;) is text.</summary>
+    Friend Sub ClickButton(ByVal c As Control, ByVal text As String)
+        For Each child As Control In c.Controls
+            If TypeOf child Is Button AndAlso child.Text.Replace("&", "") = text Then
+                CType(child, Button).PerformClick()
+                Exit Sub
+            End If
+            ClickButton(child, text)
+        Next
+    End Sub
+
+    ''' <summary>A drag with a mouse button on a control from (x1, y1) to (x2, y2).</summary>
+    Friend Sub Drag(ByVal c As Control, ByVal x1 As Integer, ByVal y1 As Integer, ByVal x2 As Integer, ByVal y2 As Integer, Optional ByVal button As MouseButtons = MouseButtons.Left)
+        GetType(Control).GetMethod("OnMouseDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, New Object() {New MouseEventArgs(button, 1, x1, y1, 0)})
+        GetType(Control).GetMethod("OnMouseUp", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, New Object() {New MouseEventArgs(button, 1, x2, y2, 0)})
     End Sub
 End Module

@@ -1,6 +1,7 @@
 Namespace Global.关联自动切片生成DivCss软件数据库版
 Partial Public Class mainfrm
     Friend WithEvents Uc_div_edit1 As welvidor.uc_div_edit
+    Friend dlg_select_layer1 As New welvidor.dlg_select_layer
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()

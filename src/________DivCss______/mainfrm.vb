@@ -370,5 +370,22 @@ Partial Public Class mainfrm
     Private Sub 批量生成文件ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 批量生成文件ToolStripMenuItem.Click
         _dlg_out_all.ShowDialog()
     End Sub
+    Private Sub mainfrm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        new_design(Ctl_cut1, TreeView1)
+    End Sub
+    Private Sub 导入图片ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 导入图片ToolStripMenuItem.Click
+        init_ofd_img()
+        If ofd_img_select.ShowDialog() = DialogResult.OK Then
+            pic_file = ofd_img_select.FileName
+            dt_system_set.Rows(0)("pic_file") = pic_file
+            Ctl_cut1.pic_image = Image.FromFile(pic_file)
+            Ctl_cut1.PictureBox1.Image = Ctl_cut1.pic_image
+        End If
+    End Sub
+    Private Sub 图层ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 图层ToolStripMenuItem.Click
+        dlg_select_layer1.CutControl.pic_image = Ctl_cut1.pic_image
+        dlg_select_layer1.CutControl.PictureBox1.Image = Ctl_cut1.pic_image
+        dlg_select_layer1.Show()
+    End Sub
 End Class
 End Namespace
