@@ -642,8 +642,11 @@ Public Module power
     End Sub
 
     Public Sub save_design(ByVal frm As Form)
-
-
+        '切片表和效果图路径写入设计文件，并记入最近打开
+        ds.WriteXml(design_file_name, XmlWriteMode.WriteSchema)
+        frm.Text = Path.GetFileName(design_file_name)
+        rc.WriteRecentFiles(design_file_name)
+        rc.add(design_file_name)
     End Sub
 
     Public Sub autoSave()
@@ -652,12 +655,28 @@ Public Module power
     End Sub
 
     Public Sub open_design1(ByVal fn As String, ByVal frm As Form, ByVal tv As TreeView, ByVal Ctl_cut1 As CutControl, ByVal lbl_tip As Label, ByVal SaveFileDialog1 As SaveFileDialog, ByVal SaveFileDialog2 As SaveFileDialog, ByVal FolderBrowserDialog1 As FolderBrowserDialog, ByVal textbox1 As RichTextBox, ByVal rtb_css As RichTextBox, ByVal file_name As ToolStripTextBox, ByVal file_ext As ToolStripComboBox)
-
-      
+        new_design(Ctl_cut1, tv)
+        dt_system_set.Clear()
+        ds.ReadXml(fn, XmlReadMode.IgnoreSchema)
+        design_file_name = fn
+        pic_file = dt_system_set.Rows(0)("pic_file").ToString
+        If pic_file <> "" Then
+            Ctl_cut1.pic_image = Image.FromFile(pic_file)
+            Ctl_cut1.PictureBox1.Image = Ctl_cut1.pic_image
+        End If
+        fillTree(dt, tv.Nodes.Add("切片"), "0", lbl_tip)
+        tv.ExpandAll()
+        file_name.Text = fn
+        frm.Text = Path.GetFileName(fn)
+        rc.WriteRecentFiles(fn)
+        rc.add(fn)
     End Sub
     Public Sub open_design(ByVal frm As Form, ByVal tv As TreeView, ByVal Ctl_cut1 As CutControl, ByVal lbl_tip As Label, ByVal SaveFileDialog1 As SaveFileDialog, ByVal SaveFileDialog2 As SaveFileDialog, ByVal FolderBrowserDialog1 As FolderBrowserDialog, ByVal textbox1 As RichTextBox, ByVal rtb_css As RichTextBox, ByVal file_name As ToolStripTextBox, ByVal file_ext As ToolStripComboBox)
-
-
+        Dim ofd As New OpenFileDialog
+        ofd.Filter = "设计文件|*.xml|所有文件|*.*"
+        If ofd.ShowDialog() = DialogResult.OK Then
+            open_design1(ofd.FileName, frm, tv, Ctl_cut1, lbl_tip, SaveFileDialog1, SaveFileDialog2, FolderBrowserDialog1, textbox1, rtb_css, file_name, file_ext)
+        End If
     End Sub
     Public Sub new_design(ByVal Ctl_cut1 As CutControl, ByVal TreeView1 As TreeView, ByVal frm As Form)
 

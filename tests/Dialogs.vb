@@ -54,4 +54,12 @@ Friend Module Dialogs
         GetType(Control).GetMethod("OnMouseDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, New Object() {New MouseEventArgs(button, 1, x1, y1, 0)})
         GetType(Control).GetMethod("OnMouseUp", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, New Object() {New MouseEventArgs(button, 1, x2, y2, 0)})
     End Sub
+
+    ''' <summary>Types text into the editable combo boxes of a window (a file dialog's name box).</summary>
+    Friend Sub TypeFileName(ByVal c As Control, ByVal text As String)
+        For Each child As Control In c.Controls
+            If TypeOf child Is ComboBox AndAlso CType(child, ComboBox).DropDownStyle = ComboBoxStyle.DropDown Then child.Text = text
+            TypeFileName(child, text)
+        Next
+    End Sub
 End Module

@@ -33,6 +33,8 @@ Partial Public Class mainfrm
         Me.保存SToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.file_name = New System.Windows.Forms.ToolStripTextBox
         Me.SaveFileDialog1 = New System.Windows.Forms.SaveFileDialog
+        Me.SaveFileDialog1.DefaultExt = "xml"
+        Me.SaveFileDialog1.Filter = "设计文件|*.xml|所有文件|*.*"
         Me.Uc_div_edit1 = New welvidor.uc_div_edit
         Me.MenuStrip主菜单.SuspendLayout()
         Me.ToolStrip1.SuspendLayout()
@@ -75,6 +77,7 @@ Partial Public Class mainfrm
         Me.打开OToolStripButton.Text = "打开"
         Me.保存SToolStripButton.Text = "保存"
         Me.file_name.Name = "file_name"
+        Me.file_name.AutoSize = False
         Me.file_name.Size = New System.Drawing.Size(300, 25)
         '
         'Uc_div_edit1

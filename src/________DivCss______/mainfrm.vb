@@ -372,6 +372,25 @@ Partial Public Class mainfrm
     End Sub
     Private Sub mainfrm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         new_design(Ctl_cut1, TreeView1)
+        With rc
+            .mLastFile = 最近打开ToolStripMenuItem : .form = Me : .TreeView1 = TreeView1 : .Ctl_cut1 = Ctl_cut1
+            .SaveFileDialog1 = SaveFileDialog1 : .SaveFileDialog2 = SaveFileDialog2 : .FolderBrowserDialog1 = FolderBrowserDialog1
+            .TextBox1 = TextBox1 : .rtb_css = rtb_css : .file_name = file_name : .file_ext = file_ext
+            .init()
+        End With
+    End Sub
+    Public Sub openInto(ByVal fn As String)
+        open_design1(fn, Me, TreeView1, Ctl_cut1, Nothing, SaveFileDialog1, SaveFileDialog2, FolderBrowserDialog1, TextBox1, rtb_css, file_name, file_ext)
+    End Sub
+    Private Sub 打开OToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 打开OToolStripMenuItem.Click, 打开OToolStripButton.Click
+        open_design(Me, TreeView1, Ctl_cut1, Nothing, SaveFileDialog1, SaveFileDialog2, FolderBrowserDialog1, TextBox1, rtb_css, file_name, file_ext)
+    End Sub
+    Private Sub 保存SToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 保存SToolStripMenuItem.Click, 保存SToolStripButton.Click
+        If String.IsNullOrEmpty(design_file_name) Then
+            If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+            design_file_name = SaveFileDialog1.FileName
+        End If
+        save_design(Me)
     End Sub
     Private Sub 导入图片ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 导入图片ToolStripMenuItem.Click
         init_ofd_img()
