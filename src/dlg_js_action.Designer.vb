@@ -22,8 +22,41 @@ Partial Class dlg_js_action
     '不要使用代码编辑器修改它。
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-
+        Me.FlowLayoutPanel1 = New System.Windows.Forms.FlowLayoutPanel
+        Me.CTZQX = New System.Windows.Forms.TextBox
+        Me.添加弹出提示 = New System.Windows.Forms.Button
+        Me.隐藏层 = New System.Windows.Forms.Button
+        Me.显示层 = New System.Windows.Forms.Button
+        Me.Button9 = New System.Windows.Forms.Button
+        Me.Button35 = New System.Windows.Forms.Button
+        Me.FlowLayoutPanel1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'FlowLayoutPanel1
+        '
+        Me.FlowLayoutPanel1.Controls.AddRange(New System.Windows.Forms.Control() {Me.CTZQX, Me.添加弹出提示, Me.隐藏层, Me.显示层, Me.Button9, Me.Button35})
+        Me.FlowLayoutPanel1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.FlowLayoutPanel1.Name = "FlowLayoutPanel1"
+        Me.CTZQX.Name = "CTZQX"
+        Me.CTZQX.Width = 150
+        Me.添加弹出提示.AutoSize = True
+        Me.添加弹出提示.Text = "添加弹出提示"
+        Me.隐藏层.Text = "隐藏层"
+        Me.显示层.Text = "显示层"
+        Me.Button9.AutoSize = True
+        Me.Button9.Text = "删除确认"
+        Me.Button35.Text = "Alert"
+        '
+        'dlg_js_action
+        '
+        Me.ClientSize = New System.Drawing.Size(520, 80)
+        Me.Controls.Add(Me.FlowLayoutPanel1)
+        Me.Name = "dlg_js_action"
+        Me.Text = "JavaScript"
+        Me.FlowLayoutPanel1.ResumeLayout(False)
+        Me.ResumeLayout(False)
     End Sub
+    Friend WithEvents CTZQX As System.Windows.Forms.TextBox
     Friend WithEvents Button38 As System.Windows.Forms.Button
     Friend WithEvents Button37 As System.Windows.Forms.Button
     Friend WithEvents Button36 As System.Windows.Forms.Button

@@ -66,4 +66,10 @@ Public Class uc_javascrpt_action
 
     End Sub
 
+    Private Sub action_click_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles action_click.DoubleClick
+        Dim dlg As New dlg_js_action
+        dlg.action_click = Me.action_click
+        dlg.ShowDialog()
+    End Sub
+
 End Class
