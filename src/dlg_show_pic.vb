@@ -14,11 +14,11 @@ Public Class dlg_show_pic
 
     Private Sub show_row_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles show_row.CheckedChanged
         ' Refresh repaints the picture box so the lines follow the checkbox.
-        Me.Refresh()
+        Me.PictureBox1.Refresh()
     End Sub
 
     Private Sub show_column_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles show_column.CheckedChanged
-        Me.Refresh()
+        Me.PictureBox1.Refresh()
     End Sub
 
     Private Sub PictureBox1_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBox1.Paint
@@ -31,14 +31,14 @@ Public Class dlg_show_pic
                     ' Table positions are in image pixels and are scaled to the box. For example,
                     ' a row ending at 300 in a 1200-high image with a 600-high box draws at 150.
                     ' pic_image must be set whenever t is.
-                    e.Graphics.DrawLine(Pens.Red, 0, (t.rowy(m1) + t.rowh(m1)) * Me.PictureBox1.Height / Me.pic_image.Height, Me.PictureBox1.Width, (t.rowy(m1) + t.rowh(m1)) * Me.PictureBox1.Height / Me.pic_image.Height)
+                    e.Graphics.DrawLine(Pens.Red, 0, (t.rowy(m1) + t.rowh(m1)) * Me.PictureBox1.Height \ Me.pic_image.Height, Me.PictureBox1.Width, (t.rowy(m1) + t.rowh(m1)) * Me.PictureBox1.Height \ Me.pic_image.Height)
                 Next
 
             End If
 
             If Me.show_column.Checked Then
                 For m2 = 0 To t.colx.Length - 2
-                    e.Graphics.DrawLine(Pens.Red, (t.colx(m2) + t.colw(m2)) * Me.PictureBox1.Width / Me.pic_image.Width, 0, (t.colx(m2) + t.colw(m2)) * Me.PictureBox1.Width / Me.pic_image.Width, Me.PictureBox1.Height)
+                    e.Graphics.DrawLine(Pens.Red, (t.colx(m2) + t.colw(m2)) * Me.PictureBox1.Width \ Me.pic_image.Width, 0, (t.colx(m2) + t.colw(m2)) * Me.PictureBox1.Width \ Me.pic_image.Width, Me.PictureBox1.Height)
                 Next
 
             End If
@@ -51,5 +51,11 @@ Public Class dlg_show_pic
 
     Private Sub Panel1_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel1.Scroll
         Me.PictureBox1.Top = 12 - Me.Panel1.VerticalScroll.Value
+    End Sub
+
+    '图片按框宽缩放显示
+    Private Sub dlg_show_pic_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.PictureBox1.Image = pic_image
+        Me.PictureBox1.Height = Me.PictureBox1.Width * pic_image.Height \ pic_image.Width
     End Sub
 End Class

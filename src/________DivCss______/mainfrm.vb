@@ -406,5 +406,10 @@ Partial Public Class mainfrm
         dlg_select_layer1.CutControl.PictureBox1.Image = Ctl_cut1.pic_image
         dlg_select_layer1.Show()
     End Sub
+    Private Sub 自动识别表格ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 自动识别表格ToolStripMenuItem.Click
+        Dim pd As New pic_Distinguish With {.bmp = New Bitmap(Ctl_cut1.pic_image)}
+        Dim dlg As New dlg_show_pic With {.t = pd.create_table(), .pic_image = pd.bmp}
+        dlg.ShowDialog()
+    End Sub
 End Class
 End Namespace
