@@ -44,6 +44,7 @@ Partial Class dlg_data_tj
         '
         'OK_Button
         '
+        Me.OK_Button.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.OK_Button.Location = New System.Drawing.Point(221, 342)
         Me.OK_Button.Name = "OK_Button"
         Me.OK_Button.Size = New System.Drawing.Size(67, 26)

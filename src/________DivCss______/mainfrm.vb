@@ -411,5 +411,27 @@ Partial Public Class mainfrm
         Dim dlg As New dlg_show_pic With {.t = pd.create_table(), .pic_image = pd.bmp}
         dlg.ShowDialog()
     End Sub
+    Private Sub 统计表ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 统计表ToolStripMenuItem.Click
+        _dlg_data_tj.ShowDialog()
+    End Sub
+    Private Sub 包含文件ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 包含文件ToolStripMenuItem.Click
+        Dim folder As String = IO.Path.GetFileName(Application.StartupPath)
+        _dlg_files.TreeView1.Nodes.Clear()
+        _dlg_files.AddDirectory(folder, Application.StartupPath, _dlg_files.TreeView1.Nodes.Add(folder))
+        Dim tables As New DataTable
+        tables.Columns.Add("name")
+        tables.Columns.Add("displayname")
+        For Each table As DataTable In ds.Tables
+            tables.Rows.Add(table.TableName, table.TableName)
+        Next
+        _dlg_files.data_table.DataSource = tables
+        _dlg_files.template_item_field_id.DataSource = tables.Copy()
+        _dlg_files.ShowDialog()
+    End Sub
+    Private Sub 连接到数据库ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 连接到数据库ToolStripMenuItem.Click
+        _dlg_data_table.tj = InputBox("SQL", "连接到数据库", "select * from ")
+        _dlg_data_table.table_name = InputBox("表名", "连接到数据库")
+        _dlg_data_table.ShowDialog()
+    End Sub
 End Class
 End Namespace
