@@ -73,7 +73,7 @@ Partial Class code_catas
         Me.Panel2.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.Panel2.Location = New System.Drawing.Point(0, 373)
         Me.Panel2.Name = "Panel2"
-        Me.Panel2.Size = New System.Drawing.Size(706, 0)
+        Me.Panel2.Size = New System.Drawing.Size(706, 290)
         Me.Panel2.TabIndex = 1
         '
         'DataGrid1
@@ -81,9 +81,9 @@ Partial Class code_catas
         Me.DataGrid1.CaptionVisible = False
         Me.DataGrid1.DataMember = ""
         Me.DataGrid1.HeaderForeColor = System.Drawing.SystemColors.ControlText
-        Me.DataGrid1.Location = New System.Drawing.Point(0, 0)
+        Me.DataGrid1.Location = New System.Drawing.Point(0, 60)
         Me.DataGrid1.Name = "DataGrid1"
-        Me.DataGrid1.Size = New System.Drawing.Size(0, 0)
+        Me.DataGrid1.Size = New System.Drawing.Size(706, 230)
         Me.DataGrid1.TabIndex = 4
         '
         'lbl_total

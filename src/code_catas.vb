@@ -2,7 +2,7 @@ Public Class code_catas
     Inherits System.Windows.Forms.Form
 
     Private sql As String
-    Private database_name As String
+    Private database_name As String = cast(GetConfig("DatabaseName"))
     Private table_name As String
     ''' <summary>
     ''' Read once when the form is built. It must be a positive integer, since zero makes the

@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class dlg_code_select
     Dim cm As BindingManagerBase
-    Dim dt As DataTable
+    Public dt As DataTable
     Public selectValue As String
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
@@ -59,5 +59,10 @@ Public Class dlg_code_select
 
     Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
         Me.DialogResult = Windows.Forms.DialogResult.Cancel
+    End Sub
+
+    Private Sub dlg_code_select_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        Me.DataGrid1.DataSource = dt
+        cm = Me.BindingContext(dt)
     End Sub
 End Class

@@ -66,26 +66,10 @@ Public Class DataDialogTests
     Public Sub ConnectToDatabaseTakesTheSqlAndTableAndStopsAtOleDbUnderMono()
         Dim frm = MainWindowTests.StartMainWindow()
         Try
-            Dim answers As New Queue(Of String)(New String() {"select * from customers", "customers"})
-            Dim t As New Timer With {.Interval = 300}
-            AddHandler t.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms
-                                       If f.GetType() Is GetType(Form) AndAlso f.Visible AndAlso answers.Count > 0 Then
-                                           f.Controls.OfType(Of TextBox).First.Text = answers.Dequeue()
-                                           ClickButton(f, "OK")
-                                           Exit For
-                                       ElseIf TypeOf f Is welvidor.dlg_table AndAlso f.Visible Then
-                                           f.DialogResult = DialogResult.Cancel
-                                           Exit For
-                                       End If
-                                   Next
-                               End Sub
             Dim ex As Exception = Nothing
-            Dim caught As Threading.ThreadExceptionEventHandler = Sub(s, e) If ex Is Nothing Then ex = e.Exception
+            Dim caught As Threading.ThreadExceptionEventHandler = Sub(sender, e) If ex Is Nothing Then ex = e.Exception
             AddHandler Application.ThreadException, caught
-            t.Start()
-            Record.Exception(Sub() frm.连接到数据库ToolStripMenuItem.PerformClick())
-            t.Stop()
+            AnswerModal(Sub() WithInputs(New String() {"select * from customers", "customers"}, Sub() Record.Exception(Sub() frm.连接到数据库ToolStripMenuItem.PerformClick())), "dlg_table", DialogResult.Cancel)
             RemoveHandler Application.ThreadException, caught
             Assert.Equal("select * from customers", welvidor.power._dlg_data_table.tj)
             Assert.Equal("customers", welvidor.power._dlg_data_table.table_name)

@@ -14,8 +14,9 @@ Friend Module Dialogs
                                    If f.GetType().Name = typeName AndAlso f.Visible Then
                                        t.Stop()
                                        found = f
+                                       Dim before = f.DialogResult
                                        If inspect IsNot Nothing Then inspect(f)
-                                       f.DialogResult = answer
+                                       If Not f.IsDisposed AndAlso f.Visible AndAlso f.DialogResult = before Then f.DialogResult = answer
                                        Exit For
                                    End If
                                Next
@@ -61,5 +62,23 @@ Friend Module Dialogs
             If TypeOf child Is ComboBox AndAlso CType(child, ComboBox).DropDownStyle = ComboBoxStyle.DropDown Then child.Text = text
             TypeFileName(child, text)
         Next
+    End Sub
+
+    ''' <summary>Runs action, answering the input boxes it asks with answers in order.</summary>
+    Friend Sub WithInputs(ByVal answers() As String, ByVal action As Action)
+        Dim queue As New Queue(Of String)(answers)
+        Dim t As New Timer With {.Interval = 300}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms
+                                   If f.GetType() Is GetType(Form) AndAlso f.Visible AndAlso queue.Count > 0 Then
+                                       f.Controls.OfType(Of TextBox).First.Text = queue.Dequeue()
+                                       ClickButton(f, "OK")
+                                       Exit For
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        action()
+        t.Stop()
     End Sub
 End Module

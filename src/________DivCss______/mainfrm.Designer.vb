@@ -2,6 +2,9 @@ Namespace Global.关联自动切片生成DivCss软件数据库版
 Partial Public Class mainfrm
     Friend WithEvents Uc_div_edit1 As welvidor.uc_div_edit
     Friend dlg_select_layer1 As New welvidor.dlg_select_layer
+    Friend WithEvents 代码表维护ToolStripMenuItem As New System.Windows.Forms.ToolStripMenuItem("代码表维护")
+    Friend WithEvents 增加文件夹ToolStripMenuItem As New System.Windows.Forms.ToolStripMenuItem("增加文件夹")
+    Friend WithEvents 代码选择ToolStripMenuItem As New System.Windows.Forms.ToolStripMenuItem("代码选择")
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
@@ -66,7 +69,7 @@ Partial Public Class mainfrm
         Me.统计表ToolStripMenuItem.Text = "统计表"
         Me.包含文件ToolStripMenuItem.Text = "包含文件"
         Me.连接到数据库ToolStripMenuItem.Text = "连接到数据库"
-        Me.工具TToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.自动识别表格ToolStripMenuItem})
+        Me.工具TToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.自动识别表格ToolStripMenuItem, Me.代码表维护ToolStripMenuItem, Me.增加文件夹ToolStripMenuItem, Me.代码选择ToolStripMenuItem})
         Me.工具TToolStripMenuItem.Text = "工具(&T)"
         Me.自动识别表格ToolStripMenuItem.Text = "自动识别表格"
         '

@@ -433,5 +433,21 @@ Partial Public Class mainfrm
         _dlg_data_table.table_name = InputBox("表名", "连接到数据库")
         _dlg_data_table.ShowDialog()
     End Sub
+    Private Sub 代码表维护ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 代码表维护ToolStripMenuItem.Click
+        Dim table As String = InputBox("代码表名称", "代码表维护")
+        If table <> "" Then
+            Dim frm As New code_catas With {.Text = "代码表-" & table}
+            frm.Show()
+        End If
+    End Sub
+    Private Sub 增加文件夹ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 增加文件夹ToolStripMenuItem.Click
+        Dim frm As New code_cataAdd With {.flag = "folder", .id = Val(InputBox("上级文件夹编号", "增加文件夹"))}
+        frm.ShowDialog()
+    End Sub
+    Private Sub 代码选择ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 代码选择ToolStripMenuItem.Click
+        Dim dlg As New dlg_code_select
+        dlg.dt = cls_db.Get_DataTable("select Code, Name from " & GetConfig("DatabaseName") & ".dbo.sys_catal where table_name = @p0 order by row_num", InputBox("代码表名称", "代码选择"))
+        dlg.ShowDialog()
+    End Sub
 End Class
 End Namespace

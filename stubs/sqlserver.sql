@@ -1,0 +1,54 @@
+-- Stand-in for the SQL Server database of the code-table screens: makes PostgreSQL accept their
+-- SQL as written (<database>.dbo.<table>, isnull, LIKE on a numeric code) and holds the tables
+-- they read and write. Loaded into the database that the "sqlserver" connection names.
+CREATE SCHEMA IF NOT EXISTS dbo;
+
+-- isnull(value, default) as in SQL Server
+CREATE OR REPLACE FUNCTION public.isnull(value anycompatible, fallback anycompatible) RETURNS anycompatible
+    LANGUAGE sql IMMUTABLE AS 'SELECT coalesce(value, fallback)';
+
+-- Code like '%12%' on the numeric code column
+CREATE OR REPLACE FUNCTION public.int_like(code integer, pattern text) RETURNS boolean
+    LANGUAGE sql IMMUTABLE AS 'SELECT code::text LIKE pattern';
+DO $$ BEGIN
+    CREATE OPERATOR public.~~ (LEFTARG = integer, RIGHTARG = text, FUNCTION = public.int_like);
+EXCEPTION WHEN duplicate_function THEN NULL;
+END $$;
+
+-- Code tables: row_num numbers the entries of each table by code, kept by a trigger.
+CREATE TABLE IF NOT EXISTS dbo.sys_catal (
+    row_num integer,
+    Code integer NOT NULL,
+    Name varchar(200),
+    table_name varchar(100) NOT NULL
+);
+CREATE OR REPLACE FUNCTION dbo.sys_catal_number() RETURNS trigger LANGUAGE plpgsql AS $$
+BEGIN
+    UPDATE dbo.sys_catal s SET row_num = n.rn
+    FROM (SELECT ctid, row_number() OVER (PARTITION BY table_name ORDER BY Code) AS rn FROM dbo.sys_catal) n
+    WHERE s.ctid = n.ctid AND s.row_num IS DISTINCT FROM n.rn;
+    RETURN NULL;
+END $$;
+DROP TRIGGER IF EXISTS sys_catal_number ON dbo.sys_catal;
+CREATE TRIGGER sys_catal_number AFTER INSERT OR DELETE ON dbo.sys_catal
+    FOR EACH STATEMENT EXECUTE FUNCTION dbo.sys_catal_number();
+
+-- Entries that use a code, counted per table and code
+CREATE TABLE IF NOT EXISTS dbo.subject_catal (
+    id serial PRIMARY KEY,
+    table_name varchar(100),
+    Code integer
+);
+
+-- Folders
+CREATE TABLE IF NOT EXISTS dbo.catalog (
+    id serial PRIMARY KEY,
+    absolutePath varchar(500),
+    parentId integer,
+    hasChildren integer DEFAULT 0,
+    isNew integer DEFAULT 0,
+    isOpen integer DEFAULT 0,
+    subject varchar(200),
+    sort varchar(50),
+    isenable integer DEFAULT 0
+);

@@ -1,0 +1,110 @@
+Imports System.Reflection
+Imports 关联自动切片生成DivCss软件数据库版
+
+''' <summary>The code-table screens against the PostgreSQL database that stubs/postgres.sh loads.</summary>
+Public Class CodeTableTests
+    Private Shared ReadOnly Catal As String = welvidor.GetConfig("DatabaseName") & ".dbo.sys_catal"
+
+    ''' <summary>Code table t_test with the 25 entries 1001..1025 named 颜色1..颜色25.</summary>
+    Private Shared Sub SeedCodes()
+        welvidor.cls_db.ExecSQL("delete from " & Catal & " where table_name = @p0", "t_test")
+        For i As Integer = 1 To 25
+            welvidor.cls_db.ExecSQL("insert into " & Catal & " (Code, Name, table_name) values (@p0, @p1, @p2)", 1000 + i, "颜色" & i, "t_test")
+        Next
+    End Sub
+
+    Private Shared Function Codes() As Integer()
+        Return welvidor.cls_db.Get_DataTable("select Code from " & Catal & " where table_name = @p0 order by Code", "t_test").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))).ToArray
+    End Function
+
+    <Fact>
+    Public Sub CodeTableListsPagesSearchesAddsEditsAndDeletes()
+        SeedCodes()
+        Dim frm = MainWindowTests.StartMainWindow()
+        Try
+            WithInputs(New String() {"t_test"}, Sub() frm.代码表维护ToolStripMenuItem.PerformClick())
+            Dim screen = Application.OpenForms.OfType(Of welvidor.code_catas).Single()
+            GetType(Form).GetMethod("OnActivated", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(screen, New Object() {EventArgs.Empty})
+            Assert.EndsWith("代码表-t_test", screen.Text)
+            '25 entries at 10 a page: 3 pages, the first 10 rows shown, the count 25
+            Assert.Equal("25", screen.lbl_total.Text)
+            Assert.Equal(10, screen.cb_page.Items.Count)
+            Assert.Equal("共  10 条记录", screen.Label1.Text)
+            screen.txt_keywords.Text = "颜色2"
+            screen.bt_search.PerformClick()
+            Assert.Equal("7", screen.lbl_total.Text)
+            Dim added As String = Nothing
+            AnswerModal(Sub() screen.bt_add.PerformClick(), "frmParam_Detail", DialogResult.Cancel,
+                        Sub(f)
+                            Dim d = CType(f, welvidor.frmParam_Detail)
+                            added = d.txt_code.Text
+                            d.txt_name.Text = "白色"
+                            d.bt_save.PerformClick()
+                        End Sub)
+            Assert.Equal("1026", added)
+            Assert.Equal(Enumerable.Range(1001, 26).ToArray, Codes())
+            screen.cb_page.SelectedIndex = 1
+            AnswerModal(Sub() screen.bt_edit.PerformClick(), "frmParam_Detail", DialogResult.Cancel,
+                        Sub(f)
+                            Dim d = CType(f, welvidor.frmParam_Detail)
+                            Assert.Equal("1002", d.txt_code.Text)
+                            d.txt_name.Text = "黑色"
+                            d.bt_save.PerformClick()
+                        End Sub)
+            Assert.Equal("黑色", welvidor.cls_db.ExecSQL("select Name from " & Catal & " where table_name = @p0 and Code = 1002", "t_test"))
+            screen.cb_page.SelectedIndex = 2
+            Assert.Equal("确认删除？", AnswerMessage(Sub() screen.bt_del.PerformClick(), DialogResult.Yes))
+            Assert.DoesNotContain(1003, Codes())
+            Assert.Equal("25", screen.lbl_total.Text)
+            screen.Close()
+        Finally
+            frm.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AddFolderAsksForASubjectThenInsertsTheChildPath()
+        welvidor.cls_db.ExecSQL("delete from catalog where subject in ('root', 'docs')")
+        Dim parent = welvidor.cls_db.ExecSQL("insert into catalog (absolutePath, parentId, subject, sort) values ('root\', 0, 'root', '1') returning id")
+        Dim frm = MainWindowTests.StartMainWindow()
+        Try
+            Dim message As String = Nothing
+            AnswerModal(Sub() WithInputs(New String() {parent.ToString}, Sub() frm.增加文件夹ToolStripMenuItem.PerformClick()), "code_cataAdd", DialogResult.Cancel,
+                        Sub(f)
+                            Dim d = CType(f, welvidor.code_cataAdd)
+                            message = AnswerMessage(Sub() d.bt_save.PerformClick())
+                            d.subject.Text = "docs"
+                            d.bt_save.PerformClick()
+                        End Sub)
+            Assert.Equal("请输入主题！", message)
+            Dim child = welvidor.cls_db.Get_DataTable("select absolutePath, parentId from catalog where subject = @p0", "docs")
+            Assert.Equal("root\docs\", child.Rows(0)("absolutePath"))
+            Assert.Equal(CInt(parent), child.Rows(0)("parentId"))
+        Finally
+            frm.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CodeSelectionMovesBetweenRowsAndReturnsThePosition()
+        SeedCodes()
+        Dim frm = MainWindowTests.StartMainWindow()
+        Try
+            Dim dlg = AnswerModal(Sub() WithInputs(New String() {"t_test"}, Sub() frm.代码选择ToolStripMenuItem.PerformClick()), "dlg_code_select", DialogResult.Cancel,
+                        Sub(f)
+                            Dim d = CType(f, welvidor.dlg_code_select)
+                            d.Button2.PerformClick()
+                            d.Button2.PerformClick()
+                            d.Button2.PerformClick()
+                            d.Button1.PerformClick()
+                            d.OK_Button.PerformClick()
+                        End Sub)
+            Dim selected = CType(dlg, welvidor.dlg_code_select)
+            Assert.Equal(25, selected.dt.Rows.Count)
+            Assert.Equal("2", selected.selectValue)
+            Assert.Equal(DialogResult.OK, selected.DialogResult)
+        Finally
+            frm.Dispose()
+        End Try
+    End Sub
+End Class
