@@ -218,11 +218,11 @@ Partial Class uc_menu
         Me.Panel1.Controls.Add(Me.Label2)
         Me.Panel1.Controls.Add(Me.data_tj)
         Me.Panel1.Controls.Add(Me.Label20)
-        Me.Panel1.Location = New System.Drawing.Point(80, 215)
+        Me.Panel1.Location = New System.Drawing.Point(0, 345)
         Me.Panel1.Name = "Panel1"
         Me.Panel1.Size = New System.Drawing.Size(420, 87)
         Me.Panel1.TabIndex = 201
-        Me.Panel1.Visible = False
+        Me.Panel1.Visible = True
         '
         'Button1
         '
@@ -377,7 +377,7 @@ Partial Class uc_menu
         Me.Controls.Add(Me.menu_title)
         Me.Controls.Add(Me.Label1)
         Me.Name = "uc_menu"
-        Me.Size = New System.Drawing.Size(343, 342)
+        Me.Size = New System.Drawing.Size(420, 435)
         Me.Panel1.ResumeLayout(False)
         Me.Panel1.PerformLayout()
         Me.Panel2.ResumeLayout(False)

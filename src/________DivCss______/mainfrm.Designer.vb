@@ -5,6 +5,8 @@ Partial Public Class mainfrm
     Friend WithEvents 代码表维护ToolStripMenuItem As New System.Windows.Forms.ToolStripMenuItem("代码表维护")
     Friend WithEvents 增加文件夹ToolStripMenuItem As New System.Windows.Forms.ToolStripMenuItem("增加文件夹")
     Friend WithEvents 代码选择ToolStripMenuItem As New System.Windows.Forms.ToolStripMenuItem("代码选择")
+    Friend WithEvents 菜单编辑ToolStripMenuItem As New System.Windows.Forms.ToolStripMenuItem("菜单编辑")
+    Friend WithEvents VIP会员ToolStripMenuItem As New System.Windows.Forms.ToolStripMenuItem("VIP会员")
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
@@ -69,7 +71,7 @@ Partial Public Class mainfrm
         Me.统计表ToolStripMenuItem.Text = "统计表"
         Me.包含文件ToolStripMenuItem.Text = "包含文件"
         Me.连接到数据库ToolStripMenuItem.Text = "连接到数据库"
-        Me.工具TToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.自动识别表格ToolStripMenuItem, Me.代码表维护ToolStripMenuItem, Me.增加文件夹ToolStripMenuItem, Me.代码选择ToolStripMenuItem})
+        Me.工具TToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.自动识别表格ToolStripMenuItem, Me.代码表维护ToolStripMenuItem, Me.增加文件夹ToolStripMenuItem, Me.代码选择ToolStripMenuItem, Me.菜单编辑ToolStripMenuItem, Me.VIP会员ToolStripMenuItem})
         Me.工具TToolStripMenuItem.Text = "工具(&T)"
         Me.自动识别表格ToolStripMenuItem.Text = "自动识别表格"
         '

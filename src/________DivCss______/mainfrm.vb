@@ -449,5 +449,17 @@ Partial Public Class mainfrm
         dlg.dt = cls_db.Get_DataTable("select Code, Name from " & GetConfig("DatabaseName") & ".dbo.sys_catal where table_name = @p0 order by row_num", InputBox("代码表名称", "代码选择"))
         dlg.ShowDialog()
     End Sub
+    Private Sub 菜单编辑ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 菜单编辑ToolStripMenuItem.Click
+        Dim editor As New uc_menu
+        Dim host As New Form With {.Text = "菜单编辑", .ClientSize = editor.Size}
+        host.Controls.Add(editor)
+        host.Show()
+    End Sub
+    Private Sub VIP会员ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VIP会员ToolStripMenuItem.Click
+        Dim member As New uc_memberAdd With {.flag = InputBox("add 或 update", "VIP会员", "add"), .id = Val(InputBox("会员编号", "VIP会员"))}
+        Dim host As New Form With {.Text = "VIP会员", .ClientSize = member.Size}
+        host.Controls.Add(member)
+        host.Show()
+    End Sub
 End Class
 End Namespace

@@ -1,0 +1,60 @@
+Imports 关联自动切片生成DivCss软件数据库版
+
+Public Class MenuAndMemberTests
+    Private Shared Function Hosted(Of T As Control)() As T
+        Return Application.OpenForms.Cast(Of Form).SelectMany(Function(f) f.Controls.OfType(Of T)()).Last()
+    End Function
+
+    <Fact>
+    Public Sub MenuEditorTakesBackTheLinkAndFieldDialogValues()
+        Dim frm = MainWindowTests.StartMainWindow()
+        Try
+            frm.菜单编辑ToolStripMenuItem.PerformClick()
+            Dim menu = Hosted(Of welvidor.uc_menu)()
+            menu.menu_link.Text = "old.aspx"
+            menu.url_target.Text = "_blank"
+            Dim target As String = Nothing
+            AnswerModal(Sub() menu.Button1.PerformClick(), "uc_selmenulink", DialogResult.OK,
+                        Sub(f)
+                            Dim d = CType(f, welvidor.uc_selmenulink)
+                            Assert.Equal("old.aspx", d.url_txt.Text)
+                            target = d.url_target.Text
+                            d.url_txt.Text = "news.aspx"
+                        End Sub)
+            Assert.Equal("_blank", target)
+            Assert.Equal("news.aspx", menu.menu_link.Text)
+            AnswerModal(Sub() menu.Button1.PerformClick(), "uc_selmenulink", DialogResult.Cancel, Sub(f) CType(f, welvidor.uc_selmenulink).url_txt.Text = "other.aspx")
+            Assert.Equal("news.aspx", menu.menu_link.Text)
+            menu.data_tj.Text = "id > 0"
+            AnswerModal(Sub() menu.Button15.PerformClick(), "su_selfield", DialogResult.OK,
+                        Sub(f)
+                            Dim d = CType(f, welvidor.su_selfield)
+                            Assert.Equal("id > 0", d.sele_sql.Text)
+                            d.sele_sql.Text = "id > 5"
+                        End Sub)
+            Assert.Equal("id > 5", menu.data_tj.Text)
+            AnswerModal(Sub() menu.Button9.PerformClick(), "su_selfield", DialogResult.OK, Sub(f) CType(f, welvidor.su_selfield).selzd.SelectedItem = "name")
+            Assert.Equal("name", menu.template_item_field_title.Text)
+            menu.FindForm().Close()
+        Finally
+            frm.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub MemberFormAsksForTheNameThenThePhone()
+        Dim frm = MainWindowTests.StartMainWindow()
+        Try
+            WithInputs(New String() {"add", "5"}, Sub() frm.VIP会员ToolStripMenuItem.PerformClick())
+            Dim member = Hosted(Of welvidor.uc_memberAdd)()
+            Assert.Equal("add", member.flag)
+            Assert.Equal(5, member.id)
+            Assert.Equal("VIP名称不能为空.", AnswerMessage(Sub() member.Button1.PerformClick()))
+            member.realname.Text = "Alice"
+            Assert.Equal("电话号码不能为空.", AnswerMessage(Sub() member.Button1.PerformClick()))
+            member.FindForm().Close()
+        Finally
+            frm.Dispose()
+        End Try
+    End Sub
+End Class
