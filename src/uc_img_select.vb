@@ -24,6 +24,13 @@ Public Class uc_img_select
     Public Property small_img As Image
     Public Property elm_id As String
     Public Property html_elm As Object
+    Public Property ie_1 As Object
+    Public Property ie_event_handling_bind_1 As Object
+    Public Property ie_event_handling_bind_2 As Object
+    Public Property ie_event_handling_bind_3 As Object
+    Public Property ie_event_handling_eventHandler_1 As Object
+    Public Property ie_event_handling_eventHandler_3 As Object
+    Public Property use_1_img As Boolean
     Public Property ie_event_handling_bind_close_time As Object
     Public Property ie_event_handling_bind_open_time As Object
     Public Property ie_event_handling_bind_type As Object

@@ -7,6 +7,11 @@ Partial Public Class mainfrm
     Friend WithEvents 代码选择ToolStripMenuItem As New System.Windows.Forms.ToolStripMenuItem("代码选择")
     Friend WithEvents 菜单编辑ToolStripMenuItem As New System.Windows.Forms.ToolStripMenuItem("菜单编辑")
     Friend WithEvents VIP会员ToolStripMenuItem As New System.Windows.Forms.ToolStripMenuItem("VIP会员")
+    Friend WithEvents 编辑HTMLJavascriptToolStripMenuItem As New System.Windows.Forms.ToolStripMenuItem("编辑HTML-Javascript")
+    Friend WithEvents 顶部底部标签设置ToolStripMenuItem As New System.Windows.Forms.ToolStripMenuItem("顶部底部标签设置")
+    Friend WithEvents 地图统计ToolStripMenuItem As New System.Windows.Forms.ToolStripMenuItem("地图统计")
+    Friend dlg_css_property1 As New welvidor.dlg_css_property
+    Friend dlg_edit_text1 As New welvidor.dlg_edit_text
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
@@ -41,6 +46,7 @@ Partial Public Class mainfrm
         Me.SaveFileDialog1.DefaultExt = "xml"
         Me.SaveFileDialog1.Filter = "设计文件|*.xml|所有文件|*.*"
         Me.Uc_div_edit1 = New welvidor.uc_div_edit
+        Me._findReplaceDialog = New welvidor.dlg_seek_replace
         Me.MenuStrip主菜单.SuspendLayout()
         Me.ToolStrip1.SuspendLayout()
         Me.SuspendLayout()
@@ -71,7 +77,7 @@ Partial Public Class mainfrm
         Me.统计表ToolStripMenuItem.Text = "统计表"
         Me.包含文件ToolStripMenuItem.Text = "包含文件"
         Me.连接到数据库ToolStripMenuItem.Text = "连接到数据库"
-        Me.工具TToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.自动识别表格ToolStripMenuItem, Me.代码表维护ToolStripMenuItem, Me.增加文件夹ToolStripMenuItem, Me.代码选择ToolStripMenuItem, Me.菜单编辑ToolStripMenuItem, Me.VIP会员ToolStripMenuItem})
+        Me.工具TToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.自动识别表格ToolStripMenuItem, Me.代码表维护ToolStripMenuItem, Me.增加文件夹ToolStripMenuItem, Me.代码选择ToolStripMenuItem, Me.菜单编辑ToolStripMenuItem, Me.VIP会员ToolStripMenuItem, Me.编辑HTMLJavascriptToolStripMenuItem, Me.顶部底部标签设置ToolStripMenuItem, Me.地图统计ToolStripMenuItem})
         Me.工具TToolStripMenuItem.Text = "工具(&T)"
         Me.自动识别表格ToolStripMenuItem.Text = "自动识别表格"
         '

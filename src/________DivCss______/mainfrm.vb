@@ -461,5 +461,22 @@ Partial Public Class mainfrm
         host.Controls.Add(member)
         host.Show()
     End Sub
+    Private Sub 显示样式编辑器ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 显示样式编辑器ToolStripMenuItem.Click
+        dlg_css_property1.Show()
+    End Sub
+    Private Sub 查找替换ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 查找替换ToolStripMenuItem.Click
+        _findReplaceDialog.ShowDialog()
+    End Sub
+    Private Sub 编辑HTMLJavascriptToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 编辑HTMLJavascriptToolStripMenuItem.Click
+        dlg_edit_text1.ShowDialog()
+    End Sub
+    Private Sub 顶部底部标签设置ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 顶部底部标签设置ToolStripMenuItem.Click
+        Dim dlg As New dlg_tab_set_top_buttom
+        dlg.ShowDialog()
+    End Sub
+    Private Sub 地图统计ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 地图统计ToolStripMenuItem.Click
+        Dim dlg As New DataTableDialog
+        dlg.Show()
+    End Sub
 End Class
 End Namespace
