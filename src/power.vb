@@ -619,12 +619,11 @@ Public Module power
         '切片表与系统设置表（效果图）组成设计文件的数据集
         If dt.Columns.Count = 0 Then
             dt.TableName = "div"
-            For Each c As Object() In New Object()() {New Object() {"id", GetType(Integer)}, New Object() {"upid", GetType(Integer)}, New Object() {"name", GetType(String)}, _
-                    New Object() {"x", GetType(Integer)}, New Object() {"y", GetType(Integer)}, New Object() {"w", GetType(Integer)}, New Object() {"h", GetType(Integer)}, _
-                    New Object() {"lock", GetType(Boolean)}, New Object() {"div_new_width", GetType(Integer)}, New Object() {"div_new_height", GetType(Integer)}, _
-                    New Object() {"columCount", GetType(String)}, New Object() {"columnMode", GetType(String)}, New Object() {"columRule", GetType(String)}, _
-                    New Object() {"link", GetType(String)}, New Object() {"column_rule_color", GetType(Integer)}, New Object() {"is_Export", GetType(Integer)}, New Object() {"text", GetType(String)}}
-                dt.Columns.Add(c(0), c(1))
+            Dim names() As String = {"id", "upid", "name", "x", "y", "w", "h", "lock", "div_new_width", "div_new_height", "columCount", "columnMode", "columRule", "link", "column_rule_color", "is_Export", "text"}
+            Dim types() As Type = {GetType(Integer), GetType(Integer), GetType(String), GetType(Integer), GetType(Integer), GetType(Integer), GetType(Integer), GetType(Boolean), GetType(Integer), GetType(Integer), _
+                                   GetType(String), GetType(String), GetType(String), GetType(String), GetType(Integer), GetType(Integer), GetType(String)}
+            For i As Integer = 0 To names.Length - 1
+                dt.Columns.Add(names(i), types(i))
             Next
             dt_system_set.TableName = "system_set"
             dt_system_set.Columns.Add("pic_file")
