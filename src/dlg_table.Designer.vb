@@ -37,15 +37,21 @@ Partial Class dlg_table
         '
         'Button2
         '
+        Me.Button2.Location = New System.Drawing.Point(0, 0)
         Me.Button2.Name = "Button2"
+        Me.Button2.Text = "行数"
         '
         'Button1
         '
+        Me.Button1.Location = New System.Drawing.Point(75, 0)
         Me.Button1.Name = "Button1"
+        Me.Button1.Text = "逐行"
         '
         'Button3
         '
+        Me.Button3.Location = New System.Drawing.Point(150, 0)
         Me.Button3.Name = "Button3"
+        Me.Button3.Text = "新行"
         '
         'Button4
         '
@@ -53,8 +59,11 @@ Partial Class dlg_table
         '
         'DataGrid3
         '
+        Me.DataGrid3.Anchor = CType(15, System.Windows.Forms.AnchorStyles)
         Me.DataGrid3.DataMember = ""
+        Me.DataGrid3.Location = New System.Drawing.Point(0, 26)
         Me.DataGrid3.Name = "DataGrid3"
+        Me.DataGrid3.Size = New System.Drawing.Size(640, 374)
         '
         'template_item_field_id
         '
@@ -78,6 +87,7 @@ Partial Class dlg_table
         '
         'dlg_table
         '
+        Me.ClientSize = New System.Drawing.Size(640, 400)
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.Button3)

@@ -63,19 +63,31 @@ Public Class DataDialogTests
     End Sub
 
     <Fact>
-    Public Sub ConnectToDatabaseTakesTheSqlAndTableAndStopsAtOleDbUnderMono()
+    Public Sub ConnectToDatabaseShowsTheRowsOfTheSqlTitledWithTheTableName()
         Dim frm = MainWindowTests.StartMainWindow()
         Try
-            Dim ex As Exception = Nothing
-            Dim caught As Threading.ThreadExceptionEventHandler = Sub(sender, e) If ex Is Nothing Then ex = e.Exception
-            AddHandler Application.ThreadException, caught
-            AnswerModal(Sub() WithInputs(New String() {"select * from customers", "customers"}, Sub() Record.Exception(Sub() frm.连接到数据库ToolStripMenuItem.PerformClick())), "dlg_table", DialogResult.Cancel)
-            RemoveHandler Application.ThreadException, caught
-            Assert.Equal("select * from customers", welvidor.power._dlg_data_table.tj)
-            Assert.Equal("customers", welvidor.power._dlg_data_table.table_name)
-            Assert.IsType(Of NotImplementedException)(ex)
-            Assert.Contains("OleDbConnection", ex.StackTrace)
-            Assert.Contains("welvidor.mdb", welvidor.MDIParent1.str)
+            Dim rows = welvidor.OleDbHelper.ExecuteDataTable(CommandType.Text, "select * from ch3_bcloth3", Nothing).Rows.Count
+            Dim title As String = Nothing, shown As DataTable = Nothing, messages As New List(Of String), positions As New List(Of Integer)
+            AnswerModal(Sub() WithInputs(New String() {"select * from ch3_bcloth3", "会员"}, Sub() frm.连接到数据库ToolStripMenuItem.PerformClick()), "dlg_table", DialogResult.Cancel,
+                        Sub(f)
+                            Dim d = CType(f, welvidor.dlg_table)
+                            title = d.Text
+                            shown = d.DataGrid3.DataSource
+                            Dim bmg = d.BindingContext(shown)
+                            messages.Add(AnswerMessage(Sub() d.Button2.PerformClick()))
+                            positions.Add(bmg.Position)
+                            bmg.Position = 0
+                            d.Button1.PerformClick()
+                            positions.Add(bmg.Position)
+                            messages.Add(AnswerMessage(Sub() d.Button3.PerformClick()).Substring(0, 10))
+                            positions.Add(bmg.Position)
+                        End Sub)
+            Assert.Equal("会员", title)
+            Assert.True(rows >= 3)
+            Assert.Equal(rows + 1, shown.Rows.Count)
+            Assert.Equal("张三", shown.Select("id = 1")(0)("realname"))
+            Assert.Equal(New String() {rows.ToString, "Place your"}, messages.ToArray)
+            Assert.Equal(New Integer() {rows - 1, rows - 1, rows}, positions.ToArray)
         Finally
             frm.Dispose()
         End Try

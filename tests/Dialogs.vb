@@ -29,9 +29,26 @@ Friend Module Dialogs
 
     ''' <summary>The text of the message box that action shows, answered with answer.</summary>
     Friend Function AnswerMessage(ByVal action As Action, Optional ByVal answer As DialogResult = DialogResult.OK) As String
-        Dim box = AnswerModal(action, "MessageBoxForm", answer)
-        If box Is Nothing Then Return Nothing
-        Return box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(box)
+        Return AnswerMessages(action, answer).FirstOrDefault
+    End Function
+
+    ''' <summary>The texts of the message boxes that action shows one after another, each answered with answer.</summary>
+    Friend Function AnswerMessages(ByVal action As Action, Optional ByVal answer As DialogResult = DialogResult.OK) As String()
+        Dim texts As New List(Of String)
+        Dim t As New Timer With {.Interval = 300}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms
+                                   If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible AndAlso f.DialogResult = DialogResult.None Then
+                                       texts.Add(f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f))
+                                       f.DialogResult = answer
+                                       Exit For
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        action()
+        t.Stop()
+        Return texts.ToArray
     End Function
 
     ''' <summary>Raises a control's protected On... event method, as focus changes would.</summary>

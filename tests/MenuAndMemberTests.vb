@@ -41,18 +41,50 @@ Public Class MenuAndMemberTests
         End Try
     End Sub
 
+    Private Shared Function MemberRow(ByVal id As Integer) As DataRow
+        Return welvidor.OleDbHelper.ExecuteDataTable(CommandType.Text, "select * from ch3_bcloth3 where id = " & id, Nothing).Rows(0)
+    End Function
+
     <Fact>
-    Public Sub MemberFormAsksForTheNameThenThePhone()
+    Public Sub MemberFormAsksForTheNameThenThePhoneAndSavesTheMemberInItsRow()
         Dim frm = MainWindowTests.StartMainWindow()
         Try
-            WithInputs(New String() {"add", "5"}, Sub() frm.VIP会员ToolStripMenuItem.PerformClick())
+            welvidor.OleDbHelper.ExecuteNonQuery(CommandType.Text, "update ch3_bcloth3 set isMember = 0 where id = 2", Nothing)
+            WithInputs(New String() {"add", "2"}, Sub() frm.VIP会员ToolStripMenuItem.PerformClick())
             Dim member = Hosted(Of welvidor.uc_memberAdd)()
             Assert.Equal("add", member.flag)
-            Assert.Equal(5, member.id)
+            Assert.Equal(2, member.id)
             Assert.Equal("VIP名称不能为空.", AnswerMessage(Sub() member.Button1.PerformClick()))
             member.realname.Text = "Alice"
             Assert.Equal("电话号码不能为空.", AnswerMessage(Sub() member.Button1.PerformClick()))
+            member.phone.Text = "555-0100"
+            member.email.Text = "alice@example.com"
+            Assert.Equal(New String() {"2", "成功添加VIP客户."}, AnswerMessages(Sub() member.Button1.PerformClick()))
+            Dim row = MemberRow(2)
+            Assert.Equal(New Object() {1, "Alice", "555-0100", "alice@example.com", ""}, New Object() {row("isMember"), row("realname"), row("handphone"), row("email"), row("price1")})
+            member.id = 99
+            Assert.Equal(New String() {"99", "保存失败."}, AnswerMessages(Sub() member.Button1.PerformClick()))
             member.FindForm().Close()
+        Finally
+            frm.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub MemberFormUpdatesTheRowWithItsStoredValuesAndCloses()
+        Dim frm = MainWindowTests.StartMainWindow()
+        Try
+            welvidor.OleDbHelper.ExecuteNonQuery(CommandType.Text, "update ch3_bcloth3 set isMember = 0 where id = 3", Nothing)
+            Dim before = MemberRow(3)
+            WithInputs(New String() {"update", "3"}, Sub() frm.VIP会员ToolStripMenuItem.PerformClick())
+            Dim member = Hosted(Of welvidor.uc_memberAdd)()
+            Dim host = member.FindForm()
+            Assert.Equal(New String() {"成功更新VIP客户."}, AnswerMessages(Sub() member.Button1.PerformClick()))
+            Assert.True(host.IsDisposed)
+            Dim after = MemberRow(3)
+            Assert.Equal(1, after("isMember"))
+            Assert.Equal(before("realname"), after("realname"))
+            Assert.Equal(before("realname"), member.realname.Text)
         Finally
             frm.Dispose()
         End Try
