@@ -84,8 +84,12 @@ Partial Public Class CutControl
     End Sub
     Private Sub HandleResize(ByVal sender As Object, ByVal e As System.EventArgs)
     End Sub
+    '方向键不移焦点，留给画布的 KeyDown 移动切片
+    Protected Overrides Function IsInputKey(ByVal keyData As Keys) As Boolean
+        Return (keyData >= Keys.Left And keyData <= Keys.Down) OrElse MyBase.IsInputKey(keyData)
+    End Function
     Private Sub HandleMouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseDown
-        Me.Focus()
+        Me.Select()
         StartPoint = image_point(e)
         Dim id As String = select_cut(Me, StartPoint, is_dlg)
         If id = "" Then

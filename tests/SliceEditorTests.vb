@@ -121,15 +121,22 @@ Public Class SliceEditorTests
     End Sub
 
     <Fact>
-    Public Sub ArrowCharactersMoveTheSelectedSliceByOnePixel()
+    Public Sub ArrowKeysMoveTheClickedSliceByOnePixelAndLeaveTheOther()
         Dim frm = WindowWithPicture()
         Try
             Drag(frm.Ctl_cut1.PictureBox1, 10, 10, 110, 60)
-            Dim press = GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic)
-            For Each c As Char In New Char() {ChrW(37), ChrW(38), ChrW(38), ChrW(39), ChrW(39), ChrW(39), ChrW(40)}
-                press.Invoke(frm.Ctl_cut1, New Object() {New KeyPressEventArgs(c)})
+            Drag(frm.Ctl_cut1.PictureBox1, 200, 200, 300, 300)
+            Drag(frm.Ctl_cut1.PictureBox1, 20, 20, 20, 20)
+            Assert.Same(frm.Ctl_cut1, frm.Ctl_cut1.Parent.GetContainerControl().ActiveControl)
+            Dim wndproc = GetType(Control).GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic)
+            For Each key As Keys In New Keys() {Keys.Left, Keys.Up, Keys.Up, Keys.Right, Keys.Right, Keys.Right, Keys.Down}
+                ' as the message loop delivers a key: PreProcessMessage (focus moves) first, then KeyDown if not taken
+                Dim msg = Message.Create(frm.Ctl_cut1.Handle, &H100, New IntPtr(key), IntPtr.Zero)
+                If Not frm.Ctl_cut1.PreProcessMessage(msg) Then wndproc.Invoke(frm.Ctl_cut1, New Object() {msg})
             Next
+            Assert.Same(frm.Ctl_cut1, frm.Ctl_cut1.Parent.GetContainerControl().ActiveControl)
             Assert.Equal(New Rectangle(12, 9, 100, 50), Box(Slice(1)))
+            Assert.Equal(New Rectangle(200, 200, 100, 100), Box(Slice(2)))
         Finally
             frm.Dispose()
         End Try
