@@ -10,6 +10,11 @@ Friend Module Dialogs
         Dim found As Form = Nothing
         Dim t As New Timer With {.Interval = 300}
         AddHandler t.Tick, Sub()
+                               If found IsNot Nothing Then
+                                   'Still open: the answer came before its modal loop began (a file dialog filling its list)
+                                   If Not found.IsDisposed AndAlso found.Visible Then found.DialogResult = answer
+                                   Exit Sub
+                               End If
                                For Each f As Form In Application.OpenForms
                                    If f.GetType().Name = typeName AndAlso f.Visible Then
                                        t.Stop()
@@ -17,6 +22,7 @@ Friend Module Dialogs
                                        Dim before = f.DialogResult
                                        If inspect IsNot Nothing Then inspect(f)
                                        If Not f.IsDisposed AndAlso f.Visible AndAlso f.DialogResult = before Then f.DialogResult = answer
+                                       t.Start()
                                        Exit For
                                    End If
                                Next
@@ -34,12 +40,13 @@ Friend Module Dialogs
 
     ''' <summary>The texts of the message boxes that action shows one after another, each answered with answer.</summary>
     Friend Function AnswerMessages(ByVal action As Action, Optional ByVal answer As DialogResult = DialogResult.OK) As String()
-        Dim texts As New List(Of String)
+        Dim texts As New List(Of String), boxes As New List(Of Form)
         Dim t As New Timer With {.Interval = 300}
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms
                                    If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible AndAlso f.DialogResult = DialogResult.None Then
                                        texts.Add(f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f))
+                                       boxes.Add(f)
                                        f.DialogResult = answer
                                        Exit For
                                    End If
@@ -48,6 +55,8 @@ Friend Module Dialogs
         t.Start()
         action()
         t.Stop()
+        'Mono leaves a message box undisposed and owned by its window; its finalizer would lay out that window's disposed fonts
+        boxes.ForEach(Sub(f) f.Dispose())
         Return texts.ToArray
     End Function
 
