@@ -140,6 +140,7 @@ Partial Class bcastr4
         'bcastr4
         '
         Me.Name = "bcastr4"
+        Me.AutoSize = True
         Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label38, Me.is_swf_files, Me.Label107, Me.is_swf_switch_button_color, Me.Label108, Me.is_swf_switch_bg_color, Me.Label109, Me.is_swf_switch_color, Me.is_swf_show_title, Me.Label1, Me.is_swf_switch_content_type})
         Me.Size = New System.Drawing.Size(250, 165)
         Me.ResumeLayout(False)

@@ -54,7 +54,7 @@ Public Class uc_img_select
         Me.OpenFileDialog1.Filter = "图片|*.jpg;*.jpeg;*.gif;*.png;*.bmp|所有文件|*.*"
         Me.Controls.Add(Me.img_path)
         Me.Controls.Add(Me.Button1)
-        Me.Size = New System.Drawing.Size(317, 21)
+        Me.Size = New System.Drawing.Size(317, 24)
     End Sub
 
     Public Property ButtonText As String

@@ -220,7 +220,7 @@ Partial Class uc_menu
         Me.Panel1.Controls.Add(Me.Label20)
         Me.Panel1.Location = New System.Drawing.Point(0, 345)
         Me.Panel1.Name = "Panel1"
-        Me.Panel1.Size = New System.Drawing.Size(420, 87)
+        Me.Panel1.Size = New System.Drawing.Size(420, 95)
         Me.Panel1.TabIndex = 201
         Me.Panel1.Visible = True
         '
@@ -237,7 +237,7 @@ Partial Class uc_menu
         '
         Me.Button15.Cursor = System.Windows.Forms.Cursors.Hand
         Me.Button15.Image = Global.welvidor.My.Resources.Resources.GouJian
-        Me.Button15.Location = New System.Drawing.Point(387, 46)
+        Me.Button15.Location = New System.Drawing.Point(387, 66)
         Me.Button15.Name = "Button15"
         Me.Button15.Size = New System.Drawing.Size(19, 20)
         Me.Button15.TabIndex = 88
@@ -246,7 +246,7 @@ Partial Class uc_menu
         '
         'data_tj
         '
-        Me.data_tj.Location = New System.Drawing.Point(62, 46)
+        Me.data_tj.Location = New System.Drawing.Point(62, 66)
         Me.data_tj.Name = "data_tj"
         Me.data_tj.Size = New System.Drawing.Size(323, 21)
         Me.data_tj.TabIndex = 87
@@ -254,7 +254,7 @@ Partial Class uc_menu
         'Label20
         '
         Me.Label20.AutoSize = True
-        Me.Label20.Location = New System.Drawing.Point(40, 51)
+        Me.Label20.Location = New System.Drawing.Point(40, 71)
         Me.Label20.Name = "Label20"
         Me.Label20.Size = New System.Drawing.Size(17, 12)
         Me.Label20.TabIndex = 86
@@ -377,7 +377,7 @@ Partial Class uc_menu
         Me.Controls.Add(Me.menu_title)
         Me.Controls.Add(Me.Label1)
         Me.Name = "uc_menu"
-        Me.Size = New System.Drawing.Size(420, 435)
+        Me.Size = New System.Drawing.Size(420, 445)
         Me.Panel1.ResumeLayout(False)
         Me.Panel1.PerformLayout()
         Me.Panel2.ResumeLayout(False)

@@ -124,7 +124,7 @@ Partial Class uc_property_tab
         'is_html_tab_caption_pre_height
         '
         Me.is_html_tab_caption_pre_height.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.is_html_tab_caption_pre_height.Location = New System.Drawing.Point(201, 17)
+        Me.is_html_tab_caption_pre_height.Location = New System.Drawing.Point(300, 82)
         Me.is_html_tab_caption_pre_height.Name = "is_html_tab_caption_pre_height"
         Me.is_html_tab_caption_pre_height.Size = New System.Drawing.Size(50, 21)
         Me.is_html_tab_caption_pre_height.TabIndex = 123
@@ -133,7 +133,7 @@ Partial Class uc_property_tab
         'Label139
         '
         Me.Label139.AutoSize = True
-        Me.Label139.Location = New System.Drawing.Point(89, 21)
+        Me.Label139.Location = New System.Drawing.Point(185, 86)
         Me.Label139.Name = "Label139"
         Me.Label139.Size = New System.Drawing.Size(113, 12)
         Me.Label139.TabIndex = 122
@@ -159,7 +159,7 @@ Partial Class uc_property_tab
         'is_html_tab_captions_position
         '
         Me.is_html_tab_captions_position.Items.AddRange(New Object() {"上", "下"})
-        Me.is_html_tab_captions_position.Location = New System.Drawing.Point(87, 41)
+        Me.is_html_tab_captions_position.Location = New System.Drawing.Point(92, 82)
         Me.is_html_tab_captions_position.Name = "is_html_tab_captions_position"
         Me.is_html_tab_captions_position.Size = New System.Drawing.Size(84, 20)
         Me.is_html_tab_captions_position.TabIndex = 86
@@ -192,7 +192,7 @@ Partial Class uc_property_tab
         Me.GroupBox17.Controls.Add(Me.Label95)
         Me.GroupBox17.Controls.Add(Me.Label93)
         Me.GroupBox17.FlatStyle = System.Windows.Forms.FlatStyle.System
-        Me.GroupBox17.Location = New System.Drawing.Point(10, 129)
+        Me.GroupBox17.Location = New System.Drawing.Point(14, 962)
         Me.GroupBox17.Name = "GroupBox17"
         Me.GroupBox17.Size = New System.Drawing.Size(368, 127)
         Me.GroupBox17.TabIndex = 80
@@ -279,7 +279,7 @@ Partial Class uc_property_tab
         Me.GroupBox16.FlatStyle = System.Windows.Forms.FlatStyle.System
         Me.GroupBox16.Location = New System.Drawing.Point(12, 10)
         Me.GroupBox16.Name = "GroupBox16"
-        Me.GroupBox16.Size = New System.Drawing.Size(368, 57)
+        Me.GroupBox16.Size = New System.Drawing.Size(368, 66)
         Me.GroupBox16.TabIndex = 79
         Me.GroupBox16.TabStop = False
         Me.GroupBox16.Text = "标签"
@@ -314,7 +314,7 @@ Partial Class uc_property_tab
         'is_html_tab_caption_width
         '
         Me.is_html_tab_caption_width.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.is_html_tab_caption_width.Location = New System.Drawing.Point(201, 29)
+        Me.is_html_tab_caption_width.Location = New System.Drawing.Point(201, 39)
         Me.is_html_tab_caption_width.Name = "is_html_tab_caption_width"
         Me.is_html_tab_caption_width.Size = New System.Drawing.Size(50, 21)
         Me.is_html_tab_caption_width.TabIndex = 26
@@ -323,7 +323,7 @@ Partial Class uc_property_tab
         'Label78
         '
         Me.Label78.AutoSize = True
-        Me.Label78.Location = New System.Drawing.Point(140, 33)
+        Me.Label78.Location = New System.Drawing.Point(126, 43)
         Me.Label78.Name = "Label78"
         Me.Label78.Size = New System.Drawing.Size(65, 12)
         Me.Label78.TabIndex = 25
@@ -751,7 +751,7 @@ Partial Class uc_property_tab
         'is_html_tab
         '
         Me.is_html_tab.AutoSize = True
-        Me.is_html_tab.Location = New System.Drawing.Point(24, 360)
+        Me.is_html_tab.Location = New System.Drawing.Point(14, 84)
         Me.is_html_tab.Name = "is_html_tab"
         Me.is_html_tab.Size = New System.Drawing.Size(72, 16)
         Me.is_html_tab.TabIndex = 1
@@ -870,8 +870,14 @@ Partial Class uc_property_tab
         Me.Controls.Add(Me.Label90)
         Me.Controls.Add(Me.GroupBox2)
         Me.Controls.Add(Me.GroupBox1)
+        Me.Controls.Add(Me.GroupBox16)
+        Me.Controls.Add(Me.is_html_tab)
+        Me.Controls.Add(Me.is_html_tab_captions_position)
+        Me.Controls.Add(Me.Label139)
+        Me.Controls.Add(Me.is_html_tab_caption_pre_height)
+        Me.Controls.Add(Me.GroupBox17)
         Me.Name = "uc_property_tab"
-        Me.Size = New System.Drawing.Size(417, 976)
+        Me.Size = New System.Drawing.Size(417, 1099)
         CType(Me.is_html_tab_caption_pre_height, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox17.ResumeLayout(False)
         Me.GroupBox17.PerformLayout()

@@ -113,7 +113,10 @@ Public Class uc_property_tab
                                                                                  is_html_tab_caption_last_bg_color.ValueChanged, _
                                                                                  is_html_tab_caption_last_bg.ValueChanged, _
                                                                                  is_html_tab_caption_space_height.ValueChanged, _
-                                                                                 is_html_tab_caption_space_width.ValueChanged
+                                                                                 is_html_tab_caption_space_width.ValueChanged, _
+                                                                                 is_html_tab_content_margin_left.ValueChanged, _
+                                                                                 is_html_tab_content_margin_top.ValueChanged, _
+                                                                                 is_html_tab_content_bg_color.ValueChanged
 
 
         gclass.copy_objct(a.Name, Me.Controls, "number")
@@ -192,8 +195,7 @@ Public Class uc_property_tab
         Else
             Me.is_html_tab_content_have.Checked = True
         End If
-        ' The content margins, content background colour, both presence flags and the
-        ' last-caption text have no copy handler in this class.
+        ' Both presence flags and the last-caption text have no copy handler in this class.
         Me.is_html_tab_content_margin_left.Value = gclass.getHash("is_html_tab_content_margin_left")
         Me.is_html_tab_content_margin_top.Value = gclass.getHash("is_html_tab_content_margin_top")
 

@@ -56,6 +56,7 @@ Partial Class uc_select_color
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoSize = True
         Me.Controls.Add(Me.txt_color)
         Me.Controls.Add(Me.Button27)
         Me.Controls.Add(Me.Button26)

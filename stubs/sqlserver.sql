@@ -1,6 +1,7 @@
 -- Stand-in for the SQL Server database of the code-table screens: makes PostgreSQL accept their
 -- SQL as written (<database>.dbo.<table>, isnull, LIKE on a numeric code) and holds the tables
--- they read and write. Loaded into the database that the "sqlserver" connection names.
+-- they read and write, with their first rows. Loaded into the database that the "sqlserver"
+-- connection names.
 CREATE SCHEMA IF NOT EXISTS dbo;
 
 -- isnull(value, default) as in SQL Server
@@ -52,3 +53,12 @@ CREATE TABLE IF NOT EXISTS dbo.catalog (
     sort varchar(50),
     isenable integer DEFAULT 0
 );
+
+-- The plainest data the screens need on a fresh database: the top folder (id 1) that 增加文件夹
+-- adds under, and the code table "color" for 代码表维护 and 代码选择.
+INSERT INTO dbo.catalog (id, absolutePath, parentId, subject, sort) VALUES (1, 'root\', 0, 'root', '1')
+    ON CONFLICT (id) DO NOTHING;
+DO $$ BEGIN PERFORM setval(pg_get_serial_sequence('dbo.catalog', 'id'), (SELECT max(id) FROM dbo.catalog)); END $$;
+INSERT INTO dbo.sys_catal (Code, Name, table_name)
+    SELECT c.code, c.name, 'color' FROM (VALUES (1001, '红色'), (1002, '绿色'), (1003, '蓝色'), (1004, '黑色'), (1005, '白色')) AS c(code, name)
+    WHERE NOT EXISTS (SELECT 1 FROM dbo.sys_catal WHERE table_name = 'color');

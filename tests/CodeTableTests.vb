@@ -64,12 +64,11 @@ Public Class CodeTableTests
 
     <Fact>
     Public Sub AddFolderAsksForASubjectThenInsertsTheChildPath()
-        welvidor.cls_db.ExecSQL("delete from catalog where subject in ('root', 'docs')")
-        Dim parent = welvidor.cls_db.ExecSQL("insert into catalog (absolutePath, parentId, subject, sort) values ('root\', 0, 'root', '1') returning id")
+        welvidor.cls_db.ExecSQL("delete from catalog where subject = 'docs'")
         Dim frm = MainWindowTests.StartMainWindow()
         Try
             Dim message As String = Nothing
-            AnswerModal(Sub() WithInputs(New String() {parent.ToString}, Sub() frm.增加文件夹ToolStripMenuItem.PerformClick()), "code_cataAdd", DialogResult.Cancel,
+            AnswerModal(Sub() WithInputs(New String() {"1"}, Sub() frm.增加文件夹ToolStripMenuItem.PerformClick()), "code_cataAdd", DialogResult.Cancel,
                         Sub(f)
                             Dim d = CType(f, welvidor.code_cataAdd)
                             message = AnswerMessage(Sub() d.bt_save.PerformClick())
@@ -79,7 +78,7 @@ Public Class CodeTableTests
             Assert.Equal("请输入主题！", message)
             Dim child = welvidor.cls_db.Get_DataTable("select absolutePath, parentId from catalog where subject = @p0", "docs")
             Assert.Equal("root\docs\", child.Rows(0)("absolutePath"))
-            Assert.Equal(CInt(parent), child.Rows(0)("parentId"))
+            Assert.Equal(1, child.Rows(0)("parentId"))
         Finally
             frm.Dispose()
         End Try
@@ -87,10 +86,9 @@ Public Class CodeTableTests
 
     <Fact>
     Public Sub CodeSelectionMovesBetweenRowsAndReturnsThePosition()
-        SeedCodes()
         Dim frm = MainWindowTests.StartMainWindow()
         Try
-            Dim dlg = AnswerModal(Sub() WithInputs(New String() {"t_test"}, Sub() frm.代码选择ToolStripMenuItem.PerformClick()), "dlg_code_select", DialogResult.Cancel,
+            Dim dlg = AnswerModal(Sub() WithInputs(New String() {"color"}, Sub() frm.代码选择ToolStripMenuItem.PerformClick()), "dlg_code_select", DialogResult.Cancel,
                         Sub(f)
                             Dim d = CType(f, welvidor.dlg_code_select)
                             d.Button2.PerformClick()
@@ -100,7 +98,7 @@ Public Class CodeTableTests
                             d.OK_Button.PerformClick()
                         End Sub)
             Dim selected = CType(dlg, welvidor.dlg_code_select)
-            Assert.Equal(25, selected.dt.Rows.Count)
+            Assert.Equal(CInt(welvidor.cls_db.ExecSQL("select count(*) from " & Catal & " where table_name = @p0", "color")), selected.dt.Rows.Count)
             Assert.Equal("2", selected.selectValue)
             Assert.Equal(DialogResult.OK, selected.DialogResult)
         Finally

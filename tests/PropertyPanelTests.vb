@@ -48,16 +48,21 @@ Public Class PropertyPanelTests
         Dim frm = MainWindowTests.StartMainWindow()
         Try
             Dim tab = Panel(frm, frm.Uc_property1._slidingDoorTab)._propertyTab1
-            tab.deal_show()
+            Dim present = CType(tab.Controls.Find("is_html_tab", True).Single, CheckBox)
+            Dim margin = CType(tab.Controls.Find("is_html_tab_content_margin_left", True).Single, NumericUpDown)
+            Raise(tab, "OnEnter")
             tab.is_html_tab_caption_width.Value = 60
-            Assert.Equal(60D, welvidor.gclass.getHash("is_html_tab_caption_width"))
-            tab.is_html_tab.Checked = False
+            margin.Value = 12
+            Assert.Equal(New Object() {60D, 12D}, New Object() {welvidor.gclass.getHash("is_html_tab_caption_width"), welvidor.gclass.getHash("is_html_tab_content_margin_left")})
+            present.Checked = False
             Assert.Equal("否", welvidor.gclass.getHash("is_html_tab"))
             welvidor.gclass.setHash("is_html_tab_caption_width", 77D)
+            welvidor.gclass.setHash("is_html_tab_content_margin_left", -5D)
             welvidor.gclass.setHash("is_html_tab", "是")
-            tab.deal_show()
+            Raise(tab, "OnEnter")
             Assert.Equal(77D, tab.is_html_tab_caption_width.Value)
-            Assert.True(tab.is_html_tab.Checked)
+            Assert.Equal(-5D, margin.Value)
+            Assert.True(present.Checked)
         Finally
             frm.Dispose()
         End Try

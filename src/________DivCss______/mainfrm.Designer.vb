@@ -104,7 +104,7 @@ Partial Public Class mainfrm
         '
         'mainfrm
         '
-        Me.ClientSize = New System.Drawing.Size(1000, 680)
+        Me.ClientSize = New System.Drawing.Size(1256, 680)
         Me.Controls.Add(Me.Uc_div_edit1)
         Me.Controls.Add(Me.ToolStrip1)
         Me.Controls.Add(Me.MenuStrip主菜单)
