@@ -22,12 +22,11 @@ Namespace Global.System.Data.OleDb
         End Sub
     End Class
 
+    ''' <summary>Bound by position, so the name is not kept.</summary>
     Public Class OleDbParameter
-        Public ReadOnly ParameterName As String
         Public ReadOnly Value As Object
 
         Public Sub New(ByVal name As String, ByVal value As Object)
-            ParameterName = name
             Me.Value = value
         End Sub
     End Class
