@@ -192,7 +192,7 @@ Partial Class uc_property_tab
         Me.GroupBox17.Controls.Add(Me.Label95)
         Me.GroupBox17.Controls.Add(Me.Label93)
         Me.GroupBox17.FlatStyle = System.Windows.Forms.FlatStyle.System
-        Me.GroupBox17.Location = New System.Drawing.Point(14, 962)
+        Me.GroupBox17.Location = New System.Drawing.Point(14, 1158)
         Me.GroupBox17.Name = "GroupBox17"
         Me.GroupBox17.Size = New System.Drawing.Size(368, 127)
         Me.GroupBox17.TabIndex = 80
@@ -570,7 +570,7 @@ Partial Class uc_property_tab
         'is_html_tab_caption_pre_width
         '
         Me.is_html_tab_caption_pre_width.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.is_html_tab_caption_pre_width.Location = New System.Drawing.Point(192, 14)
+        Me.is_html_tab_caption_pre_width.Location = New System.Drawing.Point(262, 86)
         Me.is_html_tab_caption_pre_width.Name = "is_html_tab_caption_pre_width"
         Me.is_html_tab_caption_pre_width.Size = New System.Drawing.Size(50, 21)
         Me.is_html_tab_caption_pre_width.TabIndex = 126
@@ -578,7 +578,7 @@ Partial Class uc_property_tab
         'Label89
         '
         Me.Label89.AutoSize = True
-        Me.Label89.Location = New System.Drawing.Point(85, 19)
+        Me.Label89.Location = New System.Drawing.Point(155, 90)
         Me.Label89.Name = "Label89"
         Me.Label89.Size = New System.Drawing.Size(101, 12)
         Me.Label89.TabIndex = 125
@@ -759,7 +759,7 @@ Partial Class uc_property_tab
         '
         'is_html_tab_bg
         '
-        Me.is_html_tab_bg.Location = New System.Drawing.Point(84, 385)
+        Me.is_html_tab_bg.Location = New System.Drawing.Point(84, 650)
         Me.is_html_tab_bg.Name = "is_html_tab_bg"
         Me.is_html_tab_bg.Size = New System.Drawing.Size(317, 21)
         Me.is_html_tab_bg.TabIndex = 70
@@ -767,7 +767,7 @@ Partial Class uc_property_tab
         'Label90
         '
         Me.Label90.AutoSize = True
-        Me.Label90.Location = New System.Drawing.Point(6, 389)
+        Me.Label90.Location = New System.Drawing.Point(6, 654)
         Me.Label90.Name = "Label90"
         Me.Label90.Size = New System.Drawing.Size(77, 12)
         Me.Label90.TabIndex = 69
@@ -796,7 +796,7 @@ Partial Class uc_property_tab
         'Label1
         '
         Me.Label1.AutoSize = True
-        Me.Label1.Location = New System.Drawing.Point(10, 409)
+        Me.Label1.Location = New System.Drawing.Point(10, 674)
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(65, 12)
         Me.Label1.TabIndex = 76
@@ -805,7 +805,7 @@ Partial Class uc_property_tab
         'is_html_tab_caption_last_content
         '
         Me.is_html_tab_caption_last_content.Font = New System.Drawing.Font("Verdana", 9.0!)
-        Me.is_html_tab_caption_last_content.Location = New System.Drawing.Point(14, 686)
+        Me.is_html_tab_caption_last_content.Location = New System.Drawing.Point(14, 882)
         Me.is_html_tab_caption_last_content.Multiline = True
         Me.is_html_tab_caption_last_content.Name = "is_html_tab_caption_last_content"
         Me.is_html_tab_caption_last_content.Size = New System.Drawing.Size(387, 269)
@@ -816,7 +816,7 @@ Partial Class uc_property_tab
         Me.Button2.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.Button2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold)
         Me.Button2.ForeColor = System.Drawing.Color.White
-        Me.Button2.Location = New System.Drawing.Point(16, 655)
+        Me.Button2.Location = New System.Drawing.Point(16, 851)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(385, 23)
         Me.Button2.TabIndex = 78
@@ -833,7 +833,7 @@ Partial Class uc_property_tab
         Me.GroupBox2.Controls.Add(Me.is_html_tab_caption_last_bg)
         Me.GroupBox2.Controls.Add(Me.Label98)
         Me.GroupBox2.FlatStyle = System.Windows.Forms.FlatStyle.System
-        Me.GroupBox2.Location = New System.Drawing.Point(14, 444)
+        Me.GroupBox2.Location = New System.Drawing.Point(14, 709)
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(387, 128)
         Me.GroupBox2.TabIndex = 2
@@ -877,7 +877,7 @@ Partial Class uc_property_tab
         Me.Controls.Add(Me.is_html_tab_caption_pre_height)
         Me.Controls.Add(Me.GroupBox17)
         Me.Name = "uc_property_tab"
-        Me.Size = New System.Drawing.Size(417, 1099)
+        Me.Size = New System.Drawing.Size(417, 1295)
         CType(Me.is_html_tab_caption_pre_height, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox17.ResumeLayout(False)
         Me.GroupBox17.PerformLayout()
