@@ -17,6 +17,7 @@ Public Class bcastr4
                 ins.AddItem("is_swf_switch_bg_color", is_swf_switch_bg_color)
                 ins.AddItem("is_swf_switch_color", is_swf_switch_color)
                 ins.AddItem("is_swf_show_title", is_swf_show_title)
+                ins.AddItem("is_swf_switch_content_type", is_swf_switch_content_type)
             Case "bcastr4.ascx"
             Case "bcastr4.ascx.vb"
             Case "bcastr4.ascx.designer.vb"

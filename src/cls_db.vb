@@ -38,7 +38,7 @@ Public Module cls_db
         End Using
     End Function
 
-    Public Function Get_int(ByVal sql As String) As Integer
-        Return CInt(ExecSQL(sql))
+    Public Function Get_int(ByVal sql As String, ByVal ParamArray values() As Object) As Integer
+        Return CInt(ExecSQL(sql, values))
     End Function
 End Module

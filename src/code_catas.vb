@@ -52,16 +52,16 @@ Public Class code_catas
     End Sub
 
     Private Sub load_data(ByVal page_now As Integer, ByVal total_page As Integer)
-        ' While the page box has focus no query runs, so Dt and the binding keep their previous
-        ' values.
-        If MyBase.ActiveControl Is Me.cb_page Then
+        ' While the page box has focus and rows are loaded no query runs, so Dt and the binding
+        ' keep their previous values.
+        If MyBase.ActiveControl Is Me.cb_page AndAlso Dt IsNot Nothing Then
             Exit Sub
         End If
         ' Both arguments are inclusive row_num bounds, not page numbers, and the second shadows
-        ' the total_page field. Counts come from subject_catal grouped by table_name and Code, and
-        ' entries with none show 0.
-        sql = "select row_num,tb.Code,Name,tb.table_name,isnull(num,0) as num from (select * from " & Me.database_name & ".dbo.sys_catal where table_name='" & Replace(Me.table_name, "'", "''") & "') tb left join (select table_name,Code,COUNT(1) as num from " & Me.database_name & ".dbo.subject_catal group by table_name,code) ts on ts.table_name=tb.table_name and ts.Code=tb.Code where row_num>=" & page_now & " and row_num<= " & total_page & " order by row_num"
-        Dt = cls_db.Get_DataTable(sql)
+        ' the total_page field. row_num numbers the entries that match the keywords. Counts come
+        ' from subject_catal grouped by table_name and Code, and entries with none show 0.
+        sql = "select row_num,tb.Code,Name,tb.table_name,isnull(num,0) as num from (select row_number() over (order by row_num) as row_num,Code,Name,table_name from " & Me.database_name & ".dbo.sys_catal where table_name='" & Replace(Me.table_name, "'", "''") & "' and (Name like @p0 or Code like @p0)) tb left join (select table_name,Code,COUNT(1) as num from " & Me.database_name & ".dbo.subject_catal group by table_name,code) ts on ts.table_name=tb.table_name and ts.Code=tb.Code where row_num>=" & page_now & " and row_num<= " & total_page & " order by row_num"
+        Dt = cls_db.Get_DataTable(sql, "%" & Trim(Me.txt_keywords.Text) & "%")
         Me.DataGrid1.SetDataBinding(Dt, "")
         wsql("查询参数表")
         Me.Label1.Text = "共  " & Dt.Rows.Count & " 条记录"
@@ -77,20 +77,24 @@ Public Class code_catas
         Me.Label1.Text = ""
         Dt = Nothing
         Dt_primary = Nothing
-        _total = tstr(cls_db.ExecSQL("select count(*) from " & Me.database_name & ".dbo.sys_catal where table_name='" & Replace(Me.table_name, "'", "''") & "'"))
+        _total = tstr(cls_db.ExecSQL("select count(*) from " & Me.database_name & ".dbo.sys_catal where table_name='" & Replace(Me.table_name, "'", "''") & "' and (Name like @p0 or Code like @p0)", "%" & Trim(Me.txt_keywords.Text) & "%"))
         '控制每页记录数量,  之前将每页记录数写死为10,  现在根据_page_size的配置来定制
-        total_page = (_total \ _page_size) + 1                  '总页数
-        ' total_page is _total \ _page_size + 1, e.g. at 10 per page 25 rows give 3, 20 give 3 and
-        ' 0 give 1.
+        total_page = ((_total - 1) \ _page_size) + 1                  '总页数
+        ' total_page is (_total - 1) \ _page_size + 1, e.g. at 10 per page 25 rows give 3, 20 give 2
+        ' and 0 give 1.
         If total_page = 1 Then
             Me.lk_first.Enabled = False
             Me.lk_previous.Enabled = False
             Me.lk_next.Enabled = False
             Me.lk_last.Enabled = False
+        Else
+            Me.lk_next.Enabled = True
+            Me.lk_last.Enabled = True
         End If
         Dim _end As Integer
-        ' _page starts at 1 and is not changed here, so a single page loads all _total rows and
-        ' otherwise only the first _page_size rows load.
+        ' A refresh starts again at page 1: a single page loads all _total rows and otherwise the
+        ' first _page_size rows load; 下一页 loads the next page from the last row of a page.
+        _page = 1
         If total_page = _page Then
             _end = _total
         Else
@@ -145,12 +149,13 @@ Public Class code_catas
     End Sub
 
     Private Sub bt_del_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_del.Click
+        If Me.myBindingManagerBase.Position < 0 Then Exit Sub
         If Me.table_name = "card" Then
-            ' This counts every card linked through kkbh, not only the selected entry, so any link
-            ' blocks deletion.
-            sql = "select count(1) from card inner join subject_catal on card.kkbh=subject_catal.Code"
+            ' This counts the cards linked through kkbh to the selected entry, so a link blocks
+            ' deletion.
+            sql = "select count(1) from card inner join subject_catal on card.kkbh=subject_catal.Code where subject_catal.Code=@p0"
             wsql(sql)
-            If cls_db.Get_int(sql) > 0 Then
+            If cls_db.Get_int(sql, Dt.Rows(Me.myBindingManagerBase.Position)("Code")) > 0 Then
                 sql = "信息未关联的卡口，不能删除"
                 MsgBox(sql)
                 Exit Sub
@@ -173,7 +178,7 @@ Public Class code_catas
     End Sub
 
     Private Sub bt_edit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_edit.Click
-
+        If Me.myBindingManagerBase.Position < 0 Then Exit Sub
 
         Dim Code As Integer = Integer.Parse(cast(Dt.Rows(Me.myBindingManagerBase.Position)("Code")))
         Dim item_name As String = cast(Dt.Rows(Me.myBindingManagerBase.Position)("name"))
@@ -206,8 +211,8 @@ Public Class code_catas
         Dim Code As String
         frmDetail.Tag = "add"
         If Dt_primary.Rows.Count = 0 Then
-            ' With no entries, the first code is database_name followed by 0001.
-            Code = Me.database_name & "0001"
+            ' With no entries, the first code is 0001.
+            Code = "0001"
         Else
             ' Dt_primary is sorted by Code descending, so row 0 holds the highest code and the new
             ' code is that plus 1, e.g. 1005 gives 1006. That code must parse as an integer.
@@ -251,8 +256,14 @@ Public Class code_catas
     End Sub
 
     Private Sub lk_next_linkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lk_next.LinkClicked
-        ' Next and last switch off when this step lands on position total_page - 1.
-        If Me.myBindingManagerBase.Position = (total_page - 2) Then
+        ' From the last row of a page the next page loads.
+        If Me.myBindingManagerBase.Position = Me.myBindingManagerBase.Count - 1 AndAlso _page < total_page Then
+            _page += 1
+            set_page((_page - 1) * _page_size + 1, Math.Min(_page * _page_size, _total))
+            Exit Sub
+        End If
+        ' Next and last switch off when this step lands on the last row of the last page.
+        If Me.myBindingManagerBase.Position = (Me.myBindingManagerBase.Count - 2) AndAlso _page = total_page Then
             Me.lk_last.Enabled = False
             Me.lk_next.Enabled = False
         End If
@@ -280,14 +291,18 @@ Public Class code_catas
             _total = tstr(cls_db.ExecSQL("select count(*) from " & Me.database_name & ".dbo.sys_catal where table_name='" & Replace(Me.table_name, "'", "''") & "' and (Name like '%" & keywords & "%' or Code like '%" & keywords & "%')"))
         End If
         '控制每页记录数量,  之前将每页记录数写死为10,  现在根据_page_size的配置来定制
-        total_page = (_total \ _page_size) + 1                  '总页数
+        total_page = ((_total - 1) \ _page_size) + 1                  '总页数
         If total_page = 1 Then
             Me.lk_first.Enabled = False
             Me.lk_previous.Enabled = False
             Me.lk_next.Enabled = False
             Me.lk_last.Enabled = False
+        Else
+            Me.lk_next.Enabled = True
+            Me.lk_last.Enabled = True
         End If
         Dim _end As Integer
+        _page = 1
         If total_page = _page Then
             _end = _total
         Else

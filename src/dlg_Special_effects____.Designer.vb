@@ -566,6 +566,7 @@ Partial Class dlg_Special_effects_组合框
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(404, 324)
         Me.Controls.Add(Me.GroupBox4)
+        Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.GroupBox2)
         Me.Controls.Add(Me.GroupBox3)
         Me.Controls.Add(Me.TableLayoutPanel1)

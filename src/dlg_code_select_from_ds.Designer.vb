@@ -92,7 +92,7 @@ Partial Class dlg_code_select_from_ds
         '
         'dlg_code_select_from_ds
         '
-        Me.ClientSize = New System.Drawing.Size(539, 308)
+        Me.ClientSize = New System.Drawing.Size(685, 308)
         Me.Controls.Add(Me.DataGrid3)
         Me.Controls.Add(Me.TableLayoutPanel1)
         Me.Name = "dlg_code_select_from_ds"

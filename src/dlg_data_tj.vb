@@ -55,6 +55,7 @@ Public Class dlg_data_tj
             rowid.Width = 60
             myGridTableStyle3.GridColumnStyles.Add(rowid)
 
+            Me.DataGrid3.TableStyles.Clear()
             Me.DataGrid3.TableStyles.Add(myGridTableStyle3)
 
         End If

@@ -108,21 +108,22 @@ Public Class dlg_files
     '检查文件夹下文件是否属于擅长专业
     Public Sub seek_treeview_and_insert(ByVal node As TreeNode, ByVal filename As String)
 
-        Dim file_owner As String = TreeView1.SelectedNode.Text
+        Dim file_owner As String = node.FullPath
         If node.FullPath.IndexOf("_cd") > -1 Then
             If node.FullPath.IndexOf(rs.Instance.upd_path1) > -1 Then
-                file_owner = TreeView1.SelectedNode.Text
+                file_owner = node.FullPath
                 Dim sql As String = "업로드_파일_테이블 삽입"
                 Dim login_id As String = rs.Instance.user_id
-                ' Everything below reads TreeView1.SelectedNode, not node. Customer is the text
-                ' before the first "_cd", e.g. "abc_cd1" gives "abc".
+                ' Everything below files node. Customer is the folder name in its path before the
+                ' first "_cd", e.g. "root\abc_cd1\a.txt" gives "abc".
                 Dim customer As String = file_owner.Substring(0, file_owner.IndexOf("_cd"))
+                customer = customer.Substring(customer.LastIndexOf("\") + 1)
                 Dim str_days As String
                 If login_id = "" Then
                     str_days = ""
                 Else
                     ' Right 4 of YYYYMMDD keeps MMDD. With no login the segment is empty.
-                    str_days = Strings.Right(Query("SELECT TO_CHAR(sysdate, 'YYYYMMDD') FROM dual", "reg").Rows(0).Item(0), 4)
+                    str_days = Strings.Right(Query(If(constr.Instance.db = "mysql", "SELECT DATE_FORMAT(NOW(), '%Y%m%d')", "SELECT TO_CHAR(sysdate, 'YYYYMMDD') FROM dual"), "reg").Rows(0).Item(0), 4)
                 End If
                 ' The folders are created outer to inner because each level needs its parent.
                 Dim fullPATH As String = rs.Instance.month_root & str_days & "\"
@@ -130,17 +131,17 @@ Public Class dlg_files
                 check_is_exists(fullPATH)
                 check_is_exists(fullPATH & login_id)
                 ' Mid(..., 14) drops the first 13 characters of table_name to get the table name.
-                If Query("select * from syvatia." & Microsoft.VisualBasic.Mid(rs.Instance.table_name, 14) & " where caption='" & SqlQuote(TreeView1.SelectedNode.Parent.Tag) & "' and customer='" & SqlQuote(customer) & "' and login_id='" & SqlQuote(login_id) & "'", "usable_voucher_information").Rows.Count <= 0 Then
+                If Query("select * from syvatia." & Microsoft.VisualBasic.Mid(rs.Instance.table_name, 14) & " where caption='" & SqlQuote(node.Parent.Tag) & "' and customer='" & SqlQuote(customer) & "' and login_id='" & SqlQuote(login_id) & "'", "usable_voucher_information").Rows.Count <= 0 Then
                     check_is_exists(fullPATH & login_id & "\" & customer)
-                    rs.Instance.conn.Execute(sql & " '" & SqlQuote(TreeView1.SelectedNode.Text) & "' ,'" & SqlQuote(strRight(TreeView1.SelectedNode.Text, ".")) & "', '" & SqlQuote(fullPATH & login_id & "\" & customer & "\" & TreeView1.SelectedNode.Text) & "',' ' ,'" & SqlQuote(login_id) & "','" & SqlQuote(customer) & "', '' ,'" & Microsoft.VisualBasic.Mid(rs.Instance.table_name, 14) & "'")
+                    rs.Instance.conn.Execute(sql & " '" & SqlQuote(node.Text) & "' ,'" & SqlQuote(strRight(node.Text, ".")) & "', '" & SqlQuote(fullPATH & login_id & "\" & customer & "\" & node.Text) & "',' ' ,'" & SqlQuote(login_id) & "','" & SqlQuote(customer) & "', '' ,'" & Microsoft.VisualBasic.Mid(rs.Instance.table_name, 14) & "'")
                 Else
                     ' An existing row's code is stored with the new entry. Otherwise an empty code
                     ' is sent.
-                    rs.Instance.conn.Execute(sql & " '" & SqlQuote(TreeView1.SelectedNode.Text) & "' ,'" & SqlQuote(strRight(TreeView1.SelectedNode.Text, ".")) & "' , '" & SqlQuote(fullPATH & login_id & "\" & customer & "\" & TreeView1.SelectedNode.Text) & "',' ' , '" & SqlQuote(login_id) & "','" & SqlQuote(customer) & "', '" & SqlQuote(Query("select code from syvatia." & Microsoft.VisualBasic.Mid(rs.Instance.table_name, 14) & " where caption='" & SqlQuote(TreeView1.SelectedNode.Parent.Tag) & "' and customer='" & SqlQuote(customer) & "' and login_id='" & SqlQuote(login_id) & "'", "usable_voucher_id").Rows(0).Item(0)) & "','" & Microsoft.VisualBasic.Mid(rs.Instance.table_name, 14) & "'")
+                    rs.Instance.conn.Execute(sql & " '" & SqlQuote(node.Text) & "' ,'" & SqlQuote(strRight(node.Text, ".")) & "' , '" & SqlQuote(fullPATH & login_id & "\" & customer & "\" & node.Text) & "',' ' , '" & SqlQuote(login_id) & "','" & SqlQuote(customer) & "', '" & SqlQuote(Query("select code from syvatia." & Microsoft.VisualBasic.Mid(rs.Instance.table_name, 14) & " where caption='" & SqlQuote(node.Parent.Tag) & "' and customer='" & SqlQuote(customer) & "' and login_id='" & SqlQuote(login_id) & "'", "usable_voucher_id").Rows(0).Item(0)) & "','" & Microsoft.VisualBasic.Mid(rs.Instance.table_name, 14) & "'")
 
                 End If
 
-                ' Child calls still file the selected node, once per child.
+                ' Each child is filed in its own call.
                 For Each node1 As TreeNode In node.Nodes
                     seek_treeview_and_insert(node1, node1.Text)
                 Next

@@ -92,7 +92,7 @@ Public Class dlg_js_action
 
     Private Sub Button35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button35.Click
         Dim text1 As String = ""
-        text1 += "Alert(000);" & vbCrLf
+        text1 += "alert(000);" & vbCrLf
         Cobra.Research.CopyStringToClipboard(text1)
     End Sub
 

@@ -4,9 +4,8 @@ Public Class dlg_out_set1
         Me.FolderBrowserDialog1.ShowNewFolderButton = True
         ' Set the Help text description.
         Me.FolderBrowserDialog1.Description = "选择一个vb的源代码文件夹代码复制进去"
-        Me.FolderBrowserDialog1.ShowDialog()
-        ' An empty path leaves both text boxes unchanged.
-        If Me.FolderBrowserDialog1.SelectedPath = "" Then
+        ' A cancel or an empty path leaves both text boxes unchanged.
+        If Me.FolderBrowserDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK OrElse Me.FolderBrowserDialog1.SelectedPath = "" Then
         Else
             ' The trailing backslash is added so that later paths can be appended directly.
             Me.txt_code_path.Text = Me.FolderBrowserDialog1.SelectedPath & ("\")
@@ -20,8 +19,7 @@ Public Class dlg_out_set1
         Me.FolderBrowserDialog1.ShowNewFolderButton = True
         ' Set the Help text description.
         Me.FolderBrowserDialog1.Description = "选择css和图片的生成文件夹"
-        Me.FolderBrowserDialog1.ShowDialog()
-        If Me.FolderBrowserDialog1.SelectedPath = "" Then
+        If Me.FolderBrowserDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK OrElse Me.FolderBrowserDialog1.SelectedPath = "" Then
         Else
             Me.txt_site_path.Text = Me.FolderBrowserDialog1.SelectedPath & ("\")
         End If
@@ -50,8 +48,7 @@ Public Class dlg_out_set1
         Me.FolderBrowserDialog1.ShowNewFolderButton = True
         ' Set the Help text description.
         Me.FolderBrowserDialog1.Description = "生成文件到指定位置"
-        Me.FolderBrowserDialog1.ShowDialog()
-        If Me.FolderBrowserDialog1.SelectedPath = "" Then
+        If Me.FolderBrowserDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK OrElse Me.FolderBrowserDialog1.SelectedPath = "" Then
         Else
             Me.txt_copy_path.Text = Me.FolderBrowserDialog1.SelectedPath & ("\")
 

@@ -38,6 +38,7 @@ Partial Class uc_memberAdd
         Me.Label3 = New System.Windows.Forms.Label
         Me.Label4 = New System.Windows.Forms.Label
         Me.RadioButton4 = New System.Windows.Forms.RadioButton
+        Me.Panel1 = New System.Windows.Forms.Panel
         Me.RadioButton5 = New System.Windows.Forms.RadioButton
         Me.RadioButton6 = New System.Windows.Forms.RadioButton
         Me.SuspendLayout()
@@ -203,7 +204,7 @@ Partial Class uc_memberAdd
         'RadioButton4
         '
         Me.RadioButton4.AutoSize = True
-        Me.RadioButton4.Location = New System.Drawing.Point(458, 133)
+        Me.RadioButton4.Location = New System.Drawing.Point(0, 0)
         Me.RadioButton4.Name = "RadioButton4"
         Me.RadioButton4.Size = New System.Drawing.Size(47, 16)
         Me.RadioButton4.TabIndex = 18
@@ -213,7 +214,7 @@ Partial Class uc_memberAdd
         'RadioButton5
         '
         Me.RadioButton5.AutoSize = True
-        Me.RadioButton5.Location = New System.Drawing.Point(458, 182)
+        Me.RadioButton5.Location = New System.Drawing.Point(0, 49)
         Me.RadioButton5.Name = "RadioButton5"
         Me.RadioButton5.Size = New System.Drawing.Size(47, 16)
         Me.RadioButton5.TabIndex = 19
@@ -223,20 +224,27 @@ Partial Class uc_memberAdd
         'RadioButton6
         '
         Me.RadioButton6.AutoSize = True
-        Me.RadioButton6.Location = New System.Drawing.Point(458, 233)
+        Me.RadioButton6.Location = New System.Drawing.Point(0, 100)
         Me.RadioButton6.Name = "RadioButton6"
         Me.RadioButton6.Size = New System.Drawing.Size(47, 16)
         Me.RadioButton6.TabIndex = 20
         Me.RadioButton6.Text = "省份"
         Me.RadioButton6.UseVisualStyleBackColor = True
         '
+        'Panel1
+        '
+        Me.Panel1.Controls.Add(Me.RadioButton4)
+        Me.Panel1.Controls.Add(Me.RadioButton5)
+        Me.Panel1.Controls.Add(Me.RadioButton6)
+        Me.Panel1.Location = New System.Drawing.Point(458, 133)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(50, 116)
+        '
         'uc_memberAdd
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.Controls.Add(Me.RadioButton6)
-        Me.Controls.Add(Me.RadioButton5)
-        Me.Controls.Add(Me.RadioButton4)
+        Me.Controls.Add(Me.Panel1)
         Me.Controls.Add(Me.Label4)
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.Label2)
@@ -282,5 +290,6 @@ Partial Class uc_memberAdd
     Friend WithEvents RadioButton4 As System.Windows.Forms.RadioButton
     Friend WithEvents RadioButton5 As System.Windows.Forms.RadioButton
     Friend WithEvents RadioButton6 As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
 
 End Class

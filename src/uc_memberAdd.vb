@@ -3,7 +3,7 @@ Imports System.Data.OleDb
 Public Class uc_memberAdd
     ''' <summary>
     ''' "add" sends Button1 to Add. Any other value, including Nothing, goes to Update. Only
-    ''' "update" makes GetUserInfo reload the row.
+    ''' "update" makes GetUserInfo read the row into the boxes when the control loads.
     ''' </summary>
     Public flag As String
     ''' <summary>
@@ -103,17 +103,18 @@ Public Class uc_memberAdd
         End If
     End Sub
 
-    Private Sub GetUserInfo()
-        If Me.flag = "update" Then
+    Private Sub GetUserInfo() Handles MyBase.Load
+        ' The row is read once, when the control loads, so later calls keep the user's edits.
+        If Me.flag = "update" AndAlso Me.dt Is Nothing Then
             Me.strSql = "select * from ch3_bcloth3 where id = " & Me.id
             Me.dt = OleDbHelper.ExecuteDataTable(CommandType.Text, Me.strSql, Nothing)
             ' Rows(0) assumes a row with this id exists and throws when none does. A null column
-            ' also fails to convert to String.
-            Me.realname.Text = Me.dt.Rows(0)("realname")
-            Me.phone.Text = Me.dt.Rows(0)("handphone")
-            Me.email.Text = Me.dt.Rows(0)("email")
-            Me.qq.Text = Me.dt.Rows(0)("qq")
-            Me.address.Text = Me.dt.Rows(0)("address")
+            ' shows as empty text.
+            Me.realname.Text = cast(Me.dt.Rows(0)("realname"))
+            Me.phone.Text = cast(Me.dt.Rows(0)("handphone"))
+            Me.email.Text = cast(Me.dt.Rows(0)("email"))
+            Me.qq.Text = cast(Me.dt.Rows(0)("qq"))
+            Me.address.Text = cast(Me.dt.Rows(0)("address"))
         End If
     End Sub
 

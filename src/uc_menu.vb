@@ -38,7 +38,7 @@ Public Class uc_menu
         Dim table_name = ""
         Dim form As New su_selfield(table_name)
         If form.ShowDialog = DialogResult.OK Then
-            Me.data_table.Text = table_name
+            Me.data_table.Text = form.sele_sql.Text
         End If
     End Sub
 

@@ -604,6 +604,7 @@ Partial Class uc_property_tab
         '
         Me.is_html_tab_captions_total_width.BackColor = System.Drawing.Color.LightSteelBlue
         Me.is_html_tab_captions_total_width.Location = New System.Drawing.Point(87, 14)
+        Me.is_html_tab_captions_total_width.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
         Me.is_html_tab_captions_total_width.Name = "is_html_tab_captions_total_width"
         Me.is_html_tab_captions_total_width.Size = New System.Drawing.Size(50, 21)
         Me.is_html_tab_captions_total_width.TabIndex = 26

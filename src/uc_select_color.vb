@@ -77,27 +77,31 @@ Public Class uc_select_color
     End Sub
 
     ''' <summary>
-    ''' Colour applies only when focus leaves the box; text starting with neither "#" nor "r" raises
-    ''' nothing.
+    ''' Colour applies only when focus leaves the box; text starting with neither "#" nor "r", or
+    ''' not a whole colour, raises nothing.
     ''' </summary>
     Private Sub txt_color_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_color.Leave
-        If Me.txt_color.Text.StartsWith("#") Then
-            Me.BackColor = System.Drawing.ColorTranslator.FromHtml(Me.txt_color.Text)
-            Me.Button26.BackColor = System.Drawing.ColorTranslator.FromHtml(Me.txt_color.Text)
-            Me.Button27.BackColor = System.Drawing.ColorTranslator.FromHtml(Me.txt_color.Text)
-            RaiseEvent ColorChange(Me.txt_color.Text, 1)
-        End If
-        If Me.txt_color.Text.StartsWith("r") Then
-            Dim start As Integer = Me.txt_color.Text.IndexOf("(") + 1
-            ' Takes the text between the first "(" and first ")", split on commas: "rgb(255,0,0)"
-            ' gives "255", "0", "0".
-            Dim str1 As String() = Me.txt_color.Text.Substring(start, Me.txt_color.Text.IndexOf(")") - start).Split(",")
-            Me.BackColor = System.Drawing.Color.FromArgb(str1(0), str1(1), str1(2))
-            Me.Button26.BackColor = System.Drawing.Color.FromArgb(str1(0), str1(1), str1(2))
-            Me.Button27.BackColor = System.Drawing.Color.FromArgb(str1(0), str1(1), str1(2))
-            ' Alpha is always 255, so "rgb(255,0,0)" is sent as "-65536" (0xFFFF0000).
-            RaiseEvent ColorChange(System.Drawing.Color.FromArgb(str1(0), str1(1), str1(2)).ToArgb.ToString, 0)
-        End If
+        Try
+            If Me.txt_color.Text.StartsWith("#") Then
+                Me.BackColor = System.Drawing.ColorTranslator.FromHtml(Me.txt_color.Text)
+                Me.Button26.BackColor = System.Drawing.ColorTranslator.FromHtml(Me.txt_color.Text)
+                Me.Button27.BackColor = System.Drawing.ColorTranslator.FromHtml(Me.txt_color.Text)
+                RaiseEvent ColorChange(Me.txt_color.Text, 1)
+            End If
+            If Me.txt_color.Text.StartsWith("r") Then
+                Dim start As Integer = Me.txt_color.Text.IndexOf("(") + 1
+                ' Takes the text between the first "(" and first ")", split on commas: "rgb(255,0,0)"
+                ' gives "255", "0", "0".
+                Dim str1 As String() = Me.txt_color.Text.Substring(start, Me.txt_color.Text.IndexOf(")") - start).Split(",")
+                Me.BackColor = System.Drawing.Color.FromArgb(str1(0), str1(1), str1(2))
+                Me.Button26.BackColor = System.Drawing.Color.FromArgb(str1(0), str1(1), str1(2))
+                Me.Button27.BackColor = System.Drawing.Color.FromArgb(str1(0), str1(1), str1(2))
+                ' Alpha is always 255, so "rgb(255,0,0)" is sent as "-65536" (0xFFFF0000).
+                RaiseEvent ColorChange(System.Drawing.Color.FromArgb(str1(0), str1(1), str1(2)).ToArgb.ToString, 0)
+            End If
+        Catch ex As Exception
+            ' Text that is not a colour leaves the colour as it was.
+        End Try
     End Sub
 
     Private Sub txt_color_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt_color.KeyDown

@@ -35,9 +35,14 @@ Public Class uc_server_action
     End Sub
 
     Private Sub Button30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button30.Click
-        For i As Integer = 0 To Me.action_click.Items.Count - 1
-            Me.action_click.Items(i) = Me.action_click.Items(i)
-
+        ' Each selected entry changes places with the one above it and stays selected.
+        For i As Integer = 1 To Me.action_click.Items.Count - 1
+            If Me.action_click.GetSelected(i) Then
+                Dim above As Object = Me.action_click.Items(i - 1)
+                Me.action_click.Items(i - 1) = Me.action_click.Items(i)
+                Me.action_click.Items(i) = above
+                Me.action_click.SetSelected(i - 1, True)
+            End If
         Next
     End Sub
 

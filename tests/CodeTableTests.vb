@@ -17,31 +17,70 @@ Public Class CodeTableTests
         Return welvidor.cls_db.Get_DataTable("select Code from " & Catal & " where table_name = @p0 order by Code", "t_test").Rows.Cast(Of DataRow).Select(Function(r) CInt(r(0))).ToArray
     End Function
 
+    Private Shared Sub ClickLink(ByVal link As LinkLabel, ByVal times As Integer)
+        For i As Integer = 1 To times
+            GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(link, New Object() {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+        Next
+    End Sub
+
+    Private Shared Function Search(ByVal screen As welvidor.code_catas, ByVal keywords As String) As DataTable
+        screen.txt_keywords.Text = keywords
+        screen.bt_search.PerformClick()
+        Return CType(screen.DataGrid1.DataSource, DataTable)
+    End Function
+
+    Private Shared Function AddedCode(ByVal screen As welvidor.code_catas, ByVal name As String) As String
+        Dim added As String = Nothing
+        AnswerModal(Sub() screen.bt_add.PerformClick(), "frmParam_Detail", DialogResult.Cancel,
+                    Sub(f)
+                        Dim d = CType(f, welvidor.frmParam_Detail)
+                        added = d.txt_code.Text
+                        d.txt_name.Text = name
+                        d.bt_save.PerformClick()
+                    End Sub)
+        Return added
+    End Function
+
     <Fact>
     Public Sub CodeTableListsPagesSearchesAddsEditsAndDeletes()
         SeedCodes()
+        welvidor.cls_db.ExecSQL("delete from " & Catal & " where table_name = @p0", "t_none")
         Dim frm = MainWindowTests.StartMainWindow()
         Try
             WithInputs(New String() {"t_test"}, Sub() frm.代码表维护ToolStripMenuItem.PerformClick())
             Dim screen = Application.OpenForms.OfType(Of welvidor.code_catas).Single()
-            GetType(Form).GetMethod("OnActivated", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(screen, New Object() {EventArgs.Empty})
+            Dim activate = Sub() GetType(Form).GetMethod("OnActivated", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(screen, New Object() {EventArgs.Empty})
+            activate()
             Assert.EndsWith("代码表-t_test", screen.Text)
             '25 entries at 10 a page: 3 pages, the first 10 rows shown, the count 25
             Assert.Equal("25", screen.lbl_total.Text)
             Assert.Equal(10, screen.cb_page.Items.Count)
             Assert.Equal("共  10 条记录", screen.Label1.Text)
-            screen.txt_keywords.Text = "颜色2"
-            screen.bt_search.PerformClick()
+            '下一页 goes on from the last row of a page to the next page and stops at the last row
+            ClickLink(screen.lk_next, 10)
+            Assert.Equal(11, screen.cb_page.Items(0))
+            Assert.True(screen.lk_next.Enabled)
+            ClickLink(screen.lk_next, 14)
+            Assert.Equal("共  5 条记录", screen.Label1.Text)
+            Assert.False(screen.lk_next.Enabled)
+            'A search lists the matching rows only; 10 matches are one page
+            Dim found = Search(screen, "颜色2")
             Assert.Equal("7", screen.lbl_total.Text)
-            Dim added As String = Nothing
-            AnswerModal(Sub() screen.bt_add.PerformClick(), "frmParam_Detail", DialogResult.Cancel,
-                        Sub(f)
-                            Dim d = CType(f, welvidor.frmParam_Detail)
-                            added = d.txt_code.Text
-                            d.txt_name.Text = "白色"
-                            d.bt_save.PerformClick()
-                        End Sub)
-            Assert.Equal("1026", added)
+            Assert.Equal("颜色2", found.Rows(0)("Name"))
+            Assert.Equal(7, found.Rows.Count)
+            Search(screen, "101")
+            ClickLink(screen.lk_next, 10)
+            Assert.Equal("共  10 条记录", screen.Label1.Text)
+            'With nothing listed, edit and delete do nothing
+            Assert.Empty(Search(screen, "zzz").Rows)
+            screen.bt_edit.PerformClick()
+            Assert.Null(AnswerMessage(Sub() screen.bt_del.PerformClick()))
+            'A refresh while the page box has focus still loads the rows
+            screen.txt_keywords.Text = ""
+            screen.ActiveControl = screen.cb_page
+            screen.bt_refresh.PerformClick()
+            Assert.Equal("共  10 条记录", screen.Label1.Text)
+            Assert.Equal("1026", AddedCode(screen, "白色"))
             Assert.Equal(Enumerable.Range(1001, 26).ToArray, Codes())
             screen.cb_page.SelectedIndex = 1
             AnswerModal(Sub() screen.bt_edit.PerformClick(), "frmParam_Detail", DialogResult.Cancel,
@@ -56,6 +95,11 @@ Public Class CodeTableTests
             Assert.Equal("确认删除？", AnswerMessage(Sub() screen.bt_del.PerformClick(), DialogResult.Yes))
             Assert.DoesNotContain(1003, Codes())
             Assert.Equal("25", screen.lbl_total.Text)
+            'An empty table starts at code 0001 and goes on from it
+            screen.Text = "代码表-t_none"
+            activate()
+            Assert.Equal("0001", AddedCode(screen, "甲"))
+            Assert.Equal("2", AddedCode(screen, "乙"))
             screen.Close()
         Finally
             frm.Dispose()

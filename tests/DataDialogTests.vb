@@ -27,6 +27,13 @@ Public Class DataDialogTests
                         End Sub)
             Assert.Equal(New DialogResult() {DialogResult.OK, DialogResult.Cancel}, results.ToArray)
             Assert.False(welvidor.power._dlg_data_tj.Visible)
+            'A second refresh of the grid replaces its table style
+            Dim tj = welvidor.power._dlg_data_tj
+            tj.data_table.Items.Add("orders")
+            tj.data_table.SelectedItem = "orders"
+            tj.data_structure_refresh()
+            tj.data_structure_refresh()
+            Assert.Equal(1, tj.DataGrid3.TableStyles.Count)
         Finally
             frm.Dispose()
         End Try

@@ -36,6 +36,12 @@ Public Class ExportDialogTests
                             d.FolderBrowserDialog1.SelectedPath = "/tmp/site"
                             AnswerModal(Sub() d.Button8.PerformClick(), "DialogForm")
                             site2 = d.txt_site_path.Text
+                            'A cancelled picker changes neither path
+                            d.FolderBrowserDialog1.SelectedPath = "/tmp/other"
+                            AnswerModal(Sub() d.Button1.PerformClick(), "DialogForm", DialogResult.Cancel)
+                            AnswerModal(Sub() d.Button8.PerformClick(), "DialogForm", DialogResult.Cancel)
+                            code = d.txt_code_path.Text
+                            site2 = d.txt_site_path.Text
                             d.out_css.Checked = False
                             d.Button2.PerformClick()
                             css = d.out_css.Checked

@@ -26,7 +26,7 @@ Public Class JsActionDialogTests
             Assert.Equal("BoxNumber=document.getElementById(""box1"");" & vbTab & vbCrLf & "BoxNumber.style.visibility = ""hidden"";" & vbTab & vbCrLf, clips(1))
             Assert.Equal("BoxNumber=document.getElementById(""box1"");" & vbTab & vbCrLf & "BoxNumber.style.visibility = ""visible"";" & vbTab & vbCrLf, clips(2))
             Assert.Equal("if  (confirm(""你确定要删除该文件吗？"")) {" & vbCrLf, clips(3))
-            Assert.Equal("Alert(000);" & vbCrLf, clips(4))
+            Assert.Equal("alert(000);" & vbCrLf, clips(4))
         Finally
             frm.Dispose()
         End Try

@@ -35,6 +35,8 @@ Public Class MenuAndMemberTests
             Assert.Equal("id > 5", menu.data_tj.Text)
             AnswerModal(Sub() menu.Button9.PerformClick(), "su_selfield", DialogResult.OK, Sub(f) CType(f, welvidor.su_selfield).selzd.SelectedItem = "name")
             Assert.Equal("name", menu.template_item_field_title.Text)
+            AnswerModal(Sub() menu.Button10.PerformClick(), "su_selfield", DialogResult.OK, Sub(f) CType(f, welvidor.su_selfield).sele_sql.Text = "news")
+            Assert.Equal("news", menu.data_table.Text)
             menu.FindForm().Close()
         Finally
             frm.Dispose()
@@ -54,6 +56,10 @@ Public Class MenuAndMemberTests
             Dim member = Hosted(Of welvidor.uc_memberAdd)()
             Assert.Equal("add", member.flag)
             Assert.Equal(2, member.id)
+            'The style options are a group of their own beside the product options
+            member.RadioButton2.Checked = True
+            member.RadioButton5.Checked = True
+            Assert.True(member.RadioButton2.Checked)
             Assert.Equal("VIP名称不能为空.", AnswerMessage(Sub() member.Button1.PerformClick()))
             member.realname.Text = "Alice"
             Assert.Equal("电话号码不能为空.", AnswerMessage(Sub() member.Button1.PerformClick()))
@@ -71,20 +77,24 @@ Public Class MenuAndMemberTests
     End Sub
 
     <Fact>
-    Public Sub MemberFormUpdatesTheRowWithItsStoredValuesAndCloses()
+    Public Sub MemberFormShowsTheStoredRowAndUpdatesItWithTheEditsAndCloses()
         Dim frm = MainWindowTests.StartMainWindow()
         Try
-            welvidor.OleDbHelper.ExecuteNonQuery(CommandType.Text, "update ch3_bcloth3 set isMember = 0 where id = 3", Nothing)
+            welvidor.OleDbHelper.ExecuteNonQuery(CommandType.Text, "update ch3_bcloth3 set isMember = 0, email = null where id = 3", Nothing)
             Dim before = MemberRow(3)
             WithInputs(New String() {"update", "3"}, Sub() frm.VIP会员ToolStripMenuItem.PerformClick())
             Dim member = Hosted(Of welvidor.uc_memberAdd)()
             Dim host = member.FindForm()
+            Assert.Equal(New String() {before("realname"), before("handphone"), ""}, New String() {member.realname.Text, member.phone.Text, member.email.Text})
+            member.realname.Text = ""
+            Assert.Equal("VIP名称不能为空.", AnswerMessage(Sub() member.Button1.PerformClick()))
+            member.realname.Text = "Carol"
             Assert.Equal(New String() {"成功更新VIP客户."}, AnswerMessages(Sub() member.Button1.PerformClick()))
             Assert.True(host.IsDisposed)
             Dim after = MemberRow(3)
             Assert.Equal(1, after("isMember"))
-            Assert.Equal(before("realname"), after("realname"))
-            Assert.Equal(before("realname"), member.realname.Text)
+            Assert.Equal("Carol", after("realname"))
+            Assert.Equal(before("handphone"), after("handphone"))
         Finally
             frm.Dispose()
         End Try

@@ -22,6 +22,12 @@ Public Class PropertyPanelTests
             Raise(picker.txt_color, "OnLeave")
             Assert.Equal(New String() {"#FF0000/1", Color.FromArgb(0, 128, 0).ToArgb & "/0"}, changes)
             Assert.Equal(Color.FromArgb(0, 128, 0).ToArgb, picker.selected_color.ToArgb)
+            'Text that is not a whole colour leaves the colour as it was
+            For Each text As String In New String() {"#zz", "red", "rgb(1,2)", "rgb(300,0,0)"}
+                picker.txt_color.Text = text
+                Raise(picker.txt_color, "OnLeave")
+            Next
+            Assert.Equal(Color.FromArgb(0, 128, 0).ToArgb, picker.selected_color.ToArgb)
             Assert.Equal(2, values)
         Finally
             frm.Dispose()
@@ -50,6 +56,7 @@ Public Class PropertyPanelTests
             Dim tab = Panel(frm, frm.Uc_property1._slidingDoorTab)._propertyTab1
             Dim present = CType(tab.Controls.Find("is_html_tab", True).Single, CheckBox)
             Dim margin = CType(tab.Controls.Find("is_html_tab_content_margin_left", True).Single, NumericUpDown)
+            Assert.Equal(320D, tab.is_html_tab_captions_total_width.Value)
             Raise(tab, "OnEnter")
             tab.is_html_tab_caption_width.Value = 60
             margin.Value = 12
@@ -78,12 +85,14 @@ Public Class PropertyPanelTests
             player.is_swf_files.Text = "a.jpg|b.jpg"
             Raise(player.is_swf_files, "OnLostFocus")
             player.is_swf_switch_color.color = "#00FF00"
+            player.is_swf_switch_content_type.SelectedIndex = 1
             Dim doc As New Xml.XmlDocument
             doc.Load(file)
             Assert.Equal("bcastr4", doc.DocumentElement.Name)
             Assert.Equal("a.jpg|b.jpg", doc.DocumentElement("is_swf_files").InnerText)
             Assert.Equal("#00FF00", doc.DocumentElement("is_swf_switch_color").InnerText)
-            Assert.Equal(5, doc.DocumentElement.ChildNodes.Count)
+            Assert.Equal(player.is_swf_switch_content_type.Text, doc.DocumentElement("is_swf_switch_content_type").InnerText)
+            Assert.Equal(6, doc.DocumentElement.ChildNodes.Count)
         Finally
             frm.Dispose()
         End Try
@@ -122,8 +131,12 @@ Public Class PropertyPanelTests
             server.Button1.PerformClick()
             Assert.Equal(New Object() {"点击：a.aspx", "点击：b.aspx", "点击：a.aspx"}, server.action_click.Items.Cast(Of Object).ToArray)
             server.action_click.SelectedIndex = 1
+            server.Button30.PerformClick()
+            Assert.Equal(New Object() {"点击：b.aspx", "点击：a.aspx", "点击：a.aspx"}, server.action_click.Items.Cast(Of Object).ToArray)
+            Assert.Equal(0, server.action_click.SelectedIndex)
+            server.action_click.SelectedIndex = 1
             server.Button29.PerformClick()
-            Assert.Equal(New Object() {"点击：a.aspx", "点击：a.aspx"}, server.action_click.Items.Cast(Of Object).ToArray)
+            Assert.Equal(New Object() {"点击：b.aspx", "点击：a.aspx"}, server.action_click.Items.Cast(Of Object).ToArray)
             server.Button28.PerformClick()
             Assert.Empty(server.action_click.Items)
         Finally

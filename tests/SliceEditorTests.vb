@@ -162,6 +162,10 @@ Public Class SliceEditorTests
             Assert.False(layers.Visible)
             frm.图层ToolStripMenuItem.PerformClick()
             Assert.Equal(New Size(500, 300), layers.Size)
+            'Only a close by the user is turned into hiding; an exit of the program closes it
+            Dim exiting As New FormClosingEventArgs(CloseReason.ApplicationExitCall, False)
+            GetType(Form).GetMethod("OnFormClosing", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(layers, New Object() {exiting})
+            Assert.False(exiting.Cancel)
             layers.Hide()
         Finally
             frm.Dispose()

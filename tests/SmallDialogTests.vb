@@ -63,4 +63,20 @@ Public Class SmallDialogTests
             frm.Dispose()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub DisposedDialogsAndControlsAreReleased()
+        For Each c As Control In New Control() {New welvidor.dlg_out_set1, New welvidor.dlg_seek_replace, New welvidor.bcastr3, New welvidor.CutControl}
+            c.Dispose()
+            Assert.True(c.IsDisposed, c.GetType.Name)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub DesignedDialogsShowTheirGroupsAndButtonsInside()
+        Using effects As New welvidor.dlg_Special_effects_组合框, codes As New welvidor.dlg_code_select_from_ds
+            Assert.Same(effects, effects.GroupBox1.Parent)
+            Assert.True(codes.TableLayoutPanel1.Right <= codes.ClientSize.Width)
+        End Using
+    End Sub
 End Class
