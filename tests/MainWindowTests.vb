@@ -4,6 +4,9 @@ Imports 关联自动切片生成DivCss软件数据库版
 Public Class MainWindowTests
     ''' <summary>The main window as the program's start creates it (My.Application's OnCreateMainForm).</summary>
     Friend Shared Function StartMainWindow() As mainfrm
+        'The fonts of earlier windows are finalized here, not on the finalizer thread while this window lays out text
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
         Dim app As New welvidor.My.MyApplication()
         app.GetType().GetMethod("OnCreateMainForm", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(app, Nothing)
         Dim frm As mainfrm = app.GetType().GetProperty("MainForm", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(app)
