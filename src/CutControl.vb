@@ -1,373 +1,243 @@
-<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Imports System.Data.SqlClient
+Imports System.Drawing.Imaging
+Imports System.Drawing.Drawing2D
+
+Public Delegate Sub _update_panel_propertyEventHandler()
+Public Delegate Sub _update_cut_sizeEventHandler()
+Public Delegate Sub _update_cut_moveEventHandler()
+Public Delegate Sub _import_picEventHandler()
+Public Delegate Sub _add_cutEventHandler()
+Public Delegate Sub _select_cutEventHandler()
+Public Delegate Sub _del_cutEventHandler()
+
 Partial Public Class CutControl
     Inherits System.Windows.Forms.UserControl
 
-    'Windows 窗体设计器所必需的
-    Private _components As System.ComponentModel.IContainer
+    ''' <summary>
+    ''' Each event reaches only the handlers the host has subscribed. RaiseEvent with no
+    ''' subscribers does nothing, so the control also runs with no host listening. The delegate
+    ''' types fix each event's argument list.
+    ''' </summary>
+    Public Event _update_panel_property As _update_panel_propertyEventHandler
+    Public Event _update_cut_size As _update_cut_sizeEventHandler
+    Public Event _update_cut_move As _update_cut_moveEventHandler
+    Public Event _import_pic As _import_picEventHandler
+    Public Event _add_cut As _add_cutEventHandler
+    Public Event _select_cut As _select_cutEventHandler
+    Public Event _del_cut As _del_cutEventHandler
+
+#Region "功能开关"
+    ''' <summary>
+    ''' These initializers run when the control is constructed. Values the host sets afterwards,
+    ''' in its designer or code, override these defaults.
+    ''' </summary>
+    Public Property show_help_line As Boolean = True
+    Public Property is_dlg As Boolean = True
+
+    Public Property is_in_selected As Boolean = True
 
     ''' <summary>
-    ''' Fields declared WithEvents keep their Handles-clause handlers across reassignment: assigning
-    ''' a new instance moves the handlers to it, and assigning Nothing removes them. For Timer1, a
-    ''' Windows Forms Timer raises Tick on the UI thread and only while Enabled is True; it starts
-    ''' disabled with a 100 ms Interval.
+    ''' These have no initializer, so both start at 0 until set. Code that scales or divides by
+    ''' view_percent must not assume it is nonzero.
     ''' </summary>
-    Friend WithEvents Timer1 As System.Windows.Forms.Timer
-    Friend WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer
-    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
-    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
-    ''' <summary>
-    ''' A ToolStripDropDownButton opens its drop-down on any click and has no separate button
-    ''' action. The same applies to stb_tmd.
-    ''' </summary>
-    Friend WithEvents stb_bl As System.Windows.Forms.ToolStripDropDownButton
-    Friend WithEvents stb_tmd As System.Windows.Forms.ToolStripDropDownButton
-    ''' <summary>
-    ''' The order of these declarations does not decide the order of items in a drop-down. That
-    ''' order comes from the order they are added to its Items collection.
-    ''' </summary>
-    Friend WithEvents stb_tmd10 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents stb_tmd20 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents stb_tmd30 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents stb_tmd40 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents stb_tmd50 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents stb_tmd60 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents stb_tmd70 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents stb_tmd80 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents stb_tmd90 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents stb_tmd5 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents stb_tmd2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents stb_tmd1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents stb_tmd100 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents stb_bl1000 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents stb_bl900 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents stb_bl800 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents stb_bl700 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents stb_bl600 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents stb_bl500 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents stb_bl400 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents stb_bl300 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents stb_bl200 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents stb_bl100 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
-    Friend WithEvents stb_bl90 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents stb_bl80 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents stb_bl70 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents stb_bl60 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents stb_bl50 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents stb_bl40 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents stb_bl30 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents stb_bl20 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents stb_bl10 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents stb_bl5 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents stb_bl2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
-    ''' <summary>
-    ''' A standalone scroll bar scrolls nothing by itself. Its Value only takes effect where code
-    ''' moves or redraws PictureBox1 from it.
-    ''' </summary>
-    Friend WithEvents VScrollBar1 As System.Windows.Forms.VScrollBar
-    Friend WithEvents HScrollBar1 As System.Windows.Forms.HScrollBar
-    Friend WithEvents SplitContainer2 As System.Windows.Forms.SplitContainer
-    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
-    ''' <summary>
-    ''' ToolStripButton has no radio grouping. Checking one of tsb_select, tsb_div, tsb_ul, tsb_li
-    ''' or tsb_move does not uncheck the others unless code does it.
-    ''' </summary>
-    Friend WithEvents tsb_select As System.Windows.Forms.ToolStripButton
-    Friend WithEvents tsb_div As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton3 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton4 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton5 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton6 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents tsb_ul As System.Windows.Forms.ToolStripButton
-    Friend WithEvents tsb_li As System.Windows.Forms.ToolStripButton
-    Friend WithEvents tsb_move As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ContextMenuStrip_toolbar As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents 显示文本ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents 隐藏文本ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripContainer1 As System.Windows.Forms.ToolStripContainer
-    Friend WithEvents ToolStrip2 As System.Windows.Forms.ToolStrip
-    Friend WithEvents ToolStripButton左对齐 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton垂直居中对齐 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton右对齐 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton上对齐 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolStripButton水平居中对齐 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton下对齐 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolStripButton宽度一致 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton高度一致 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton完全相同 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolStripButton垂直间距相同 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton水平间距相同 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ContextMenuStrip切片 As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents 锁定ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents 转换ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents 转换为DIVToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents 转换为ULToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents 转换为LIToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents 转换为SPANToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents 转换为FROMToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    ''' <summary>
-    ''' Despite its MenuItem name this is a ToolStripSeparator, so it has no Checked state and no
-    ''' drop-down items.
-    ''' </summary>
-    Friend WithEvents ToolStripMenuItem16 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents 背景ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents 横向重复背景ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents 纵向重复背景ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents 图片ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    ''' <summary>
-    ''' This is also a ToolStripSeparator, despite its MenuItem name.
-    ''' </summary>
-    Friend WithEvents ToolStripMenuItem12 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents 插入ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents 插入图片ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents 插入FLASH动画ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents 模板ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ContentToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents TitleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem25 As System.Windows.Forms.ToolStripMenuItem
-    ''' <summary>
-    ''' This is also a ToolStripSeparator, despite its MenuItem name.
-    ''' </summary>
-    Friend WithEvents ToolStripMenuItem20 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents 导出ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents 导出并编辑ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents 删除ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    ''' <summary>
-    ''' This is also a ToolStripSeparator, despite its MenuItem name.
-    ''' </summary>
-    Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents 包含文件ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    ''' <summary>
-    ''' This is also a ToolStripSeparator, despite its MenuItem name.
-    ''' </summary>
-    Friend WithEvents ToolStripMenuItem22 As System.Windows.Forms.ToolStripSeparator
-    ''' <summary>
-    ''' Unlike its neighbours this item has no ToolStripMenuItem suffix, but it is still a
-    ''' ToolStripMenuItem.
-    ''' </summary>
-    Friend WithEvents 缩放效果图和设计区 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents 自动规划当前切片ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents 文字识别ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents 自动划分纵向小栏目ToolStripMenuItem27 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents 自动划分横向小栏目ToolStripMenuItem28 As System.Windows.Forms.ToolStripMenuItem
-    ''' <summary>
-    ''' This is also a ToolStripSeparator, despite its MenuItem name.
-    ''' </summary>
-    Friend WithEvents ToolStripMenuItem26 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents 复制滑动门ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents 粘贴滑动门ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ts_show As System.Windows.Forms.ToolStrip
-    Friend WithEvents ts_show_word As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton7 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton8 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton9 As System.Windows.Forms.ToolStripButton
-    ''' <summary>
-    ''' On a ToolStripSplitButton, a click on the button part raises ButtonClick while the arrow
-    ''' only opens the drop-down. Handle ButtonClick for the direct action.
-    ''' </summary>
-    Friend WithEvents ZoomSplitButton As System.Windows.Forms.ToolStripSplitButton
-    Friend WithEvents ToolStripSplitButton1 As System.Windows.Forms.ToolStripSplitButton
-    Friend WithEvents ToolStripButton2 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ZoomMenuItem100 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ZoomMenuItem90 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ZoomMenuItem80 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ZoomMenuItem70 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ZoomMenuItem60 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ZoomMenuItem50 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ZoomMenuItem40 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ZoomMenuItem30 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ZoomMenuItem20 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ZoomMenuItem10 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ZoomMenuItem5 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ZoomMenuItem2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ZoomMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    ''' <summary>
-    ''' Despite the tsb_ prefix this is a ToolStripTextBox, not a ToolStripButton. Its value is read
-    ''' from Text and it has no Checked state.
-    ''' </summary>
-    Friend WithEvents tsb_pic_file As System.Windows.Forms.ToolStripTextBox
+    Public Property view_percent As Integer
+    Public Property transparency As Integer
 
     ''' <summary>
-    ''' 鼠标点下标志
+    ''' This also defaults to True, so it stays on unless the host turns it off.
     ''' </summary>
-    ''' <remarks></remarks>
-    Private _isSelecting As Boolean
-    ''' <summary>
-    ''' 点下鼠标的开始点
-    ''' </summary>
-    ''' <remarks></remarks>
-    Public StartPoint As Point
-    ''' <summary>
-    ''' 点下鼠标的结束点
-    ''' </summary>
-    ''' <remarks></remarks>
-    Public EndPoint As Point
-    ''' <summary>
-    ''' 鼠标当前点
-    ''' </summary>
-    ''' <remarks></remarks>
-    Public now_p As Point
+    Public Property AutoAlign As Boolean = True
 
-    ''' <summary>
-    ''' 鼠标点下时当前x
-    ''' </summary>
-    ''' <remarks></remarks>
-    Public _cursorX As Integer
-    ''' <summary>
-    ''' 鼠标点下时当前y
-    ''' </summary>
-    ''' <remarks></remarks>
-    Public _cursorY As Integer
+    Public Property BackColor_edit As Color
+    Public Property border_color As Color
+    Public Property is_show_layout As Boolean
+    Public Property currentSel_cutbox As cutbox
+    Public Property currentSel_comp As Object
+    Public Property currentSel_cutbox_after_adjust As Object
+    Public Property currentSel_cutbox_before_adjust As Object
+    Public Property currentSel_cutbox_before_delta As Object
+#End Region
 
+    Public Sub check_picturebox(ByVal e As System.Windows.Forms.MouseEventArgs)
 
-    ''' <summary>
-    ''' 鼠标点下时的旧x
-    ''' </summary>
-    ''' <remarks></remarks>
-    Public _old_x As Integer
-    ''' <summary>
-    ''' 鼠标点下时的旧y
-    ''' </summary>
-    ''' <remarks></remarks>
-    Public _old_y As Integer
-    ''' <summary>
-    ''' 漫游图片
-    ''' </summary>
-    ''' <remarks></remarks>
-    Public pic_image As Image
-
-    ''' <summary>
-    ''' 寻找切片的取点
-    ''' </summary>
-    ''' <remarks></remarks>
-    Public _find_point As Rectangle
-    Public _find_x As Boolean
-    Public _find_y As Boolean
-    Public _find_direct_x As Integer
-    Public _find_direct_y As Integer
-    ''' <summary>
-    ''' 是否显示切片
-    ''' </summary>
-    ''' <remarks></remarks>
-    Public _is_show_cut As Boolean
-    ''' <summary>
-    ''' 是否显示切片的背景
-    ''' </summary>
-    ''' <remarks></remarks>
-    Public _is_show_cut_bg As Boolean
-    ''' <summary>
-    ''' 是否显示切片的图片
-    ''' </summary>
-    ''' <remarks></remarks>
-    Public _is_show_cut_img As Boolean
-    ''' <summary>
-    ''' 是否显示切片的数据区
-    ''' </summary>
-    ''' <remarks></remarks>
-    Public _is_show_cut_data_table As Boolean
-    ''' <summary>
-    ''' 是否显示切片的控件
-    ''' </summary>
-    ''' <remarks></remarks>
-    Public _is_show_cut_control As Boolean
-    ''' <summary>
-    ''' 是否显示切片的字段
-    ''' </summary>
-    ''' <remarks></remarks>
-    Public _is_show_cut_field As Boolean
-    ''' <summary>
-    ''' 是否显示排序描述
-    ''' </summary>
-    ''' <remarks></remarks>
-    Public _is_show_tab_item As Boolean
-    ''' <summary>
-    ''' 更改标题描述
-    ''' </summary>
-    ''' <remarks></remarks>
-    Public _is_html_tab_item_caption As String
-    ''' <summary>
-    ''' 导航父层
-    ''' </summary>
-    ''' <remarks></remarks>
-    Public _is_html_tab_item_father As String
-    ''' <summary>
-    ''' This starts False, like every Boolean field here. Integer fields start at 0 and String
-    ''' fields start at Nothing, not an empty string, so calling members such as Length on them
-    ''' throws until they are assigned.
-    ''' </summary>
-    Private _isResizing As Boolean
-    ''' <summary>
-    ''' 标记文件名，如果出现则标题就显示文件名，不显示XXXX文章
-    ''' </summary>
-    ''' <remarks></remarks>
-    Public _file_name As Boolean
-    ''' <summary>
-    ''' 当前添加的切片名字
-    ''' </summary>
-    ''' <remarks></remarks>
-    Public _add_cut_ids As String
-    ''' <summary>
-    ''' 当前选择的切片
-    ''' </summary>
-    ''' <remarks></remarks>
-    Public _select_cut_name As String
-
-    Private _isDragging As Boolean
-    Private _dragOffsetX As Integer
-    Private _dragOffsetY As Integer
-    Private _isMoving As Boolean
-    ''' <summary>
-    ''' This starts as Nothing, so readers must check for Nothing first. Once the row is deleted
-    ''' from its DataTable, reading its current column values throws, so check RowState before use.
-    ''' </summary>
-    Private _selectedRow As System.Data.DataRow
-
-    Public Sub New()
-        InitializeComponent()
-        Me.view_percent = 100
     End Sub
 
-    <System.Diagnostics.DebuggerNonUserCode()> _
-    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        Try
-            If disposing AndAlso _components IsNot Nothing Then
-                _components.Dispose()
+    Public Sub check_border(ByVal x As Integer, ByVal y As Integer)
+    End Sub
+    Private Sub HandleKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    End Sub
+    Private Sub HandleKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+
+    End Sub
+    Private Sub HandleKeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    End Sub
+    Private Sub HandleScroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs)
+    End Sub
+    Private Sub HandlePreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+
+    End Sub
+    Private Sub HandlePreviewKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+
+    End Sub
+    Private Sub HandlePreviewKeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    End Sub
+    Private Sub HandlePreviewScroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs)
+    End Sub
+    Private Sub HandleResize(ByVal sender As Object, ByVal e As System.EventArgs)
+    End Sub
+    '方向键不移焦点，留给画布的 KeyDown 移动切片
+    Protected Overrides Function IsInputKey(ByVal keyData As Keys) As Boolean
+        Return (keyData >= Keys.Left And keyData <= Keys.Down) OrElse MyBase.IsInputKey(keyData)
+    End Function
+    Private Sub HandleMouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseDown
+        Me.Select()
+        StartPoint = image_point(e)
+        Dim id As String = select_cut(Me, StartPoint, is_dlg)
+        If id = "" Then
+            _isSelecting = e.Button = MouseButtons.Left
+            _selected_rows.Clear()
+        Else
+            Dim row As DataRow = power.dt.Select("id = " & id)(0)
+            If Control.ModifierKeys <> Keys.Shift And Not _selected_rows.Contains(row) Then _selected_rows.Clear()
+            If Not _selected_rows.Contains(row) Then _selected_rows.Add(row)
+            _selectedRow = row
+            currentSel_cutbox = New cutbox(row)
+            _isMoving = e.Button = MouseButtons.Left
+            RaiseEvent _select_cut()
+        End If
+        PictureBox1.Invalidate()
+
+    End Sub
+    Private Sub HandleMouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseUp
+        EndPoint = image_point(e)
+        If _isSelecting Then
+            '拖出的矩形成为新切片
+            _isSelecting = False
+            Dim r As Rectangle = Rectangle.FromLTRB(Math.Min(StartPoint.X, EndPoint.X), Math.Min(StartPoint.Y, EndPoint.Y), Math.Max(StartPoint.X, EndPoint.X), Math.Max(StartPoint.Y, EndPoint.Y))
+            If r.Width > 2 And r.Height > 2 Then
+                _selectedRow = power.dt.Select("id = " & power.add(Me, r.X, r.Y, r.Width, r.Height, "", "", ""))(0)
+                _selected_rows.Add(_selectedRow)
+                currentSel_cutbox = New cutbox(_selectedRow)
+                RaiseEvent _add_cut()
+                RaiseEvent _select_cut()
             End If
-        Finally
-            MyBase.Dispose(disposing)
-        End Try
+        ElseIf _isMoving Then
+            _isMoving = False
+            mouse_move_cute(sender, e, True, StartPoint, EndPoint)
+        End If
+        PictureBox1.Invalidate()
+    End Sub
+    Private Sub HandleMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    End Sub
+    ''' <summary>
+    ''' p1 and p2 are structures passed ByVal, so changes to them inside this method never reach
+    ''' the caller.
+    ''' </summary>
+    Public Sub mouse_move_cute(ByVal sender As System.Object, ByVal e As System.EventArgs, ByVal flag As Boolean, ByVal p1 As System.Drawing.Point, ByVal p2 As System.Drawing.Point)
+        '选中的切片从 p1 移到 p2，锁定的不动
+        If flag And p1 <> p2 Then move_selected(p2.X - p1.X, p2.Y - p1.Y)
     End Sub
 
-    '注意: 以下过程是 Windows 窗体设计器所必需的
-    '可以使用 Windows 窗体设计器修改它。
-    '不要使用代码编辑器修改它。
-    <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponent()
-        Me.PictureBox1 = New System.Windows.Forms.PictureBox
-        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.SuspendLayout()
-        '
-        'PictureBox1
-        '
-        Me.PictureBox1.Location = New System.Drawing.Point(0, 0)
-        Me.PictureBox1.Name = "PictureBox1"
-        Me.PictureBox1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
-        Me.PictureBox1.TabStop = False
-        '
-        'CutControl
-        '
-        Me.AutoScroll = True
-        Me.BackColor = System.Drawing.Color.White
-        Me.Controls.Add(Me.PictureBox1)
-        Me.Name = "CutControl"
-        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.ResumeLayout(False)
+#Region "切片"
+    Private ReadOnly _selected_rows As New List(Of DataRow)
+
+    Private Function image_point(ByVal e As MouseEventArgs) As Point
+        Return New Point(e.X * 100 \ view_percent, e.Y * 100 \ view_percent)
+    End Function
+
+    Private Sub move_selected(ByVal dx As Integer, ByVal dy As Integer)
+        For Each row As DataRow In _selected_rows
+            If Not row("lock") Then
+                row("x") += dx
+                row("y") += dy
+            End If
+        Next
+        RaiseEvent _update_cut_move()
+        PictureBox1.Invalidate()
     End Sub
 
+    Private Sub PictureBox1_Paint(ByVal sender As Object, ByVal e As PaintEventArgs) Handles PictureBox1.Paint
+        For Each row As DataRow In power.dt.Rows
+            Dim r As New Rectangle(row("x") * view_percent \ 100, row("y") * view_percent \ 100, row("w") * view_percent \ 100, row("h") * view_percent \ 100)
+            e.Graphics.DrawRectangle(If(_selected_rows.Contains(row), Pens.Red, If(row("lock"), Pens.Gray, Pens.Blue)), r)
+            e.Graphics.DrawString(row("name"), Me.Font, Brushes.Blue, r.Location)
+        Next
+    End Sub
+
+    Public Sub moveleft()
+        move_selected(-1, 0)
+    End Sub
+
+    Public Sub moveright()
+        move_selected(1, 0)
+    End Sub
+
+    Public Sub moveup()
+        move_selected(0, -1)
+    End Sub
+
+    Public Sub movedown()
+        move_selected(0, 1)
+    End Sub
+
+    Public Sub lock_slice()
+        For Each row As DataRow In _selected_rows
+            row("lock") = True
+        Next
+        PictureBox1.Invalidate()
+    End Sub
+
+    Public Sub Delete_slice()
+        If _selected_rows.Count = 0 Then Exit Sub
+        For Each row As DataRow In _selected_rows
+            power.dt.Rows.Remove(row)
+        Next
+        _selected_rows.Clear()
+        _selectedRow = Nothing
+        currentSel_cutbox = Nothing
+        RaiseEvent _del_cut()
+        PictureBox1.Invalidate()
+    End Sub
+
+    '选中切片的图片导出到效果图所在文件夹，is_Export 为 1 时用图片编辑软件打开
+    Public Sub export_slice()
+        If _selectedRow Is Nothing Then Exit Sub
+        Dim file As String = out_pic(_selectedRow, pic_image, IO.Path.GetDirectoryName(power.pic_file), _selectedRow("name") & ".png")
+        If currentSel_cutbox.is_Export = 1 Then picEdit(file)
+    End Sub
+
+    '在 100% 与 50% 之间缩放效果图和切片
+    Public Sub zoom_picture_and_design()
+        view_percent = If(view_percent = 100, 50, 100)
+        If pic_image IsNot Nothing Then
+            PictureBox1.SizeMode = PictureBoxSizeMode.StretchImage
+            PictureBox1.Size = New Size(pic_image.Width * view_percent \ 100, pic_image.Height * view_percent \ 100)
+        End If
+        PictureBox1.Invalidate()
+    End Sub
+
+    '识别选中切片中的文字，作为切片的文本
+    Public Sub slice_OCR()
+        If _selectedRow Is Nothing Then Exit Sub
+        Using part As New Bitmap(CStr(out_pic(_selectedRow, pic_image, IO.Path.GetTempPath(), "welvidor_ocr.png")))
+            _selectedRow("text") = New pic_Distinguish().word_ocr(part)
+        End Using
+    End Sub
+
+    Public Function _selected_allcut() As String
+        Return String.Join(",", _selected_rows.Select(Function(r) r("name") & "(" & r("id") & ")"))
+    End Function
+
+    Public ReadOnly Property _selected_names As String
+        Get
+            Return String.Join(",", _selected_rows.Select(Function(r) r("name").ToString))
+        End Get
+    End Property
+
+    Public ReadOnly Property _selected_ids As String
+        Get
+            Return String.Join(",", _selected_rows.Select(Function(r) r("id").ToString))
+        End Get
+    End Property
+#End Region
 End Class
