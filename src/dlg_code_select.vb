@@ -8,24 +8,18 @@ Public Class dlg_code_select
     Public selectValue As String
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Dim rowindex As Integer
         ' Moving past either end stays on the first or last row, because the binding manager
         ' clamps Position to the row range.
-        rowindex = cm.Position
-        cm.Position = rowindex + 1
+        cm.Position += 1
 
     End Sub
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Dim rowindex As Integer
-        rowindex = cm.Position
-        cm.Position = rowindex + 1
+        cm.Position += 1
 
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim rowindex As Integer
-        rowindex = cm.Position
-        cm.Position = rowindex - 1
+        cm.Position -= 1
 
     End Sub
 

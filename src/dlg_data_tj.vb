@@ -41,7 +41,7 @@ Public Class dlg_data_tj
 
             Me.DataGrid3.DataSource = ds_select.Tables(0)
             ' For example, table "orders" gives the caption "orders 数据表".
-            Me.DataGrid3.CaptionText = "" & data_table.Text & " 数据表"
+            Me.DataGrid3.CaptionText = data_table.Text & " 数据表"
             br_hs = Me.BindingContext(ds_select.Tables(0))
             ' Once this style applies, the grid shows only the columns added to it, so just "id"
             ' appears.

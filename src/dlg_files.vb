@@ -16,12 +16,10 @@ Public Class dlg_files
 
     Function Query(ByVal sql As String, ByVal tableName As String) As DataTable
         If constr.Instance.db = "mysql" Then
-            Dim result As DataTable = helperMySQL.GetDataTable(sql, tableName)
-            Return result
+            Return helperMySQL.GetDataTable(sql, tableName)
         ElseIf constr.Instance.db = "oracle" Then
             ' On Oracle the result table is always named excel_sele, whatever tableName is passed.
-            Dim result As DataTable = helperOracle.GetDataTable(sql, "excel_sele")
-            Return result
+            Return helperOracle.GetDataTable(sql, "excel_sele")
         Else
             ' Any db value other than mysql or oracle ends the whole process here, so callers
             ' never get a result back.
@@ -147,7 +145,6 @@ Public Class dlg_files
                 Next
             End If
         End If
-        filename = Nothing
     End Sub
 
     Private Sub Form4_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs)

@@ -14,11 +14,11 @@ Public Class dlg_js_action
         ' The number is appended to the function name, so a result of 3 produces "function
         ' tankuang3(){".
         Dim XZSL As Integer = Cobra.Research.ChinaLoveYSHZS(action_click.SelectedItem.ToString)
-        Dim text1 As String = ""
+        Dim script As String = ""
         ' Each snippet line ends with vbCrLf, so pasted text keeps Windows line breaks.
-        text1 += "<script language=""javascript"">" & "" & vbCrLf
-        text1 += "function tankuang" & XZSL & "(){" & vbCrLf
-        Cobra.Research.CopyStringToClipboard(text1)
+        script += "<script language=""javascript"">" & vbCrLf
+        script += "function tankuang" & XZSL & "(){" & vbCrLf
+        Cobra.Research.CopyStringToClipboard(script)
 
     End Sub
     ''' <summary>
@@ -26,20 +26,19 @@ Public Class dlg_js_action
     ''' value. Keep the two in step.
     ''' </summary>
     Private Sub 隐藏层_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 隐藏层.Click
-        Dim text1 As String = ""
-        ' Conversion 0 is VbStrConv.None, so the element id is inserted exactly as typed.
-        text1 += "BoxNumber=document.getElementById(""" & StrConv(CTZQX.Text, 0) & """);" & vbTab & vbCrLf
+        Dim script As String = ""
+        script += "BoxNumber=document.getElementById(""" & StrConv(CTZQX.Text, VbStrConv.None) & """);" & vbTab & vbCrLf
         ' "hidden" makes the element invisible but it still takes up its space in the page layout.
-        text1 += "BoxNumber.style.visibility = ""hidden"";" & vbTab & vbCrLf
-        Cobra.Research.CopyStringToClipboard(text1)
+        script += "BoxNumber.style.visibility = ""hidden"";" & vbTab & vbCrLf
+        Cobra.Research.CopyStringToClipboard(script)
     End Sub
 
     Private Sub 显示层_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 显示层.Click
-        Dim text1 As String = ""
-        text1 += "BoxNumber=document.getElementById(""" & StrConv(CTZQX.Text, 0) & """);" & vbTab & vbCrLf
+        Dim script As String = ""
+        script += "BoxNumber=document.getElementById(""" & StrConv(CTZQX.Text, VbStrConv.None) & """);" & vbTab & vbCrLf
         ' "visible" restores an element hidden by the snippet above, found by the same id.
-        text1 += "BoxNumber.style.visibility = ""visible"";" & vbTab & vbCrLf
-        Cobra.Research.CopyStringToClipboard(text1)
+        script += "BoxNumber.style.visibility = ""visible"";" & vbTab & vbCrLf
+        Cobra.Research.CopyStringToClipboard(script)
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -83,32 +82,32 @@ Public Class dlg_js_action
     End Sub
 
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
-        Dim text1 As String = ""
+        Dim script As String = ""
         ' confirm returns true only when OK is pressed. The brace is left open for the delete code
         ' pasted after it.
-        text1 += "if  (confirm(""你确定要删除该文件吗？""))" & " " & "{" & vbCrLf
-        Cobra.Research.CopyStringToClipboard(text1)
+        script += "if  (confirm(""你确定要删除该文件吗？"")) {" & vbCrLf
+        Cobra.Research.CopyStringToClipboard(script)
     End Sub
 
     Private Sub Button35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button35.Click
-        Dim text1 As String = ""
-        text1 += "alert(000);" & vbCrLf
-        Cobra.Research.CopyStringToClipboard(text1)
+        Dim script As String = ""
+        script += "alert(000);" & vbCrLf
+        Cobra.Research.CopyStringToClipboard(script)
     End Sub
 
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
-        Dim text1 As String = ""
-        Cobra.Research.CopyStringToClipboard(text1)
+        Dim script As String = ""
+        Cobra.Research.CopyStringToClipboard(script)
     End Sub
 
     Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
-        Dim text1 As String = ""
-        Cobra.Research.CopyStringToClipboard(text1)
+        Dim script As String = ""
+        Cobra.Research.CopyStringToClipboard(script)
     End Sub
 
     Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
-        Dim text1 As String = ""
-        Cobra.Research.CopyStringToClipboard(text1)
+        Dim script As String = ""
+        Cobra.Research.CopyStringToClipboard(script)
     End Sub
 
     Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click

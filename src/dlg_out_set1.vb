@@ -8,7 +8,7 @@ Public Class dlg_out_set1
         If Me.FolderBrowserDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK OrElse Me.FolderBrowserDialog1.SelectedPath = "" Then
         Else
             ' The trailing backslash is added so that later paths can be appended directly.
-            Me.txt_code_path.Text = Me.FolderBrowserDialog1.SelectedPath & ("\")
+            Me.txt_code_path.Text = Me.FolderBrowserDialog1.SelectedPath & "\"
             ' Choosing the code folder also overwrites any site path set with Button8. For
             ' example, picking C:\proj gives C:\proj\ here and C:\proj\image\css\ for the site
             ' path.
@@ -21,7 +21,7 @@ Public Class dlg_out_set1
         Me.FolderBrowserDialog1.Description = "选择css和图片的生成文件夹"
         If Me.FolderBrowserDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK OrElse Me.FolderBrowserDialog1.SelectedPath = "" Then
         Else
-            Me.txt_site_path.Text = Me.FolderBrowserDialog1.SelectedPath & ("\")
+            Me.txt_site_path.Text = Me.FolderBrowserDialog1.SelectedPath & "\"
         End If
     End Sub
 
@@ -50,7 +50,7 @@ Public Class dlg_out_set1
         Me.FolderBrowserDialog1.Description = "生成文件到指定位置"
         If Me.FolderBrowserDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK OrElse Me.FolderBrowserDialog1.SelectedPath = "" Then
         Else
-            Me.txt_copy_path.Text = Me.FolderBrowserDialog1.SelectedPath & ("\")
+            Me.txt_copy_path.Text = Me.FolderBrowserDialog1.SelectedPath & "\"
 
         End If
     End Sub

@@ -32,10 +32,8 @@ Public Class dlg_table
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         MsgBox(dt.Rows.Count)
-        Dim rn As Integer
-        rn = dt.Rows.Count()
         ' With 5 rows, this selects position 4, the last row.
-        bmg.Position = rn - 1
+        bmg.Position = dt.Rows.Count - 1
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -89,7 +87,7 @@ Public Class dlg_table
         ' Fill opens and closes the connection itself.
         dt = New DataTable()
         dataAdapter.Fill(dt)
-        Return (dt)
+        Return dt
     End Function
 
     Private Sub tgb(ByVal sender As Object, ByVal e As System.EventArgs)

@@ -53,9 +53,7 @@ Public Class pic_Distinguish
     ''' The text read in the bitmap.
     ''' </summary>
     Public Function word_ocr(ByVal big_bitmap As Bitmap) As String
-        Dim reval As String = OcrReader.Read(big_bitmap)
-
-        Return reval
+        Return OcrReader.Read(big_bitmap)
     End Function
 
     ''' <summary>

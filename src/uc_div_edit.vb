@@ -73,10 +73,10 @@ Public Class uc_div_edit
     End Sub
     Private Sub uc_div_edit_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Ctl_cut1.KeyDown
         '处理上下左右移动
-        If e.KeyValue = 37 Then Me.Ctl_cut1.moveleft()
-        If e.KeyValue = 39 Then Me.Ctl_cut1.moveright()
-        If e.KeyValue = 38 Then Me.Ctl_cut1.moveup()
-        If e.KeyValue = 40 Then Me.Ctl_cut1.movedown()
+        If e.KeyValue = Keys.Left Then Me.Ctl_cut1.moveleft()
+        If e.KeyValue = Keys.Right Then Me.Ctl_cut1.moveright()
+        If e.KeyValue = Keys.Up Then Me.Ctl_cut1.moveup()
+        If e.KeyValue = Keys.Down Then Me.Ctl_cut1.movedown()
 
     End Sub
     Private Sub 缩放效果图和设计区_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 缩放效果图和设计区.Click

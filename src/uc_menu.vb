@@ -35,8 +35,7 @@ Public Class uc_menu
 
 
     Private Sub Button10_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
-        Dim table_name = ""
-        Dim form As New su_selfield(table_name)
+        Dim form As New su_selfield("")
         If form.ShowDialog = DialogResult.OK Then
             Me.data_table.Text = form.sele_sql.Text
         End If

@@ -92,12 +92,12 @@ Public Class uc_select_color
                 Dim start As Integer = Me.txt_color.Text.IndexOf("(") + 1
                 ' Takes the text between the first "(" and first ")", split on commas: "rgb(255,0,0)"
                 ' gives "255", "0", "0".
-                Dim str1 As String() = Me.txt_color.Text.Substring(start, Me.txt_color.Text.IndexOf(")") - start).Split(",")
-                Me.BackColor = System.Drawing.Color.FromArgb(str1(0), str1(1), str1(2))
-                Me.Button26.BackColor = System.Drawing.Color.FromArgb(str1(0), str1(1), str1(2))
-                Me.Button27.BackColor = System.Drawing.Color.FromArgb(str1(0), str1(1), str1(2))
+                Dim rgb As String() = Me.txt_color.Text.Substring(start, Me.txt_color.Text.IndexOf(")") - start).Split(",")
+                Me.BackColor = System.Drawing.Color.FromArgb(rgb(0), rgb(1), rgb(2))
+                Me.Button26.BackColor = System.Drawing.Color.FromArgb(rgb(0), rgb(1), rgb(2))
+                Me.Button27.BackColor = System.Drawing.Color.FromArgb(rgb(0), rgb(1), rgb(2))
                 ' Alpha is always 255, so "rgb(255,0,0)" is sent as "-65536" (0xFFFF0000).
-                RaiseEvent ColorChange(System.Drawing.Color.FromArgb(str1(0), str1(1), str1(2)).ToArgb.ToString, 0)
+                RaiseEvent ColorChange(System.Drawing.Color.FromArgb(rgb(0), rgb(1), rgb(2)).ToArgb.ToString, 0)
             End If
         Catch ex As Exception
             ' Text that is not a colour leaves the colour as it was.

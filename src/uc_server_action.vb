@@ -19,14 +19,12 @@ Public Class uc_server_action
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         OpenFileDialog1.Multiselect = True
-        Dim li As Integer = 0
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
 
             For i As Integer = 0 To OpenFileDialog1.FileNames.Length - 1
                 ' One entry per chosen file, in the order the dialog returns them; cancelling adds
                 ' nothing.
                 action_click.Items.Add("点击：" + OpenFileDialog1.FileNames(i))
-                li += 1
 
             Next
         Else
@@ -65,7 +63,6 @@ Public Class uc_server_action
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim li As Integer = 0
         If action_click.SelectedItem = "" Then
             MessageBox.Show("请选择一个动作！")
             Exit Sub
@@ -74,7 +71,6 @@ Public Class uc_server_action
         ' leaves the original selected.
         For i As Integer = 0 To Me.action_click.SelectedItems.Count - 1
             action_click.Items.Add(Me.action_click.SelectedItems(i))
-            li += 1
         Next
 
     End Sub
