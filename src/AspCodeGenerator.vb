@@ -35,9 +35,6 @@ Public Class AspCodeGenerator
 
 #Region "删除"
 
-    ''' <summary>
-    ''' This and createFindByIDs are private, so only members of this class can call them.
-    ''' </summary>
     Private Function createFindByID() As String
     End Function
 

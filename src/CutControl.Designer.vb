@@ -5,26 +5,12 @@ Partial Public Class CutControl
     'Windows 窗体设计器所必需的
     Private _components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' Fields declared WithEvents keep their Handles-clause handlers across reassignment: assigning
-    ''' a new instance moves the handlers to it, and assigning Nothing removes them. For Timer1, a
-    ''' Windows Forms Timer raises Tick on the UI thread and only while Enabled is True; it starts
-    ''' disabled with a 100 ms Interval.
-    ''' </summary>
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer
     Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
     Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
-    ''' <summary>
-    ''' A ToolStripDropDownButton opens its drop-down on any click and has no separate button
-    ''' action. The same applies to stb_tmd.
-    ''' </summary>
     Friend WithEvents stb_bl As System.Windows.Forms.ToolStripDropDownButton
     Friend WithEvents stb_tmd As System.Windows.Forms.ToolStripDropDownButton
-    ''' <summary>
-    ''' The order of these declarations does not decide the order of items in a drop-down. That
-    ''' order comes from the order they are added to its Items collection.
-    ''' </summary>
     Friend WithEvents stb_tmd10 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents stb_tmd20 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents stb_tmd30 As System.Windows.Forms.ToolStripMenuItem
@@ -61,18 +47,10 @@ Partial Public Class CutControl
     Friend WithEvents stb_bl5 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents stb_bl2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
-    ''' <summary>
-    ''' A standalone scroll bar scrolls nothing by itself. Its Value only takes effect where code
-    ''' moves or redraws PictureBox1 from it.
-    ''' </summary>
     Friend WithEvents VScrollBar1 As System.Windows.Forms.VScrollBar
     Friend WithEvents HScrollBar1 As System.Windows.Forms.HScrollBar
     Friend WithEvents SplitContainer2 As System.Windows.Forms.SplitContainer
     Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
-    ''' <summary>
-    ''' ToolStripButton has no radio grouping. Checking one of tsb_select, tsb_div, tsb_ul, tsb_li
-    ''' or tsb_move does not uncheck the others unless code does it.
-    ''' </summary>
     Friend WithEvents tsb_select As System.Windows.Forms.ToolStripButton
     Friend WithEvents tsb_div As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripButton3 As System.Windows.Forms.ToolStripButton
@@ -110,18 +88,11 @@ Partial Public Class CutControl
     Friend WithEvents 转换为LIToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 转换为SPANToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 转换为FROMToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    ''' <summary>
-    ''' Despite its MenuItem name this is a ToolStripSeparator, so it has no Checked state and no
-    ''' drop-down items.
-    ''' </summary>
     Friend WithEvents ToolStripMenuItem16 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents 背景ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 横向重复背景ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 纵向重复背景ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 图片ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    ''' <summary>
-    ''' This is also a ToolStripSeparator, despite its MenuItem name.
-    ''' </summary>
     Friend WithEvents ToolStripMenuItem12 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents 插入ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 插入图片ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -130,34 +101,18 @@ Partial Public Class CutControl
     Friend WithEvents ContentToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TitleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem25 As System.Windows.Forms.ToolStripMenuItem
-    ''' <summary>
-    ''' This is also a ToolStripSeparator, despite its MenuItem name.
-    ''' </summary>
     Friend WithEvents ToolStripMenuItem20 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents 导出ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 导出并编辑ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 删除ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    ''' <summary>
-    ''' This is also a ToolStripSeparator, despite its MenuItem name.
-    ''' </summary>
     Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents 包含文件ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    ''' <summary>
-    ''' This is also a ToolStripSeparator, despite its MenuItem name.
-    ''' </summary>
     Friend WithEvents ToolStripMenuItem22 As System.Windows.Forms.ToolStripSeparator
-    ''' <summary>
-    ''' Unlike its neighbours this item has no ToolStripMenuItem suffix, but it is still a
-    ''' ToolStripMenuItem.
-    ''' </summary>
     Friend WithEvents 缩放效果图和设计区 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 自动规划当前切片ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 文字识别ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 自动划分纵向小栏目ToolStripMenuItem27 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 自动划分横向小栏目ToolStripMenuItem28 As System.Windows.Forms.ToolStripMenuItem
-    ''' <summary>
-    ''' This is also a ToolStripSeparator, despite its MenuItem name.
-    ''' </summary>
     Friend WithEvents ToolStripMenuItem26 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents 复制滑动门ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 粘贴滑动门ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -167,10 +122,6 @@ Partial Public Class CutControl
     Friend WithEvents ToolStripButton7 As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripButton8 As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripButton9 As System.Windows.Forms.ToolStripButton
-    ''' <summary>
-    ''' On a ToolStripSplitButton, a click on the button part raises ButtonClick while the arrow
-    ''' only opens the drop-down. Handle ButtonClick for the direct action.
-    ''' </summary>
     Friend WithEvents ZoomSplitButton As System.Windows.Forms.ToolStripSplitButton
     Friend WithEvents ToolStripSplitButton1 As System.Windows.Forms.ToolStripSplitButton
     Friend WithEvents ToolStripButton2 As System.Windows.Forms.ToolStripButton
@@ -187,10 +138,6 @@ Partial Public Class CutControl
     Friend WithEvents ZoomMenuItem5 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ZoomMenuItem2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ZoomMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    ''' <summary>
-    ''' Despite the tsb_ prefix this is a ToolStripTextBox, not a ToolStripButton. Its value is read
-    ''' from Text and it has no Checked state.
-    ''' </summary>
     Friend WithEvents tsb_pic_file As System.Windows.Forms.ToolStripTextBox
 
     ''' <summary>
@@ -296,11 +243,6 @@ Partial Public Class CutControl
     ''' </summary>
     ''' <remarks></remarks>
     Public _is_html_tab_item_father As String
-    ''' <summary>
-    ''' This starts False, like every Boolean field here. Integer fields start at 0 and String
-    ''' fields start at Nothing, not an empty string, so calling members such as Length on them
-    ''' throws until they are assigned.
-    ''' </summary>
     Private _isResizing As Boolean
     ''' <summary>
     ''' 标记文件名，如果出现则标题就显示文件名，不显示XXXX文章
@@ -322,10 +264,6 @@ Partial Public Class CutControl
     Private _dragOffsetX As Integer
     Private _dragOffsetY As Integer
     Private _isMoving As Boolean
-    ''' <summary>
-    ''' This starts as Nothing, so readers must check for Nothing first. Once the row is deleted
-    ''' from its DataTable, reading its current column values throws, so check RowState before use.
-    ''' </summary>
     Private _selectedRow As System.Data.DataRow
 
     Public Sub New()

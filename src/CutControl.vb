@@ -13,11 +13,6 @@ Public Delegate Sub _del_cutEventHandler()
 Partial Public Class CutControl
     Inherits System.Windows.Forms.UserControl
 
-    ''' <summary>
-    ''' Each event reaches only the handlers the host has subscribed. RaiseEvent with no
-    ''' subscribers does nothing, so the control also runs with no host listening. The delegate
-    ''' types fix each event's argument list.
-    ''' </summary>
     Public Event _update_panel_property As _update_panel_propertyEventHandler
     Public Event _update_cut_size As _update_cut_sizeEventHandler
     Public Event _update_cut_move As _update_cut_moveEventHandler
@@ -27,25 +22,14 @@ Partial Public Class CutControl
     Public Event _del_cut As _del_cutEventHandler
 
 #Region "功能开关"
-    ''' <summary>
-    ''' These initializers run when the control is constructed. Values the host sets afterwards,
-    ''' in its designer or code, override these defaults.
-    ''' </summary>
     Public Property show_help_line As Boolean = True
     Public Property is_dlg As Boolean = True
 
     Public Property is_in_selected As Boolean = True
 
-    ''' <summary>
-    ''' These have no initializer, so both start at 0 until set. Code that scales or divides by
-    ''' view_percent must not assume it is nonzero.
-    ''' </summary>
     Public Property view_percent As Integer
     Public Property transparency As Integer
 
-    ''' <summary>
-    ''' This also defaults to True, so it stays on unless the host turns it off.
-    ''' </summary>
     Public Property AutoAlign As Boolean = True
 
     Public Property BackColor_edit As Color
@@ -129,10 +113,6 @@ Partial Public Class CutControl
     End Sub
     Private Sub HandleMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
     End Sub
-    ''' <summary>
-    ''' p1 and p2 are structures passed ByVal, so changes to them inside this method never reach
-    ''' the caller.
-    ''' </summary>
     Public Sub mouse_move_cute(ByVal sender As System.Object, ByVal e As System.EventArgs, ByVal flag As Boolean, ByVal p1 As System.Drawing.Point, ByVal p2 As System.Drawing.Point)
         '选中的切片从 p1 移到 p2，锁定的不动
         If flag And p1 <> p2 Then move_selected(p2.X - p1.X, p2.Y - p1.Y)

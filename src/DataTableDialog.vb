@@ -2,7 +2,6 @@ Public Class DataTableDialog
 
     Private Sub DataTableDialog_FormClosing(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.FormClosing
 
-        ' Only a top-level window is turned into a non-top-level one and hidden here.
         If Me.TopLevel Then
             Me.TopLevel = False
             Me.Visible = False

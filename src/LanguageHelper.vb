@@ -10,10 +10,6 @@ Public Class LanguageHelper
     Private Shared Sub ApplyResources(ByVal ctl As Control, ByVal resources As ComponentResourceManager)
     End Sub
 
-    ''' <summary>
-    ''' ToolStrip is also a Control, so VB picks this overload only when the argument's declared
-    ''' type is ToolStrip or a subtype.
-    ''' </summary>
     Private Shared Sub ApplyResources(ByVal strip As ToolStrip, ByVal resources As ComponentResourceManager)
     End Sub
 

@@ -11,10 +11,6 @@ Public Class SqlServerDatabase
     Public mulLanguage As Boolean
     Public SqlCon As SqlConnection
 
-    ''' <summary>
-    ''' The database parameter hides the field of the same name, so Me.database is needed here to
-    ''' reach the field.
-    ''' </summary>
     Public Function Query(ByVal ds1 As DataSet, ByVal sql As String, ByVal database As String, ByVal tableName As String) As DataTable
         Return Nothing
     End Function
@@ -31,10 +27,6 @@ Public Class SqlServerDatabase
         Return Nothing
     End Function
 
-    ''' <summary>
-    ''' ByVal still lets this change the DataSet's tables; only replacing the whole object stays
-    ''' unseen by the caller.
-    ''' </summary>
     Public Sub getAllTablesFields(ByVal ds_tmp As DataSet)
 
     End Sub

@@ -5,18 +5,7 @@ Partial Public Class uc_property_hh
     'Windows 窗体设计器所必需的
     Private _components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' A WithEvents field may be the target of Handles clauses. Assigning a different control to
-    ''' one moves those handlers: they are removed from the old control and attached to the new one.
-    ''' Assigning Nothing detaches them all. Renaming a field means renaming it in every Handles
-    ''' clause that names it, as well as in the layout code.
-    ''' </summary>
     Friend WithEvents _tabControlMain As System.Windows.Forms.TabControl
-    ''' <summary>
-    ''' With the default DropDown style, Text can hold typed input that is not in Items.
-    ''' SelectedIndex is then -1 and SelectedItem is Nothing, so code reading the choice has to
-    ''' handle both the typed text and the missing selection.
-    ''' </summary>
     Friend WithEvents _floatCombo As System.Windows.Forms.ComboBox
     Friend WithEvents _twInput As System.Windows.Forms.TextBox
     Friend WithEvents _backgroundRepeatCombo As System.Windows.Forms.ComboBox
@@ -29,12 +18,6 @@ Partial Public Class uc_property_hh
     Friend WithEvents _autoHeightCheck As System.Windows.Forms.CheckBox
     Friend WithEvents _backgroundColorPicker As uc_select_color
     Friend WithEvents _borderStyleCombo As System.Windows.Forms.ComboBox
-    ''' <summary>
-    ''' NumericUpDown.Value is a Decimal that must lie between Minimum and Maximum. Assigning a
-    ''' value outside that range throws ArgumentOutOfRangeException, so a value read back from saved
-    ''' settings should be clamped first. Converting Value with CInt rounds halves to even, so 2.5
-    ''' gives 2 and 3.5 gives 4.
-    ''' </summary>
     Friend WithEvents _borderWidthUpDown As System.Windows.Forms.NumericUpDown
     Friend WithEvents _borderColorPicker As uc_select_color
     Friend WithEvents _isOutDivCheck As System.Windows.Forms.CheckBox
@@ -158,11 +141,6 @@ Partial Public Class uc_property_hh
     Friend WithEvents _javascriptAction3 As uc_javascrpt_action
     Friend WithEvents _positionCombo As System.Windows.Forms.ComboBox
     Friend WithEvents _groupBox4 As System.Windows.Forms.GroupBox
-    ''' <summary>
-    ''' RadioButtons exclude each other only among siblings in the same parent container. The parent
-    ''' each one is given in layout decides which of these radio fields form a single choice, and
-    ''' moving one to another panel or group box makes it independent of the rest.
-    ''' </summary>
     Friend WithEvents _displayHideRadio As System.Windows.Forms.RadioButton
     Friend WithEvents _displayShowRadio As System.Windows.Forms.RadioButton
     Friend WithEvents _preLoadPicCheck As System.Windows.Forms.CheckBox
@@ -212,11 +190,6 @@ Partial Public Class uc_property_hh
     Friend WithEvents _button38 As System.Windows.Forms.Button
     Friend WithEvents _outputTabPage As System.Windows.Forms.TabPage
     Friend WithEvents _richTextBox1 As System.Windows.Forms.RichTextBox
-    ''' <summary>
-    ''' Because each dialog is kept as a single field, settings such as FileName, Filter,
-    ''' InitialDirectory and Color carry over from one ShowDialog call to the next unless reset. The
-    ''' chosen value is only meaningful when ShowDialog returns DialogResult.OK.
-    ''' </summary>
     Friend WithEvents _openFileDialog1 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents _colorDialog1 As System.Windows.Forms.ColorDialog
     Friend WithEvents _menuWidthUpDown As System.Windows.Forms.NumericUpDown
@@ -267,10 +240,6 @@ Partial Public Class uc_property_hh
     Friend WithEvents Label118 As System.Windows.Forms.Label
     Friend WithEvents _menuHeightInput As System.Windows.Forms.TextBox
     Friend WithEvents _statusStrip1 As System.Windows.Forms.StatusStrip
-    ''' <summary>
-    ''' ToolStripStatusLabel is a ToolStripItem, not a Control. It sits in the StatusStrip's Items
-    ''' collection and is not reached by code that walks the Controls collection.
-    ''' </summary>
     Friend WithEvents _toolStripStatusLabel2 As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents _toolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents _groupBox19 As System.Windows.Forms.GroupBox
@@ -300,11 +269,6 @@ Partial Public Class uc_property_hh
     Friend WithEvents _radioButton1 As System.Windows.Forms.RadioButton
     Friend WithEvents _dataRepeaterRadio As System.Windows.Forms.RadioButton
     Friend WithEvents _label31 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' With the library defaults, Minimum is 0 and Maximum is 100. A column count of zero can
-    ''' therefore be entered unless the layout raises Minimum, and anything dividing by this value
-    ''' has to handle zero.
-    ''' </summary>
     Friend WithEvents _dataListColumnNumUpDown As System.Windows.Forms.NumericUpDown
     Friend WithEvents _groupBox21 As System.Windows.Forms.GroupBox
     Friend WithEvents _button30 As System.Windows.Forms.Button
@@ -338,29 +302,14 @@ Partial Public Class uc_property_hh
     Friend WithEvents _specialEffects1Radio As System.Windows.Forms.RadioButton
     Friend WithEvents _pictureBox1 As System.Windows.Forms.PictureBox
 
-    ''' <summary>
-    ''' These public fields are not declared WithEvents, so no Handles clause can name them. Their
-    ''' events have to be hooked with AddHandler. Assigning a new object to one leaves any handlers
-    ''' on the old object in place and puts none on the new one. Each field holds Nothing until some
-    ''' code assigns it, so any reader has to allow for that.
-    ''' </summary>
     Public Ctl_cut1 As CutControl
     Public TreeView1 As System.Windows.Forms.TreeView
     Public dlg_border As dlg_border
-    ''' <summary>
-    ''' Identifiers in Chinese characters are valid in Visual Basic. Renaming one of these public
-    ''' members changes the class's public surface and breaks any code outside this class that
-    ''' refers to it.
-    ''' </summary>
     Public 背景ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Public 图片ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Public 横向重复背景ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Public 纵向重复背景ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
 
-    ''' <summary>
-    ''' Being Private and not WithEvents, these are reachable only inside this class, hold Nothing
-    ''' until assigned, and need AddHandler for any events.
-    ''' </summary>
     Private _legacyStatusBar As System.Windows.Forms.StatusBar
     Private _nameDialog As dlg_name
     Private _subjectDialog As dlg_set_subject

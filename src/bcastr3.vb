@@ -1,7 +1,4 @@
 Imports System
-''' <summary>
-''' Settings panel for the slideshow; its controls are declared in the designer partial.
-''' </summary>
 Public Class bcastr3
     Inherits System.Windows.Forms.UserControl
 

@@ -2,16 +2,11 @@ Public Class bcastr4
 
     Public ToolStripStatusLabel1 As ToolStripStatusLabel
 
-    ''' <summary>
-    ''' Builds the writer from the current DivCssTool3.LooKs value on every call, so a change to
-    ''' LooKs applies from the next save.
-    ''' </summary>
     Public Sub save_property(ByVal field As String)
         Dim ins As New save_css_property_cls(Application.StartupPath & "\div+css工具3\divcsstool\save" & DivCssTool3.LooKs & "\bcastr4.xml", "bcastr4")
         Select Case field
             Case "bcastr4.xml" '保存数据
                 ins.WritePath &= "bcastr4.xml"
-                ' Each call passes the control itself, not a value read from it.
                 ins.AddItem("is_swf_switch_button_color", is_swf_switch_button_color)
                 ins.AddItem("is_swf_files", is_swf_files)
                 ins.AddItem("is_swf_switch_bg_color", is_swf_switch_bg_color)
@@ -28,9 +23,6 @@ Public Class bcastr4
         save_property("bcastr4.xml")
     End Sub
 
-    ''' <summary>
-    ''' Saves once when the box loses focus, not on every keystroke.
-    ''' </summary>
     Private Sub is_swf_files_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles is_swf_files.LostFocus
         save_property("bcastr4.xml")
     End Sub
@@ -43,17 +35,10 @@ Public Class bcastr4
         save_property("bcastr4.xml")
     End Sub
 
-    ''' <summary>
-    ''' Click, not CheckedChanged, so setting Checked from code does not save.
-    ''' </summary>
     Private Sub is_swf_show_title_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles is_swf_show_title.Click
         save_property("bcastr4.xml")
     End Sub
 
-    ''' <summary>
-    ''' This event also fires when the index is set from code, so loading values into the list can
-    ''' trigger a save.
-    ''' </summary>
     Private Sub is_swf_switch_content_type_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles is_swf_switch_content_type.SelectedIndexChanged
         save_property("bcastr4.xml")
     End Sub

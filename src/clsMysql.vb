@@ -8,9 +8,6 @@ Public Class clsMysql
     Public codetype As String
     Public mulLanguage As Boolean
 
-    ''' <summary>
-    ''' The database parameter hides the field of the same name; use Me.database for the field.
-    ''' </summary>
     Public Function Query(ByVal ds1 As DataSet, ByVal sql As String, ByVal database As String, ByVal tableName As String) As DataTable
         Return Nothing
     End Function
@@ -27,9 +24,6 @@ Public Class clsMysql
         Return Nothing
     End Function
 
-    ''' <summary>
-    ''' ByVal still lets this change ds_tmp's contents; only reassigning it stays local.
-    ''' </summary>
     Public Sub getAllTablesFields(ByVal ds_tmp As DataSet)
 
     End Sub

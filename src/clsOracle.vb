@@ -11,9 +11,6 @@ Public Class clsOracle
     Public codetype As String
     Public mulLanguage As Boolean
 
-    ''' <summary>
-    ''' The database parameter hides the field; reach the field through Me.database.
-    ''' </summary>
     Public Function Query(ByVal ds1 As DataSet, ByVal sql As String, ByVal database As String, ByVal tableName As String) As DataTable
         Return Nothing
     End Function
@@ -26,9 +23,6 @@ Public Class clsOracle
 
     End Sub
 
-    ''' <summary>
-    ''' ByVal still lets this change ds_tmp's contents; only reassigning it stays local.
-    ''' </summary>
     Public Sub createDataset(ByVal ds_tmp As DataSet)
 
     End Sub

@@ -1,7 +1,3 @@
-''' <summary>
-''' Every generator here returns an empty string, so callers that join their outputs into a page get
-''' empty text.
-''' </summary>
 Public Class clsPhp
     Public Results As DataTable
     Public databaseType As String
@@ -42,10 +38,6 @@ Public Class clsPhp
         Return ""
     End Function
 
-    ''' <summary>
-    ''' The result is the empty string for either value of modFlag, so add and modify forms come out
-    ''' identical.
-    ''' </summary>
     Public Function createForm(ByVal modFlag As Boolean) As String
         Return ""
     End Function
@@ -86,10 +78,6 @@ Public Class clsPhp
         Return ""
     End Function
 
-    ''' <summary>
-    ''' Neither file name affects the result; an empty string comes back for any input, including
-    ''' Nothing.
-    ''' </summary>
     Public Function createDataListGL(ByVal phpfile As String, ByVal phpModifyFile As String) As String
         Return ""
     End Function
@@ -101,10 +89,6 @@ Public Class clsPhp
     Public Function createDataListNoPages() As String
         Return ""
     End Function
-    ''' <summary>
-    ''' The RichTextBox keeps its text and formatting, and code may be Nothing without error,
-    ''' because the body never touches it.
-    ''' </summary>
     Public Sub colorCode(ByVal code As RichTextBox)
     End Sub
 End Class

@@ -5,9 +5,6 @@ Public Class codeAdd
     Dim column1_list As DataTable
     Public init_cataid As String
 
-    ''' <summary>
-    ''' bt_save carries DialogResult.OK, so the form closes with OK after this handler returns.
-    ''' </summary>
     Private Sub bt_save_Click(ByVal a As Object, ByVal b As EventArgs) Handles bt_save.Click
 
     End Sub

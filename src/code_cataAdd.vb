@@ -10,10 +10,7 @@ Public Class code_cataAdd
             MessageBox.Show("请输入主题！")
         Else
 
-            ' Any other flag saves nothing and keeps the dialog open.
             If flag = "folder" Then
-                ' The child path is the parent path plus the name and a backslash, e.g. "a\" and
-                ' "b" give "a\b\".
                 absolutePath = catalog_table.Rows(0).Item("absolutePath") & subject.Text & "\"
                 da.doSQL("insert into catalog (absolutePath,parentId,hasChildren,isNew,isOpen,subject,sort) values ('" & Replace(absolutePath, "'", "''") & "'," & id & ",0,0,0,'" & Replace(subject.Text, "'", "''") & "','12345')")
                 Me.Close()

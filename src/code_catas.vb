@@ -4,10 +4,6 @@ Public Class code_catas
     Private sql As String
     Private database_name As String = cast(GetConfig("DatabaseName"))
     Private table_name As String
-    ''' <summary>
-    ''' Read once when the form is built. It must be a positive integer, since zero makes the
-    ''' page-count division throw.
-    ''' </summary>
     Dim _page_size As Integer = Integer.Parse(cast(GetConfig("PageSize")))   '每页的记录数
     Dim _page As Integer = 1        '当前页
     Dim total_page As Integer       '总页数
@@ -18,7 +14,6 @@ Public Class code_catas
     Private Dt As DataTable, Dt_primary As DataTable
 
     Private Sub init()
-        ' Each button follows its own flag in rights entry 3.
         Me.bt_add.Enabled = GetPurview(3).Enabled
         Me.bt_edit.Enabled = GetPurview(3).Modified
         Me.bt_del.Enabled = GetPurview(3).Deleted
@@ -33,15 +28,12 @@ Public Class code_catas
         Me.lk_first.Enabled = False
         Me.lk_previous.Enabled = False
         Me.cb_page.Items.Clear()
-        ' Items are the row numbers from start to last, so item index N matches binding position N
-        ' in Dt.
         For i As Integer = start To last
             Me.cb_page.Items.Add(i)
         Next
         If Me.cb_page.Items.Count > 0 Then
             Me.cb_page.SelectedIndex = 0
         End If
-        ' Width grows 10 pixels per character, e.g. "12" gives 40.
         Me.cb_page.Width = Me.cb_page.Text.Length * 10 + 20
 
         Me.lbl_total.Text = _total
@@ -57,16 +49,11 @@ Public Class code_catas
         If MyBase.ActiveControl Is Me.cb_page AndAlso Dt IsNot Nothing Then
             Exit Sub
         End If
-        ' Both arguments are inclusive row_num bounds, not page numbers, and the second shadows
-        ' the total_page field. row_num numbers the entries that match the keywords. Counts come
-        ' from subject_catal grouped by table_name and Code, and entries with none show 0.
         sql = "select row_num,tb.Code,Name,tb.table_name,isnull(num,0) as num from (select row_number() over (order by row_num) as row_num,Code,Name,table_name from " & Me.database_name & ".dbo.sys_catal where table_name='" & Replace(Me.table_name, "'", "''") & "' and (Name like @p0 or Code like @p0)) tb left join (select table_name,Code,COUNT(1) as num from " & Me.database_name & ".dbo.subject_catal group by table_name,code) ts on ts.table_name=tb.table_name and ts.Code=tb.Code where row_num>=" & page_now & " and row_num<= " & total_page & " order by row_num"
         Dt = cls_db.Get_DataTable(sql, "%" & Trim(Me.txt_keywords.Text) & "%")
         Me.DataGrid1.SetDataBinding(Dt, "")
         wsql("查询参数表")
         Me.Label1.Text = "共  " & Dt.Rows.Count & " 条记录"
-        ' Positions from this manager drive edit, delete and the page links. The change handler is
-        ' called directly because it is not wired to the event.
         Me.myBindingManagerBase = MyBase.BindingContext(Dt)
         Me.myBindingManagerBase_currentchanged(Nothing, Nothing)
     End Sub
@@ -80,8 +67,6 @@ Public Class code_catas
         _total = tstr(cls_db.ExecSQL("select count(*) from " & Me.database_name & ".dbo.sys_catal where table_name='" & Replace(Me.table_name, "'", "''") & "' and (Name like @p0 or Code like @p0)", "%" & Trim(Me.txt_keywords.Text) & "%"))
         '控制每页记录数量,  之前将每页记录数写死为10,  现在根据_page_size的配置来定制
         total_page = ((_total - 1) \ _page_size) + 1                  '总页数
-        ' total_page is (_total - 1) \ _page_size + 1, e.g. at 10 per page 25 rows give 3, 20 give 2
-        ' and 0 give 1.
         If total_page = 1 Then
             Me.lk_first.Enabled = False
             Me.lk_previous.Enabled = False
@@ -106,8 +91,6 @@ Public Class code_catas
 
     Private Sub code_catas_activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
         If InStr(Me.Text, "代码表-") > 0 Then
-            ' The table name is the text after the first "-". The rewritten title still holds the
-            ' marker, so every activation re-reads it and reloads.
             Me.table_name = Me.Text.Substring(Me.Text.IndexOf("-") + 1)
             Me.Text = ProjectName & "代码表-" & Me.table_name
             fresh()
@@ -131,7 +114,6 @@ Public Class code_catas
         set_subject()
 
         txt_keywords.Text = CurFolderName
-        ' The first search runs with CurFolderName as its keywords.
         bt_search_Click(sender, e)
     End Sub
 
@@ -164,12 +146,9 @@ Public Class code_catas
 
         Dim answer As DialogResult = System.Windows.Forms.MessageBox.Show("确认删除？", Application.StartupPath, MessageBoxButtons.YesNo, MessageBoxIcon.Question)
         If answer = Windows.Forms.DialogResult.Yes Then
-            ' Position indexes Dt directly, so Dt must still be the bound table, and Code must
-            ' parse as an integer.
             Dim Code As Integer = Integer.Parse(cast(Dt.Rows(Me.myBindingManagerBase.Position)("Code")))
             sql = "delete from " & Me.database_name & ".dbo.sys_catal where table_name='" & Replace(Me.table_name, "'", "''") & "' and Code=" & Code & ""
             cls_db.ExecSQL(sql)
-            ' The parameter cache is reloaded before fresh re-reads the list.
             Reload_ParamCATAL()
             fresh()
             lbl_total.Text = _total
@@ -194,8 +173,6 @@ Public Class code_catas
         frmDetail.Tag = "edit"
         frmDetail.Show()
 
-        ' Pumping messages until the detail form is disposed makes the modeless Show wait like a
-        ' dialog, so fresh runs only after editing ends.
         While Not frmDetail.IsDisposed
             Application.DoEvents()
         End While
@@ -211,11 +188,8 @@ Public Class code_catas
         Dim Code As String
         frmDetail.Tag = "add"
         If Dt_primary.Rows.Count = 0 Then
-            ' With no entries, the first code is 0001.
             Code = "0001"
         Else
-            ' Dt_primary is sorted by Code descending, so row 0 holds the highest code and the new
-            ' code is that plus 1, e.g. 1005 gives 1006. That code must parse as an integer.
             Code = Integer.Parse(cast(Dt_primary.Rows(0)("Code"))) + 1
         End If
         frmDetail.txt_code.Text = Code
@@ -241,8 +215,6 @@ Public Class code_catas
     End Sub
 
     Private Sub lk_previous_linkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lk_previous.LinkClicked
-        ' Stepping back from position 1 reaches the first row, so first and previous are switched
-        ' off.
         If Me.myBindingManagerBase.Position = 1 Then
             Me.lk_first.Enabled = False
             Me.lk_previous.Enabled = False
@@ -285,8 +257,6 @@ Public Class code_catas
             Me.lk_previous.Enabled = False
             _total = tstr(cls_db.ExecSQL("select count(*) from " & Me.database_name & ".dbo.sys_catal where table_name='" & Replace(Me.table_name, "'", "''") & "'"))
         Else
-            ' Quotes are doubled for the literal, while % and _ in the keywords still act as LIKE
-            ' wildcards.
             Dim keywords As String = Replace(Me.txt_keywords.Text, "'", "''")
             _total = tstr(cls_db.ExecSQL("select count(*) from " & Me.database_name & ".dbo.sys_catal where table_name='" & Replace(Me.table_name, "'", "''") & "' and (Name like '%" & keywords & "%' or Code like '%" & keywords & "%')"))
         End If

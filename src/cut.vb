@@ -3,23 +3,9 @@ Imports System.Data.OracleClient
 Imports System.Drawing
 Imports System.Drawing.Imaging
 
-''' <summary>
-''' Every field here is one process-wide value. Settings written while building one page carry into
-''' the next unless reassigned.
-''' </summary>
 Public Module cut
 
-    ''' <summary>
-    ''' Stays Nothing until assigned. VB's = "" comparison treats Nothing as empty, but calling
-    ''' Length or another String method on it throws. The same holds for the other fields declared
-    ''' without an initializer.
-    ''' </summary>
     Public css_body_create As String
-    ''' <summary>
-    ''' These initializers run when the module is first touched, before any member is used. If a
-    ''' DecryptString call throws, every later use of the module fails with
-    ''' TypeInitializationException.
-    ''' </summary>
     Public out_format As String = Encryption.RijndaelDecryptor.DecryptString(8380)
     Public out_file_encode As String = ""
     Public background_image As String = ""
@@ -30,10 +16,6 @@ Public Module cut
     Public css_file As String = ""
     Public css_body As String = Encryption.RijndaelDecryptor.DecryptString(8392)
     Public css_name_model As String = Encryption.RijndaelDecryptor.DecryptString(8396)
-    ''' <summary>
-    ''' Starts False while the link colour fields below are still Nothing, so those fields must be
-    ''' set before this is turned on.
-    ''' </summary>
     Public css_link_create As Boolean = False
     Public css_link_normal As String
     Public css_link_visited As String
@@ -42,18 +24,11 @@ Public Module cut
     Public css_text_decoration As String
     Public css_links As String
 
-    ''' <summary>
-    ''' Returns "" for any table and row, so a caller concatenating the result adds nothing to the
-    ''' markup.
-    ''' </summary>
     Function get_data_source_name(ByVal dt As DataTable, ByVal a As DataRow) As String
         Return ""
     End Function
 
 
-    ''' <summary>
-    ''' Returns "" whatever dt and a hold. This is true of each get_up_ helper below.
-    ''' </summary>
     Function get_up_form_id(ByVal dt As DataTable, ByVal a As DataRow) As String
         Return ""
     End Function
@@ -71,40 +46,23 @@ Public Module cut
     Function get_up_data_table(ByVal dt As DataTable, ByVal a As DataRow) As String
         Return ""
     End Function
-    ''' <summary>
-    ''' Always returns True, so any branch guarded by this check always runs.
-    ''' </summary>
     Function check_buttom_is_have_data_top_num(ByVal dt As DataTable, ByVal a As DataRow) As Boolean
         Return True
     End Function
 
-    ''' <summary>
-    ''' Always returns True regardless of the row passed.
-    ''' </summary>
     Function check_buttom_is_have_swf_switch(ByVal dt As DataTable, ByVal a As DataRow) As Boolean
         Return True
     End Function
 
-    ''' <summary>
-    ''' Always returns True regardless of the row passed.
-    ''' </summary>
     Function check_up_have_more_cut(ByVal dt As DataTable, ByVal a As DataRow) As Boolean
         Return True
     End Function
-    ''' <summary>
-    ''' Always returns True, so the scroll branch is always taken. get_up_scroll_style still yields
-    ''' "".
-    ''' </summary>
     Function check_up_is_scroll(ByVal dt As DataTable, ByVal a As DataRow) As Boolean
         Return True
     End Function
     Function get_up_scroll_style(ByVal dt As DataTable, ByVal a As DataRow) As String
         Return ""
     End Function
-    ''' <summary>
-    ''' Yields "" for every input. div_name and _space_level have no effect on the output, and the
-    ''' same holds for the create_ writers below that return String.
-    ''' </summary>
     Function create_is_data_list_code(ByVal dt As DataTable, ByVal div_name As String, ByVal _space_level As String, ByVal a As DataRow) As String
         Return ""
     End Function
@@ -116,9 +74,6 @@ Public Module cut
     Function create_video_code(ByVal dt As DataTable, ByVal _space_level As String, ByVal a As DataRow) As String
         Return ""
     End Function
-    ''' <summary>
-    ''' Always returns True regardless of the row passed.
-    ''' </summary>
     Function check_down_have_is_pages_content(ByVal dt As DataTable, ByVal a As DataRow) As Boolean
         Return True
     End Function
@@ -158,10 +113,6 @@ Public Module cut
         Return ""
     End Function
 
-    ''' <summary>
-    ''' Declared without As, so the return type is Object. It returns Nothing, which VB's &amp;
-    ''' operator turns into an empty string.
-    ''' </summary>
     Function deal_data_format(ByVal table_name As String, ByVal name As String, ByVal a As DataRow, ByVal old_field As String)
         Return Nothing
     End Function
@@ -193,16 +144,10 @@ Public Module cut
     End Function
 
 
-    ''' <summary>
-    ''' Returns Object Nothing. Concatenating it with &amp; adds no script text.
-    ''' </summary>
     Function create_js_action(ByVal dt As DataTable, ByVal div_name As String, ByVal a As DataRow)
         Return Nothing
     End Function
 
-    ''' <summary>
-    ''' num_i and action do not affect the result, which is always Nothing.
-    ''' </summary>
     Function create_js_action_detail(ByVal dt As DataTable, ByVal div_name As String, ByVal a As DataRow, ByVal num_i As String, ByVal action As String)
         Return Nothing
     End Function
@@ -229,9 +174,6 @@ Public Module cut
     Function create_flash(ByVal dt As DataTable, ByVal _space_level As String, ByVal a As DataRow) As String
         Return ""
     End Function
-    ''' <summary>
-    ''' w and h are strings, not numbers, and the result is "" for any values.
-    ''' </summary>
     Function create_flash_switch_static_code(ByVal dt As DataTable, ByVal _space_level As String, ByVal is_swf_files As String, ByVal w As String, ByVal h As String, ByVal a As DataRow) As String
         Return ""
     End Function
@@ -247,10 +189,6 @@ Public Module cut
     Function create_flash_switch_code3(ByVal dt As DataTable, ByVal _space_level As String, ByVal a As DataRow) As String
         Return ""
     End Function
-    ''' <summary>
-    ''' Writes nothing and leaves file_path untouched. Code that reads that file afterwards must not
-    ''' assume it exists.
-    ''' </summary>
     Sub create_flash_switch_code4_xml(ByVal dt As DataTable, ByVal _space_level As String, ByVal a As DataRow, ByVal file_path As String)
 
     End Sub
@@ -263,9 +201,6 @@ Public Module cut
         Return ""
     End Function
 
-    ''' <summary>
-    ''' The colours and title_show do not change the result, which is always "".
-    ''' </summary>
     Function create_flash_switch_js_Bcastr3(ByVal _space_level As String, ByVal font_color As String, ByVal bgcolor As String, ByVal title_show As String) As String
         Return ""
     End Function
@@ -287,44 +222,25 @@ Public Module cut
         Return ""
     End Function
 
-    ''' <summary>
-    ''' Returns Object Nothing for every table.
-    ''' </summary>
     Function create_js_move(ByVal dt As DataTable, ByVal div_name As String)
         Return Nothing
     End Function
 
-    ''' <summary>
-    ''' Returns Object Nothing, so no initial control values are produced.
-    ''' </summary>
     Function create_control_init_value(ByVal dt As DataTable, ByVal div_name As String)
         Return Nothing
     End Function
 
-    ''' <summary>
-    ''' Adds nothing to the output whatever is passed.
-    ''' </summary>
     Sub create_js(ByVal dt As DataTable, ByVal _space_level As String, ByVal div_name As String, ByVal a As DataRow)
 
     End Sub
 
-    ''' <summary>
-    ''' Leaves bmp and Ctl_cut1 unchanged. old_x and old_y are not used.
-    ''' </summary>
     Sub autoDraw(ByVal Ctl_cut1 As CutControl, ByVal bmp As Bitmap, ByVal old_x As Integer, ByVal old_y As Integer)
 
     End Sub
-    ''' <summary>
-    ''' Leaves bmp and Ctl_cut1 unchanged.
-    ''' </summary>
     Sub autoDrawSubDiv(ByVal Ctl_cut1 As CutControl, ByVal bmp As Bitmap, ByVal old_x As Integer, ByVal old_y As Integer)
 
     End Sub
 
-    ''' <summary>
-    ''' Returns Nothing instead of a bitmap. Using the result without a check throws
-    ''' NullReferenceException.
-    ''' </summary>
     Function SetBitMapToBlackAndWhite(ByVal bmp As Bitmap) As Bitmap
         Return Nothing
     End Function
@@ -336,17 +252,11 @@ Public Module cut
     Function create_ajax_auto_refresh(ByVal dt As DataTable, ByVal _space_level As String, ByVal div_name As String, ByVal a As DataRow) As String
         Return ""
     End Function
-    ''' <summary>
-    ''' Returns Object Nothing for any id.
-    ''' </summary>
     Function get_name(ByVal id As String)
         Return Nothing
     End Function
 
 
-    ''' <summary>
-    ''' Returns Object Nothing for any id.
-    ''' </summary>
     Function get_ctl_tip(ByVal id As String)
         Return Nothing
     End Function

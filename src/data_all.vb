@@ -30,11 +30,6 @@ Public Module data_all
     Public dlg_out As dlg_out_set, dlg_out_edit As dlg_out_set1
 
 #Region "初始化"
-    ''' <summary>
-    ''' Shared constructor that runs once before any module member is first used. ds_data exists
-    ''' before either dialog is built. HasValidConfig always returns True, so dlg_out is always
-    ''' created and _data_view reset to False.
-    ''' </summary>
     Sub New()
         ResetState()
         ds_data = New DataSet
@@ -43,7 +38,6 @@ Public Module data_all
             _data_view = False
             dlg_out = New dlg_out_set
         End If
-        ' Created whether or not the config check passes.
         dlg_out_edit = New dlg_out_set1
     End Sub
 
@@ -66,9 +60,6 @@ Public Module data_all
     End Function
 
 
-    ''' <summary>
-    ''' Both overloads return Nothing, so callers must check for Nothing before reading rows.
-    ''' </summary>
     Public Function GetDataTable(ByVal table As String, ByVal sql As String, ByVal start As Integer, ByVal size As Integer) As DataTable
         Return Nothing
     End Function
@@ -79,9 +70,6 @@ Public Module data_all
     End Function
 
 
-    ''' <summary>
-    ''' Returns True for any SQL, so the result never reports a failed statement.
-    ''' </summary>
     Public Function ExecuteSql(ByVal sql As String) As Boolean
 
         Return True

@@ -1,12 +1,5 @@
-''' <summary>
-''' Designer-built dialog for one combo box effect; Cancel_Button carries DialogResult.Cancel, so
-''' cancelling closes it without handler code.
-''' </summary>
 Public Class dlg_Special_effects_组合框
 
-    ''' <summary>
-    ''' Starts as an empty string rather than Nothing.
-    ''' </summary>
     Public Property values As String = ""
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click

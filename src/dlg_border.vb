@@ -1,6 +1,3 @@
-''' <summary>
-''' Border dialog of the property panel; the panel holds it in a field and calls none of its members.
-''' </summary>
 Public Class dlg_border
     Inherits System.Windows.Forms.Form
 End Class

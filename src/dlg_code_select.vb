@@ -8,8 +8,6 @@ Public Class dlg_code_select
     Public selectValue As String
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        ' Moving past either end stays on the first or last row, because the binding manager
-        ' clamps Position to the row range.
         cm.Position += 1
 
     End Sub
@@ -45,9 +43,7 @@ Public Class dlg_code_select
     End Sub
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
-        ' CurrentRowIndex is a zero-based integer converted to text, so the fourth row gives "3".
         selectValue = Me.DataGrid1.CurrentRowIndex
-        ' Setting DialogResult closes the modal dialog.
         Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub
 

@@ -4,9 +4,6 @@ Imports System.Windows.Forms
 ''' Only the code column is read-only, so name and remark cells stay editable in the grid.
 ''' </summary>
 Public Class dlg_code_select_from_ds
-    ''' <summary>
-    ''' Public so the calling screen can read the chosen code; it holds Nothing until assigned.
-    ''' </summary>
     Public selectValue As String
 
     Dim _bm As BindingManagerBase

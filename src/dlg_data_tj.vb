@@ -13,26 +13,16 @@ Public Class dlg_data_tj
     Public upid As String
     Public up_datatable As String
     Public up_datatable_divname As String
-    ''' <summary>
-    ''' Blocks closing only when DialogResult is OK and keyword still holds text. The Cancel button
-    ''' sets DialogResult to Cancel, so it always closes without this prompt.
-    ''' </summary>
     Private Sub dlg_data_tj_Closing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If DialogResult = Windows.Forms.DialogResult.OK And keyword.Text <> "" Then
             MessageBox.Show("请点击添加按钮，保存此设置！")
             e.Cancel = True
         End If
     End Sub
-    ''' <summary>
-    ''' Reloads the grid with the current template's items for the table chosen in data_table. Does
-    ''' nothing when no table is selected, so the grid keeps its previous contents.
-    ''' </summary>
     Public Sub data_structure_refresh()
         Dim ds_select As DataSet
 
         If data_table.Text <> "" Then
-            ' An empty field selection lists every item of the table; otherwise the list is
-            ' narrowed to that field.
             If template_item_field_id.Text = "" Then
                 ds_select = AppMain.Template.TemplateItems.GetByTemplateIdAndItemId(AppMain.Template.TemplateId, data_table.Text)
             Else
@@ -43,8 +33,6 @@ Public Class dlg_data_tj
             ' For example, table "orders" gives the caption "orders 数据表".
             Me.DataGrid3.CaptionText = data_table.Text & " 数据表"
             br_hs = Me.BindingContext(ds_select.Tables(0))
-            ' Once this style applies, the grid shows only the columns added to it, so just "id"
-            ' appears.
             Dim myGridTableStyle3 As New DataGridTableStyle
             myGridTableStyle3.MappingName = ds_select.Tables(0).TableName
             Dim rowid As DataGridTextBoxColumn

@@ -13,9 +13,6 @@ Public Class dlg_edit_text
 
     End Sub
 
-    ''' <summary>
-    ''' The Esc key also runs this handler.
-    ''' </summary>
     Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
         Me.Visible = False
         Me.DialogResult = Windows.Forms.DialogResult.Cancel

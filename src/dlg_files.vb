@@ -18,19 +18,14 @@ Public Class dlg_files
         If constr.Instance.db = "mysql" Then
             Return helperMySQL.GetDataTable(sql, tableName)
         ElseIf constr.Instance.db = "oracle" Then
-            ' On Oracle the result table is always named excel_sele, whatever tableName is passed.
             Return helperOracle.GetDataTable(sql, "excel_sele")
         Else
-            ' Any db value other than mysql or oracle ends the whole process here, so callers
-            ' never get a result back.
             ms.err("数据库连接失败：" & vbCrLf & vbCrLf & "即将退出程序！")
             End
         End If
     End Function
 
     Private Function SqlQuote(ByVal value As Object) As String
-        ' Doubles each single quote so the value can sit inside a quoted SQL literal, e.g. a'b
-        ' becomes a''b.
         Return Replace(CStr(value), "'", "''")
     End Function
 
@@ -46,8 +41,6 @@ Public Class dlg_files
 
     End Sub
     Private Sub dlg_files_Closing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        ' The shared rs selection is cleared on every close, whatever the close reason, so the
-        ' next opening starts empty.
         rs.Instance.db = ""
         rs.Instance.up_data_div_name = ""
         rs.Instance.up_data_div_id = ""
@@ -71,9 +64,6 @@ Public Class dlg_files
         Dim dirinfo As New System.IO.DirectoryInfo(strPath)
 
         Try
-            ' Child nodes get Tag = their tree FullPath. Only the root's Tag becomes a filesystem
-            ' path, and only when strFatherPath equals the folder name. Any exception stops the
-            ' listing at that level without notice.
             For Each dirs As DirectoryInfo In dirinfo.GetDirectories()
                 If nodeFather Is Nothing Then
                     ndTemp = TreeView1.Nodes.Add(dirs.Name)
@@ -120,26 +110,20 @@ Public Class dlg_files
                 If login_id = "" Then
                     str_days = ""
                 Else
-                    ' Right 4 of YYYYMMDD keeps MMDD. With no login the segment is empty.
                     str_days = Strings.Right(Query(If(constr.Instance.db = "mysql", "SELECT DATE_FORMAT(NOW(), '%Y%m%d')", "SELECT TO_CHAR(sysdate, 'YYYYMMDD') FROM dual"), "reg").Rows(0).Item(0), 4)
                 End If
-                ' The folders are created outer to inner because each level needs its parent.
                 Dim fullPATH As String = rs.Instance.month_root & str_days & "\"
                 '判断目录是否存在，不存在则新建。
                 check_is_exists(fullPATH)
                 check_is_exists(fullPATH & login_id)
-                ' Mid(..., 14) drops the first 13 characters of table_name to get the table name.
                 If Query("select * from syvatia." & Microsoft.VisualBasic.Mid(rs.Instance.table_name, 14) & " where caption='" & SqlQuote(node.Parent.Tag) & "' and customer='" & SqlQuote(customer) & "' and login_id='" & SqlQuote(login_id) & "'", "usable_voucher_information").Rows.Count <= 0 Then
                     check_is_exists(fullPATH & login_id & "\" & customer)
                     rs.Instance.conn.Execute(sql & " '" & SqlQuote(node.Text) & "' ,'" & SqlQuote(strRight(node.Text, ".")) & "', '" & SqlQuote(fullPATH & login_id & "\" & customer & "\" & node.Text) & "',' ' ,'" & SqlQuote(login_id) & "','" & SqlQuote(customer) & "', '' ,'" & Microsoft.VisualBasic.Mid(rs.Instance.table_name, 14) & "'")
                 Else
-                    ' An existing row's code is stored with the new entry. Otherwise an empty code
-                    ' is sent.
                     rs.Instance.conn.Execute(sql & " '" & SqlQuote(node.Text) & "' ,'" & SqlQuote(strRight(node.Text, ".")) & "' , '" & SqlQuote(fullPATH & login_id & "\" & customer & "\" & node.Text) & "',' ' , '" & SqlQuote(login_id) & "','" & SqlQuote(customer) & "', '" & SqlQuote(Query("select code from syvatia." & Microsoft.VisualBasic.Mid(rs.Instance.table_name, 14) & " where caption='" & SqlQuote(node.Parent.Tag) & "' and customer='" & SqlQuote(customer) & "' and login_id='" & SqlQuote(login_id) & "'", "usable_voucher_id").Rows(0).Item(0)) & "','" & Microsoft.VisualBasic.Mid(rs.Instance.table_name, 14) & "'")
 
                 End If
 
-                ' Each child is filed in its own call.
                 For Each node1 As TreeNode In node.Nodes
                     seek_treeview_and_insert(node1, node1.Text)
                 Next

@@ -15,20 +15,14 @@ Public Class dlg_js_action
         ' tankuang3(){".
         Dim XZSL As Integer = Cobra.Research.ChinaLoveYSHZS(action_click.SelectedItem.ToString)
         Dim script As String = ""
-        ' Each snippet line ends with vbCrLf, so pasted text keeps Windows line breaks.
         script += "<script language=""javascript"">" & vbCrLf
         script += "function tankuang" & XZSL & "(){" & vbCrLf
         Cobra.Research.CopyStringToClipboard(script)
 
     End Sub
-    ''' <summary>
-    ''' The hide and show handlers build the same lookup line and differ only in the visibility
-    ''' value. Keep the two in step.
-    ''' </summary>
     Private Sub 隐藏层_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 隐藏层.Click
         Dim script As String = ""
         script += "BoxNumber=document.getElementById(""" & StrConv(CTZQX.Text, VbStrConv.None) & """);" & vbTab & vbCrLf
-        ' "hidden" makes the element invisible but it still takes up its space in the page layout.
         script += "BoxNumber.style.visibility = ""hidden"";" & vbTab & vbCrLf
         Cobra.Research.CopyStringToClipboard(script)
     End Sub
@@ -36,7 +30,6 @@ Public Class dlg_js_action
     Private Sub 显示层_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 显示层.Click
         Dim script As String = ""
         script += "BoxNumber=document.getElementById(""" & StrConv(CTZQX.Text, VbStrConv.None) & """);" & vbTab & vbCrLf
-        ' "visible" restores an element hidden by the snippet above, found by the same id.
         script += "BoxNumber.style.visibility = ""visible"";" & vbTab & vbCrLf
         Cobra.Research.CopyStringToClipboard(script)
     End Sub

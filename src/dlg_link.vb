@@ -1,7 +1,3 @@
-''' <summary>
-''' Controls are declared in the designer half; a method here runs on a control event only when it
-''' carries a Handles clause.
-''' </summary>
 Public Class dlg_link
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -1,12 +1,6 @@
-''' <summary>
-''' Confirm follows only the text box edited last, so another box left empty does not keep Confirm
-''' disabled.
-''' </summary>
 Public Class dlg_out_all
 
     Private Sub txt_new_view_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_new_view.TextChanged
-        ' Only an exact empty string disables Confirm; spaces count as a name, and the checkbox is
-        ' ignored.
         If txt_new_view.Text = "" Then
             OK_Button.Enabled = False
         Else

@@ -4,7 +4,6 @@ Public Class dlg_out_set
 
 
     Private Sub dlg_out_set_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Set out_filename before showing; if Nothing, this becomes just "\site".
         txt_site_path.Text = out_filename + "\site"
         txt_copy_path.Text = out_filename + "\copy"
         is_load = True

@@ -4,14 +4,9 @@ Public Class dlg_out_set1
         Me.FolderBrowserDialog1.ShowNewFolderButton = True
         ' Set the Help text description.
         Me.FolderBrowserDialog1.Description = "选择一个vb的源代码文件夹代码复制进去"
-        ' A cancel or an empty path leaves both text boxes unchanged.
         If Me.FolderBrowserDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK OrElse Me.FolderBrowserDialog1.SelectedPath = "" Then
         Else
-            ' The trailing backslash is added so that later paths can be appended directly.
             Me.txt_code_path.Text = Me.FolderBrowserDialog1.SelectedPath & "\"
-            ' Choosing the code folder also overwrites any site path set with Button8. For
-            ' example, picking C:\proj gives C:\proj\ here and C:\proj\image\css\ for the site
-            ' path.
             Me.txt_site_path.Text = Me.txt_code_path.Text & "image\css\"
         End If
     End Sub
@@ -25,9 +20,6 @@ Public Class dlg_out_set1
         End If
     End Sub
 
-    ''' <summary>
-    ''' This only ticks out_css and does not open a folder picker.
-    ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Me.out_css.Checked = True
     End Sub

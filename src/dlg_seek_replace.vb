@@ -1,6 +1,3 @@
-''' <summary>
-''' Layout lives in the designer partial; only Cancel_Button has a DialogResult set there.
-''' </summary>
 Public Class dlg_seek_replace
 
     Private Sub ComboBox3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -8,14 +8,12 @@ Public Class dlg_select_layer
     Dim _old_h As Integer
 
     Private Sub dlg_select_layer_fromclosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        ' Cancelling a close by the user keeps the form and its selection fields alive for reuse.
         If e.CloseReason = CloseReason.UserClosing Then
             Me.Hide()
             e.Cancel = True
         End If
     End Sub
     Private Sub dlg_select_layer_resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Resize
-        ' Records the size that Activated reapplies.
         _old_w = Me.Width
         _old_h = Me.Height
     End Sub

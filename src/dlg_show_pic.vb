@@ -13,7 +13,6 @@ Public Class dlg_show_pic
     End Sub
 
     Private Sub show_row_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles show_row.CheckedChanged
-        ' Refresh repaints the picture box so the lines follow the checkbox.
         Me.PictureBox1.Refresh()
     End Sub
 
@@ -25,12 +24,7 @@ Public Class dlg_show_pic
         If Not t Is Nothing Then
             Dim m1, m2 As Integer
             If Me.show_row.Checked Then
-                ' Stops at Length - 2, so the last row's bottom edge gets no line. Only boundaries
-                ' between rows are drawn.
                 For m1 = 0 To t.rowy.Length - 2
-                    ' Table positions are in image pixels and are scaled to the box. For example,
-                    ' a row ending at 300 in a 1200-high image with a 600-high box draws at 150.
-                    ' pic_image must be set whenever t is.
                     e.Graphics.DrawLine(Pens.Red, 0, (t.rowy(m1) + t.rowh(m1)) * Me.PictureBox1.Height \ Me.pic_image.Height, Me.PictureBox1.Width, (t.rowy(m1) + t.rowh(m1)) * Me.PictureBox1.Height \ Me.pic_image.Height)
                 Next
 

@@ -1,7 +1,6 @@
 Public Class dlg_tab_set_top_buttom
 
     Private Sub OK_Button_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OK_Button.Click
-        ' Closes the modal dialog; the designer gives OK_Button no DialogResult of its own.
         Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub
 

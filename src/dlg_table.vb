@@ -32,7 +32,6 @@ Public Class dlg_table
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         MsgBox(dt.Rows.Count)
-        ' With 5 rows, this selects position 4, the last row.
         bmg.Position = dt.Rows.Count - 1
     End Sub
 
@@ -61,13 +60,10 @@ Public Class dlg_table
     Private Sub dlg_table_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
-        ' Query replaces dt, so it must run before the grid is bound and bmg is taken.
         Call Query(tj, table_name)
 
 
         DataGrid3.DataSource = dt
-        ' Setting bmg.Position moves the grid's current row. If dt is replaced later, bmg still
-        ' points at the old table.
         bmg = Me.BindingContext.Item(dt)
 
         Me.Text = table_name
@@ -84,7 +80,6 @@ Public Class dlg_table
     Public Function Query(ByVal sql As String, ByVal tableName As String) As DataTable
         Dim connection As New OleDbConnection(MDIParent1.str)
         Dim dataAdapter As New OleDbDataAdapter(sql, connection)
-        ' Fill opens and closes the connection itself.
         dt = New DataTable()
         dataAdapter.Fill(dt)
         Return dt

@@ -1,15 +1,8 @@
 Imports System.Windows.Forms
 
-''' <summary>
-''' Nothing in this class creates these controls or dialogs, so the host form has to assign every
-''' public field itself.
-''' </summary>
 Public Class history_file_menu
     Public cut_full_file_name As String
     Public cut_file_name As String
-    ''' <summary>
-    ''' This cap is private and fixed at compile time, so only this class can use it.
-    ''' </summary>
     Private Const max_recent_files As Integer = 10
     Public mLastFile As ToolStripMenuItem
     Public form As Form

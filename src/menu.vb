@@ -2,10 +2,6 @@ Imports DevExpress.XtraTreeList
 Imports System.Data
 Imports DiyTable
 
-''' <summary>
-''' Every setting is held as a String, including sizes and flags, so any numeric or yes/no meaning
-''' is left to the code that reads them.
-''' </summary>
 Public Class menu
  
     Public values As String '用于操作的临时变量
@@ -15,9 +11,6 @@ Public Class menu
     '-- 所有的栏目属性
     Public is_menu As String '是否为栏目
     Public is_menu_Direction As String '是横行或坚向
-    ''' <summary>
-    ''' Width stays text, so a value like "120" has to be parsed before any arithmetic.
-    ''' </summary>
     Public is_menu_width As String '宽度 
     Public is_menu_height As String 'tr的高度
     Public is_menu_bg_color As String 'tr的背景色

@@ -9,13 +9,8 @@ Public Module names
     Public value As String
 
     Public XmlFile As String
-    ''' <summary>
-    ''' This runs once, on first use of any member of the module; if it throws, the error is
-    ''' swallowed and the fields stay Nothing.
-    ''' </summary>
     Sub New()
         Try
-            ' For example, a startup path of C:\tool gives C:\tool\xml\text\text.xml.
             XmlFile = Application.StartupPath & "\xml\text\text.xml"
 
             ds_names = New DataSet

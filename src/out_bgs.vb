@@ -2,10 +2,6 @@ Public Module out_bgs
     '生成背景图片模板
 
     Public dt_tj As New DataTable
-    ''' <summary>
-    ''' Module fields exist once for the whole program, so every caller shares this table, index and
-    ''' list.
-    ''' </summary>
     Public now_dt_tj_index As Integer = 0
     Public out_img_array As New ArrayList
 

@@ -2,9 +2,6 @@ Imports ocr
 Public Class pic_Distinguish
 
 
-    ''' <summary>
-    ''' Both fields are Bitmap, since one As clause types every name listed before it.
-    ''' </summary>
     Public bmp, bmp_2_color As Bitmap
 
     Public pic_dt, pic_dt_2_color As DataTable

@@ -7,16 +7,8 @@ Imports System.IO
 Imports System.IO.Directory
 Imports System.Data.OleDb
 
-''' <summary>
-''' Every member of this module is shared across the whole application, with a single copy. Any form
-''' can read or change this state, so the order in which forms set these fields matters.
-''' </summary>
 Public Module power
     Public property_ok As Boolean = False
-    ''' <summary>
-    ''' PicSize is a value type. Assigning ps to another variable copies both fields, so changes
-    ''' made through the copy do not reach ps.
-    ''' </summary>
     Structure PicSize
         Dim direct As String
         Dim id As String
@@ -26,20 +18,11 @@ Public Module power
     Public is_create_static As Boolean = False
     Public is_create_data_banner_admin As Boolean = False
     Public all_path_is_absolute As String = ""
-    ''' <summary>
-    ''' ArrayList holds items as Object, so each item must be cast back to its real type when it is
-    ''' read.
-    ''' </summary>
     Public _names_array As New ArrayList
     Public site_path As String = ""
     Public init_ok As Boolean = False
     Public is_select_color As Boolean = False
     Public is_picture_refresh As Boolean = False
-    ''' <summary>
-    ''' Unlike the string fields set to "" above, this field and the other strings with no
-    ''' initializer start as Nothing. Comparing one with = "" is fine in VB, but calling a method
-    ''' such as Length on it throws NullReferenceException until a value is assigned.
-    ''' </summary>
     Public design_file_name As String
     Public iniPath As String = ""
     Public copyright As String = ""
@@ -49,10 +32,6 @@ Public Module power
     Public out_css_in As String
     Public update_url As String = ""
     Public pic_edit_soft As String = System.Configuration.ConfigurationManager.AppSettings("pic_edit_soft")
-    ''' <summary>
-    ''' Evaluated once when the module initializes; on Windows this is a carriage return followed by
-    ''' a line feed.
-    ''' </summary>
     Public NL As String = Environment.NewLine
     Public show_news As String
     Public open_new As String
@@ -71,11 +50,6 @@ Public Module power
     Public select_shift As Boolean = False
     Public _property_select_tab_index As Integer = 0
 
-    ''' <summary>
-    ''' Each table is created empty when the module initializes, so reading one before anything is
-    ''' loaded gives zero rows rather than Nothing. Reassigning one of these fields replaces the
-    ''' table for every caller that reads the field afterwards.
-    ''' </summary>
     Public ds As New DataSet
     Public dt As New DataTable
     Public dt_tmp_use As New DataTable
@@ -96,21 +70,12 @@ Public Module power
     Public _color_cut_normal As String
     Public old_width As Integer
     Public old_height As Integer
-    ''' <summary>
-    ''' These dialogs are created once and reused. Settings made on them, such as a chosen folder or
-    ''' file filter, carry over to the next time they are shown.
-    ''' </summary>
     Public ofd_img_select As New OpenFileDialog
     Public rc As New recent_file_menu
     Public rc1 As New history_file_menu
     Public rc2 As New history_file_menu
     Public fb As New FolderBrowserDialog
     
-    ''' <summary>
-    ''' These dialog forms are built while the module initializes. If any constructor throws, the
-    ''' module's initializer fails, and every later access to any member of power throws
-    ''' TypeInitializationException.
-    ''' </summary>
     Public _dlg_files As New dlg_files
     Public _dlg_data_tj As New dlg_data_tj
     Public _dlg_data_table As New dlg_table
@@ -128,26 +93,16 @@ Public Module power
     Public level7 As Boolean = True
     Public level8 As Boolean = True
     Public level9 As Boolean = True
-    ''' <summary>
-    ''' New on a structure gives its default value, so both string fields of ps start as Nothing.
-    ''' </summary>
     Public ps As New PicSize
     Public old_x As Integer
     Public old_y As Integer
     Public pic_file As String
     Public newImage As Image
     Public old_percent As Integer
-    ''' <summary>
-    ''' Decimal keeps repeated scaling steps exact in base ten, which Double does not. Mixing it
-    ''' with the Integer old_percent needs explicit conversion under Option Strict.
-    ''' </summary>
     Public percent As Decimal = 1
 
     Public node_select_status As Boolean = False
     Public is_create_edit_code As Boolean = False
-    ''' <summary>
-    ''' These two dialogs are private, so they can only be shown from inside this module.
-    ''' </summary>
     Private _dlg_out_set As New dlg_out_set
     Private _dlg_out_set1 As New dlg_out_set1
     Public _dlg_out_all As New dlg_out_all
@@ -155,30 +110,9 @@ Public Module power
 
      'API声明
     Private Declare Function GetPrivateProfileString Lib "kernel32" Alias "GetPrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpDefault As String, ByVal lpReturnedString As String, ByVal nSize As Integer, ByVal lpFileName As String) As Integer
-    ''' <summary>
-    ''' Like the GetPrivateProfileStringA declaration just above, this uses the ANSI entry point.
-    ''' Characters outside the system code page are lost in both directions. For the read call, the
-    ''' caller must pre-size lpReturnedString, for example with Space(n), and keep nSize no larger
-    ''' than that length; its result is the number of characters copied, not counting the
-    ''' terminating null. Passing Nothing as lpString deletes the key, and Nothing as lpKeyName
-    ''' deletes the whole section. A zero result means the write failed.
-    ''' </summary>
     Private Declare Function WritePrivateProfileString Lib "kernel32" Alias "WritePrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpString As String, ByVal lpFileName As String) As Integer
-    ''' <summary>
-    ''' lpBuffer must already hold nBufferLength characters. The result is the length of the path,
-    ''' which ends in a backslash. If the buffer is too small, the result is instead the size the
-    ''' buffer needs to be.
-    ''' </summary>
     Private Declare Function GetTempPath Lib "kernel32" Alias "GetTempPathA" (ByVal nBufferLength As Long, ByVal lpBuffer As String) As Long
-    ''' <summary>
-    ''' A nonzero result means a connection could be made. With FLAG_ICC_FORCE_CONNECTION, a real
-    ''' connection to the host in lpszUrl is attempted, instead of only checking for an existing
-    ''' connection.
-    ''' </summary>
     Public Declare Function InternetCheckConnection Lib "wininet.dll" Alias "InternetCheckConnectionA" (ByVal lpszUrl As String, ByVal dwFlags As Long, ByVal dwReserved As Long) As Long
-    ''' <summary>
-    ''' Passed as dwFlags; the Integer value widens to the declared parameter type.
-    ''' </summary>
     Public Const FLAG_ICC_FORCE_CONNECTION As Integer = &H1
 
     Public Sub AutoSizeTable(ByVal datagrid As DataGrid)
@@ -808,12 +742,6 @@ Public Module power
 
 #Region "保存属性"
 
-    ''' <summary>
-    ''' The overload is chosen at compile time from the declared type of the third argument. A
-    ''' control held in a variable typed only as Control matches none of these overloads. The
-    ''' CheckBox overload needs the extra isBoolean argument. Passing a CheckBox's Checked value
-    ''' directly selects the Boolean overload instead.
-    ''' </summary>
     Public Sub save_property_item(ByVal op_field As String, ByVal field As String, ByVal o As ICSharpCode.TextEditor.TextEditorControl)
 
         
@@ -873,10 +801,6 @@ Public Module power
 
        
     End Sub
-    ''' <summary>
-    ''' Disposition is ByRef, so a value assigned to it here is seen by the caller after this
-    ''' handler returns.
-    ''' </summary>
     Public Sub InProgress(ByVal fTotalFileSize As Long, ByVal fUnpacked As Long, ByRef Disposition As RARNET.Decompressor.RarDisposition)
 
         

@@ -48,8 +48,6 @@ Public Class recent_file_menu
 
         Dim strFile As String = DirectCast(DirectCast(sender, ToolStripMenuItem).Tag, String)
 
-        ' The late-bound call needs Option Strict Off and fails at run time unless the form's
-        ' actual type has an openInto member; Tag holds the full path.
         CObj(form).openInto(strFile)
 
     End Sub
@@ -82,12 +80,8 @@ Public Class recent_file_menu
 
             strFiles = file_lib.ReadAllLines(RecentFilesPath)
             FileArrayList = New ArrayList(strFiles)
-            ' Matching is exact and case-sensitive, so paths differing only in case are stored as
-            ' separate entries.
             If FileArrayList.Contains(FileName) Then FileArrayList.Remove(FileName)
 
-            ' Newest goes first; with ten stored plus a new one, the count is 11 and
-            ' RemoveRange(10, 1) drops the oldest.
             FileArrayList.Insert(0, FileName)
 
             intFileCount = FileArrayList.Count
@@ -97,7 +91,6 @@ Public Class recent_file_menu
             strFiles = DirectCast(FileArrayList.ToArray(GetType(String)), String())
             file_lib.WriteAllLines(RecentFilesPath, strFiles)
         Else
-            ' With no list file yet, the name becomes the only line.
             File.AppendAllText(RecentFilesPath, FileName & rn)
         End If
 
@@ -117,8 +110,6 @@ Public Class recent_file_menu
 
             If Len(strFile) > 0 Then
 
-                ' The entry shows only the file name, so same-named files in different folders
-                ' look alike.
                 Dim strName As String = Path.GetFileName(strFile)
                 Dim tsmiNew As ToolStripMenuItem = New ToolStripMenuItem(strName)
                 tsmiNew.Tag = strFile
@@ -141,7 +132,6 @@ Public Class recent_file_menu
     Public Sub ClearRecentFiles()
 
         mLastFile.DropDownItems.Clear()
-        ' The file is kept but emptied, so later writes take the read-and-merge path.
         file_lib.WriteAllLines(RecentFilesPath, New String() {})
 
     End Sub

@@ -1,8 +1,5 @@
 Public Module repeater1
 
-    ''' <summary>
-    ''' Module-level field, so one table is shared by every caller for the life of the application.
-    ''' </summary>
     Public RepeaterTable As New DataTable
 
     Public Sub init_dt_rp()

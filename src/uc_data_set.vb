@@ -3,17 +3,9 @@
 ''' caption, input type, validation, list sources and add, edit and view options are set.
 ''' </summary>
 Public Class uc_data_set
-    ''' <summary>
-    ''' Public and unset by default, so it holds Nothing until some code assigns it; readers must
-    ''' allow for that.
-    ''' </summary>
     Public oldTableName As String
 
 
-    ''' <summary>
-    ''' This is the only handler in the class bound by a Handles clause; the tree, menu, grid and
-    ''' key handlers below run only when attached with AddHandler.
-    ''' </summary>
     Private Sub uc_data_set_load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
     End Sub
 
@@ -43,10 +35,6 @@ Public Class uc_data_set
 
     End Sub
 
-    ''' <summary>
-    ''' Returns Nothing for every sql and tableName, so a caller must check for Nothing before
-    ''' reading rows or columns from the result.
-    ''' </summary>
     Function Query(ByVal sql As String, ByVal tableName As String) As DataTable
         Return Nothing
     End Function

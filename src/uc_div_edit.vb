@@ -24,12 +24,9 @@ Public Class uc_div_edit
 
 
         Me.Uc_property1.combo_column_model.Text = Me.Ctl_cut1.currentSel_cutbox.Read("columnMode")
-        ' Both NewColor and Value get the same colour so the picker matches the slice.
         Me.Uc_property1.clr_column.NewColor = Me.Ctl_cut1.currentSel_cutbox.column_rule_color
         Me.Uc_property1.clr_column.Value = Me.Ctl_cut1.currentSel_cutbox.column_rule_color
         Me.Uc_property1.lbColumRule.Text = Me.Ctl_cut1.currentSel_cutbox.Read("columRule") + "PX"
-        ' The stored columRule text is converted to the slider's number here, so it must hold a
-        ' number within the slider's range.
         Me.Uc_property1.sldColumRule.Value = Me.Ctl_cut1.currentSel_cutbox.Read("columRule")
         '链接属性（设置）
         Me.Uc_property1.combo_link.Text = Me.Ctl_cut1.currentSel_cutbox.Read("link")
@@ -42,8 +39,6 @@ Public Class uc_div_edit
 
     End Sub
     Private Sub 导出并编辑ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 导出并编辑ToolStripMenuItem.Click
-        ' The flag is set before export_slice runs so that export sees it. It stays set on the
-        ' slice afterwards.
         Me.Ctl_cut1.currentSel_cutbox.is_Export = 1
         Me.Ctl_cut1.export_slice()
     End Sub

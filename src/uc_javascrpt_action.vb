@@ -17,7 +17,6 @@ Public Class uc_javascrpt_action
 
     Private Sub Button29_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button29.Click
         Dim index As Integer = Me.action_click.SelectedIndex
-        ' Index 0 is already at the top and -1 means nothing is selected, so both are skipped.
         If index > 0 Then
             Me.ShiftList(action_click, index, index - 1)
         End If
@@ -28,7 +27,6 @@ Public Class uc_javascrpt_action
     End Sub
 
     Private Sub Button42_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button42.Click
-        ' SelectedIndex is -1 with no selection, where RemoveAt would throw.
         If Me.action_click.SelectedIndex >= 0 Then
             Me.action_click.Items.RemoveAt(Me.action_click.SelectedIndex)
         End If
@@ -38,10 +36,6 @@ Public Class uc_javascrpt_action
 
     End Sub
 
-    ''' <summary>
-    ''' Removes at m before inserting at n, so n counts positions after the removal; m=3, n=2 moves
-    ''' the fourth entry to third. Reselecting n lets repeated clicks keep moving it up.
-    ''' </summary>
     Private Sub ShiftList(ByVal lb As ListBox, ByVal m As Integer, ByVal n As Integer)
         Dim temp As String
         temp = lb.Items(m)

@@ -95,8 +95,6 @@ Public Class uc_memberAdd
         Dim excuteResult As Integer = OleDbHelper.ExecuteNonQuery(CommandType.Text, strSql, parameters)
         If excuteResult > 0 Then
             MessageBox.Show("成功更新VIP客户.")
-            ' The hosting form closes only after a successful update. Without a parent form the
-            ' control stays open.
             If Me.ParentForm IsNot Nothing Then Me.ParentForm.Close()
         Else
             MessageBox.Show("更新失败.")
@@ -108,8 +106,6 @@ Public Class uc_memberAdd
         If Me.flag = "update" AndAlso Me.dt Is Nothing Then
             Me.strSql = "select * from ch3_bcloth3 where id = " & Me.id
             Me.dt = OleDbHelper.ExecuteDataTable(CommandType.Text, Me.strSql, Nothing)
-            ' Rows(0) assumes a row with this id exists and throws when none does. A null column
-            ' shows as empty text.
             Me.realname.Text = cast(Me.dt.Rows(0)("realname"))
             Me.phone.Text = cast(Me.dt.Rows(0)("handphone"))
             Me.email.Text = cast(Me.dt.Rows(0)("email"))

@@ -16,7 +16,6 @@ Public Class uc_menu
     End Sub
 
     Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
-        ' The condition is replaced only on OK; cancelling keeps the typed text.
         Dim form As New su_selfield(Me.data_tj.Text)
         If form.ShowDialog = DialogResult.OK Then
             Me.data_tj.Text = form.sele_sql.Text
@@ -25,8 +24,6 @@ Public Class uc_menu
 
 
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
-        ' The combo box is disabled in the designer, so the user sets this field through the
-        ' dialog; the selected value is written back as text.
         Dim form As New su_selfield(Me.template_item_field_title.Text)
         If form.ShowDialog = DialogResult.OK Then
             Me.template_item_field_title.Text = form.selzd.SelectedValue
@@ -42,8 +39,6 @@ Public Class uc_menu
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        ' menu_link1 is read-only, so the user changes it through this dialog; the target is
-        ' passed in but never written back.
         Dim form As New uc_selmenulink(Me.menu_link1.Text, Me.url_target1.Text)
         If form.ShowDialog = DialogResult.OK Then
             Me.menu_link1.Text = form.url_txt.Text

@@ -53,8 +53,6 @@ Public Class uc_property_tab
 
         gclass.setHash(field, "is_html_tab_caption_last_bg_color", Me.is_html_tab_caption_last_bg_color.text_color.BackColor)
         gclass.setHash(field, "is_html_tab_caption_last_bg", Me.is_html_tab_caption_last_bg.img_path.Text.Trim)
-        ' Trim drops leading and trailing whitespace from the paths and the last-caption HTML
-        ' on save. deal_show does not trim on load.
         gclass.setHash(field, "is_html_tab_caption_last_content", Me.is_html_tab_caption_last_content.Text.Trim)
         gclass.setHash(field, "is_html_tab_caption_last_align", Me.is_html_tab_caption_last_align.Text.Trim)
 
@@ -73,9 +71,6 @@ Public Class uc_property_tab
 
     End Sub
 
-    ''' <summary>
-    ''' a.Name is late-bound on Object, so the sender must expose a Name member.
-    ''' </summary>
     Private Sub deal_like_combo(ByVal a As Object, ByVal b As EventArgs) Handles _
                                                                is_html_tab_captions_position.SelectedIndexChanged, _
                                                                is_html_tab_caption_last_align.SelectedIndexChanged
@@ -84,10 +79,6 @@ Public Class uc_property_tab
     End Sub
 
 
-    ''' <summary>
-    ''' Colour, image and checkbox editors are routed here too, and every one of them is copied
-    ''' with the "number" kind.
-    ''' </summary>
     Private Sub deal_like_number(ByVal a As Object, ByVal b As EventArgs) Handles _
                                                                                  is_html_tab_caption_not_selected_font_size.ValueChanged, _
                                                                                  is_html_tab_caption_pre_width.ValueChanged, _
@@ -140,17 +131,9 @@ Public Class uc_property_tab
             Me.is_html_tab.Checked = True
         End If
         Me.is_html_tab_bg.img_path.Text = gclass.getHash("is_html_tab_bg")
-        ' NumericUpDown.Value raises ArgumentOutOfRangeException when the stored number lies
-        ' outside the control's Minimum to Maximum. The two content margins accept values from
-        ' -200 upward; the other number boxes start at 0.
         Me.is_html_tab_captions_total_width.Value = gclass.getHash("is_html_tab_captions_total_width")
-        ' Setting SelectedItem only selects an entry when the text equals one of the list
-        ' items. Position is saved from SelectedItem, but alignment is saved from Text, so
-        ' only alignment keeps text that was typed in.
         Me.is_html_tab_captions_position.SelectedItem = gclass.getHash("is_html_tab_captions_position").ToString
 
-        ' The colour is stored as the Color from BackColor, so the stored value has to come
-        ' back as a Color.
         Me.is_html_tab_caption_bg_color.text_color.BackColor = gclass.getHash("is_html_tab_caption_bg_color")
         Me.is_html_tab_caption_bg.img_path.Text = gclass.getHash("is_html_tab_caption_bg")
 
@@ -195,7 +178,6 @@ Public Class uc_property_tab
         Else
             Me.is_html_tab_content_have.Checked = True
         End If
-        ' Both presence flags and the last-caption text have no copy handler in this class.
         Me.is_html_tab_content_margin_left.Value = gclass.getHash("is_html_tab_content_margin_left")
         Me.is_html_tab_content_margin_top.Value = gclass.getHash("is_html_tab_content_margin_top")
 
@@ -207,8 +189,6 @@ Public Class uc_property_tab
     '标签样式
     Private Sub deal_tab(ByVal a As Object, ByVal b As EventArgs) Handles is_html_tab.CheckedChanged
 
-        ' This writes without a field name. save_property instead writes into the table named
-        ' by its field argument.
         If Not Me.is_html_tab.Checked Then
             gclass.setHash("is_html_tab", "否")
         Else
@@ -216,10 +196,6 @@ Public Class uc_property_tab
         End If
     End Sub
 
-    ''' <summary>
-    ''' Image selectors are copied with the "textbox" kind when their path changes. Several of
-    ''' them also reach deal_like_number through ValueChanged.
-    ''' </summary>
     Private Sub deal_path(ByVal a As Object, ByVal b As EventArgs) Handles _
                                                               is_html_tab_bg.path_changed, _
                                                                  is_html_tab_caption_bg.path_changed, _

@@ -96,7 +96,6 @@ Public Class uc_select_color
                 Me.BackColor = System.Drawing.Color.FromArgb(rgb(0), rgb(1), rgb(2))
                 Me.Button26.BackColor = System.Drawing.Color.FromArgb(rgb(0), rgb(1), rgb(2))
                 Me.Button27.BackColor = System.Drawing.Color.FromArgb(rgb(0), rgb(1), rgb(2))
-                ' Alpha is always 255, so "rgb(255,0,0)" is sent as "-65536" (0xFFFF0000).
                 RaiseEvent ColorChange(System.Drawing.Color.FromArgb(rgb(0), rgb(1), rgb(2)).ToArgb.ToString, 0)
             End If
         Catch ex As Exception

@@ -6,8 +6,6 @@ Public Class uc_server_action
     Public Event SelectChanged As SelectChangedEventHandler '当控件状态发生变化时，引发事件
 
     Private Sub Button42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button42.Click
-        ' With no selection SelectedItem is Nothing, which compares equal to "" here, so the
-        ' message shows instead of calling RemoveAt(-1).
         If action_click.SelectedItem = "" Then
             MessageBox.Show("请选择一个动作！")
         Else
@@ -22,8 +20,6 @@ Public Class uc_server_action
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
 
             For i As Integer = 0 To OpenFileDialog1.FileNames.Length - 1
-                ' One entry per chosen file, in the order the dialog returns them; cancelling adds
-                ' nothing.
                 action_click.Items.Add("点击：" + OpenFileDialog1.FileNames(i))
 
             Next
@@ -45,7 +41,6 @@ Public Class uc_server_action
     End Sub
 
     Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button29.Click
-        ' Same check as the "-" button; both remove only the selected entry.
         If action_click.SelectedItem = "" Then
             MessageBox.Show("请选择一个动作！")
         Else
@@ -67,8 +62,6 @@ Public Class uc_server_action
             MessageBox.Show("请选择一个动作！")
             Exit Sub
         End If
-        ' The list keeps its default single selection, so this appends one copy at the end and
-        ' leaves the original selected.
         For i As Integer = 0 To Me.action_click.SelectedItems.Count - 1
             action_click.Items.Add(Me.action_click.SelectedItems(i))
         Next

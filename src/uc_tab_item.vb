@@ -1,7 +1,3 @@
-''' <summary>
-''' Fields and layout live in the designer partial; both uc_img_select pickers are given this
-''' control as call_form there.
-''' </summary>
 Public Class uc_tab_item
 
     Public is_html_tab_captions_menu As String

@@ -5,10 +5,6 @@ Imports System.Drawing
 
 
 Namespace Global.DataAccess
-    ''' <summary>
-    ''' Connection settings are public fields that callers set directly. Nothing in this class reads
-    ''' or validates them.
-    ''' </summary>
     Friend Class SqlAccessor
         Public Connection As System.Data.SqlClient.SqlConnection
         Public Port As Integer
@@ -30,16 +26,10 @@ Namespace Global.DataAccess
 
         End Sub
 
-        ''' <summary>
-        ''' Returns True for any table name, including an empty one.
-        ''' </summary>
         Public Function TableExists(ByVal tableName As String) As Boolean
             Return True
         End Function
 
-        ''' <summary>
-        ''' Returns an empty string whatever text is passed.
-        ''' </summary>
         Public Function EscapeText(ByVal text As String) As String
             Return ""
         End Function
@@ -47,16 +37,10 @@ Namespace Global.DataAccess
         Public Sub SetParameter(ByVal value As Object)
         End Sub
 
-        ''' <summary>
-        ''' Returns True for every value, including non-null ones.
-        ''' </summary>
         Public Function IsNullValue(ByVal value As Object) As Boolean
             Return True
         End Function
 
-        ''' <summary>
-        ''' Both query methods return Nothing, so callers must check before binding or reading rows.
-        ''' </summary>
         Public Function QueryTable(ByVal sql As String) As DataTable
             Return Nothing
         End Function
@@ -65,9 +49,6 @@ Namespace Global.DataAccess
             Return Nothing
         End Function
 
-        ''' <summary>
-        ''' Returns 0 for any SQL, so any page count computed from it is also 0.
-        ''' </summary>
         Public Function ExecuteCount(ByVal sql As String) As Integer
             Return 0
         End Function
@@ -86,7 +67,6 @@ Namespace Global.DataAccess
         End Sub
         '1,生成 INSERT 语句
         Public Function BuildWhereClause(ByVal tableName As String, ByVal fieldName As String, ByVal operatorText As String, ByVal value As String) As String
-            ' The SQL builders below return an empty string for all arguments.
             Return ""
         End Function
 
@@ -112,7 +92,6 @@ Namespace Global.DataAccess
 
         '数字转换成以万元的形式,(默认保留2位小数，以后可改)
         Public Function RoundValue(ByVal value As Double, ByVal digits As Integer) As Double
-            ' Returns 0 whatever the value and digits, e.g. RoundValue(12345.678, 2) gives 0.
             Return 0
         End Function
 

@@ -1,7 +1,4 @@
 Namespace html
-''' <summary>
-''' Holds a cell's position, size, four corner points, text, and horizontal and vertical spans.
-''' </summary>
 Public Class Cell
     Inherits System.Object
 

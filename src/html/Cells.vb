@@ -1,8 +1,4 @@
 Namespace html
-''' <summary>
-''' Typed list of Cell objects. Count, Clear and RemoveAt come from CollectionBase, which keeps the
-''' items in its inner list.
-''' </summary>
 Public Class Cells
     Inherits System.Collections.CollectionBase
 
@@ -12,9 +8,6 @@ Public Class Cells
     End Sub
     Public Sub Add()
     End Sub
-    ''' <summary>
-    ''' Default property, so a Cells value can be indexed directly as cells(i).
-    ''' </summary>
     Public Default Property Item(ByVal Index As Integer) As Cell
         Get
             Return Nothing

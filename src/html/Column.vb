@@ -1,7 +1,4 @@
 Namespace html
-''' <summary>
-''' Holds a column's position, size, four points and an untyped TableData list.
-''' </summary>
 Public Class Column
     Inherits Object
     Public width As Integer

@@ -1,8 +1,4 @@
 Namespace html
-''' <summary>
-''' Typed list of Column objects. Count, Clear and RemoveAt come from CollectionBase, which keeps
-''' the items in its inner list.
-''' </summary>
 Public Class Columns
     Inherits System.Collections.CollectionBase
 
@@ -12,9 +8,6 @@ Public Class Columns
     End Sub
     Public Sub Add()
     End Sub
-    ''' <summary>
-    ''' Default property, so a Columns value can be indexed directly as cols(i).
-    ''' </summary>
     Public Default Property Item(ByVal Index As Integer) As Column
         Get
             Return Nothing

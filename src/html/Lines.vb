@@ -1,8 +1,4 @@
 Namespace html
-''' <summary>
-''' Typed list of Line objects. Count, Clear and RemoveAt come from CollectionBase, which keeps the
-''' items in its inner list.
-''' </summary>
 Public Class Lines
     Inherits System.Collections.CollectionBase
 
@@ -12,9 +8,6 @@ Public Class Lines
     End Sub
     Public Sub Add()
     End Sub
-    ''' <summary>
-    ''' Default property, so a Lines value can be indexed directly as lines(i).
-    ''' </summary>
     Public Default Property Item(ByVal Index As Integer) As Line
         Get
             Return Nothing

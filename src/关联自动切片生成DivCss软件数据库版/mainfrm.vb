@@ -8,69 +8,21 @@ Partial Public Class mainfrm
     Inherits System.Windows.Forms.Form
 #Region "变量"
 
-    ''' <summary>
-    ''' This is Public, so any code holding the form can read or replace it. It is Nothing until
-    ''' assigned, and callers must check for that before use.
-    ''' </summary>
     Public dlg_out As welvidor.dlg_out_set
-    ''' <summary>
-    ''' Like dlg_out, this is Public and stays Nothing until something assigns it.
-    ''' </summary>
     Public dlg_out_edit As welvidor.dlg_out_set1
-    ''' <summary>
-    ''' This is Nothing until assigned. Member access before then throws NullReferenceException.
-    ''' </summary>
     Private _createCodeDialog As welvidor.codeAdd
-    ''' <summary>
-    ''' A Boolean field starts as False, so code that tests it before any assignment treats the form
-    ''' as not loading.
-    ''' </summary>
     Private _isLoading As Boolean
-    ''' <summary>
-    ''' Point is a structure that defaults to (0,0). A read before the first assignment looks the
-    ''' same as a real point at the top-left corner.
-    ''' </summary>
     Private _originPoint As Point
-    ''' <summary>
-    ''' Point is a structure, so assigning it copies the X and Y values. Later changes to the source
-    ''' do not reach this field.
-    ''' </summary>
     Private _lastPoint As Point
-    ''' <summary>
-    ''' Decimal defaults to 0, and Decimal division by zero throws DivideByZeroException rather than
-    ''' giving infinity. Any division by _ratioX or _ratioY before it is assigned will fail.
-    ''' </summary>
     Private _ratioX As Decimal
-    ''' <summary>
-    ''' The same zero default applies here as for _ratioX, so dividing by this before it is assigned
-    ''' throws.
-    ''' </summary>
     Private _ratioY As Decimal
-    ''' <summary>
-    ''' Integer defaults to 0. If this is used as an index before it is set, 0 is already out of
-    ''' range for an empty collection.
-    ''' </summary>
     Private _sliceIndex As Integer
-    ''' <summary>
-    ''' This also starts at 0, so a loop bounded by it runs no times until something sets it.
-    ''' </summary>
     Private _sliceCount As Integer
-    ''' <summary>
-    ''' This is Nothing until assigned. Member access before then throws NullReferenceException.
-    ''' </summary>
     Private _findReplaceDialog As welvidor.dlg_seek_replace
 #End Region
 #Region "设计器生成的代码"
 
-    ''' <summary>
-    ''' This container holds only components, not controls, and it is Nothing until created.
-    ''' </summary>
     Private _components As System.ComponentModel.IContainer
-    ''' <summary>
-    ''' Handles clauses can only bind to WithEvents fields. Renaming one of these fields breaks
-    ''' every Handles clause that names it. Assigning a new object to a WithEvents field moves its
-    ''' handlers to the new object, and assigning Nothing detaches them.
-    ''' </summary>
     Friend WithEvents MenuStrip主菜单 As System.Windows.Forms.MenuStrip
     Friend WithEvents 文件FToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 打开OToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -100,10 +52,6 @@ Partial Public Class mainfrm
     Friend WithEvents toolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents 关于AToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 导入图片ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    ''' <summary>
-    ''' Each SaveFileDialog keeps its own Filter and FileName between showings, so the two dialogs
-    ''' do not share them.
-    ''' </summary>
     Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents 视图VToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -115,16 +63,8 @@ Partial Public Class mainfrm
     Friend WithEvents toolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents 帮助LToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
-    ''' <summary>
-    ''' A Splitter resizes the control docked just before it in the z-order. Changing the docking
-    ''' order changes which panel it resizes.
-    ''' </summary>
     Friend WithEvents Splitter1 As System.Windows.Forms.Splitter
     Friend WithEvents Panel3 As System.Windows.Forms.Panel
-    ''' <summary>
-    ''' This Splitter follows the same z-order rule, so reordering docked controls changes what it
-    ''' resizes.
-    ''' </summary>
     Friend WithEvents Splitter2 As System.Windows.Forms.Splitter
     Friend WithEvents TreeView1 As System.Windows.Forms.TreeView
     Friend WithEvents 导出ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -149,16 +89,8 @@ Partial Public Class mainfrm
     Friend WithEvents 全部不锁定ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents 批量更新多个设计文档ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    ''' <summary>
-    ''' The name says TextBox, but the type is RichTextBox. The two share only what they inherit
-    ''' from TextBoxBase.
-    ''' </summary>
     Friend WithEvents TextBox1 As System.Windows.Forms.RichTextBox
     Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripSeparator
-    ''' <summary>
-    ''' A ContextMenuStrip appears only when it is assigned to a control's ContextMenuStrip property
-    ''' or shown explicitly.
-    ''' </summary>
     Friend WithEvents cm_richtext As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents tmi_cut As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents tmi_copy As System.Windows.Forms.ToolStripMenuItem
@@ -174,23 +106,11 @@ Partial Public Class mainfrm
     Friend WithEvents 注册ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 语言ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 使用教程ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    ''' <summary>
-    ''' One ToolTip component serves many controls, and each control gets its own text through
-    ''' SetToolTip.
-    ''' </summary>
     Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
-    ''' <summary>
-    ''' Clicking a LinkLabel does nothing by itself. Any action comes from a LinkClicked handler.
-    ''' </summary>
     Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
     Friend WithEvents LinkLabel2 As System.Windows.Forms.LinkLabel
     Friend WithEvents 锁定ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 全选ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    ''' <summary>
-    ''' A Windows Forms Timer raises Tick on the UI thread. The handler can touch controls directly,
-    ''' but a slow handler freezes the form and delays the next tick rather than overlapping with
-    ''' it.
-    ''' </summary>
     Friend WithEvents Timer_picture As System.Windows.Forms.Timer
     Friend WithEvents 清空切片层ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 背景全选择ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -210,9 +130,6 @@ Partial Public Class mainfrm
     Friend WithEvents 切片全部不显示ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem10 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripMenuItem11 As System.Windows.Forms.ToolStripSeparator
-    ''' <summary>
-    ''' This dialog's settings are separate from those of SaveFileDialog1.
-    ''' </summary>
     Friend WithEvents SaveFileDialog2 As System.Windows.Forms.SaveFileDialog
     Friend WithEvents ContextMenuStrip切片 As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents file_ext As System.Windows.Forms.ToolStripComboBox
@@ -243,15 +160,7 @@ Partial Public Class mainfrm
     Friend WithEvents 显示文本ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 隐藏文本ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem16 As System.Windows.Forms.ToolStripSeparator
-    ''' <summary>
-    ''' This is also a Windows Forms Timer, so its Tick runs on the UI thread. A long-running
-    ''' handler blocks input while it runs.
-    ''' </summary>
     Friend WithEvents Timer_自动保存 As System.Windows.Forms.Timer
-    ''' <summary>
-    ''' This Tick also runs on the UI thread. It never runs at the same time as the other timers'
-    ''' handlers.
-    ''' </summary>
     Friend WithEvents Timer_清空 As System.Windows.Forms.Timer
     Friend WithEvents 重新计算字段长度ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem17 As System.Windows.Forms.ToolStripSeparator
@@ -268,10 +177,6 @@ Partial Public Class mainfrm
     Friend WithEvents ToolStripMenuItem19 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents tsb显示控件 As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripMenuItem20 As System.Windows.Forms.ToolStripSeparator
-    ''' <summary>
-    ''' Controls that use ImageIndex refer to images by position. Inserting or removing an image
-    ''' shifts every later index.
-    ''' </summary>
     Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
     Friend WithEvents 生成模板代码ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem21 As System.Windows.Forms.ToolStripSeparator
@@ -349,10 +254,6 @@ Partial Public Class mainfrm
     Friend WithEvents ToolStripMenuItem22 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents 查找ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
-    ''' <summary>
-    ''' The WebBrowser control must be created and called on the STA UI thread. Calls from a worker
-    ''' thread fail.
-    ''' </summary>
     Friend WithEvents WebBrowser1 As System.Windows.Forms.WebBrowser
 #End Region
     Private Sub 退出XToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 退出XToolStripMenuItem.Click
