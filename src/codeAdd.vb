@@ -5,15 +5,15 @@ Public Class codeAdd
     Dim column1_list As DataTable
     Public init_cataid As String
 
-    Private Sub bt_save_Click(ByVal a As Object, ByVal b As EventArgs) Handles bt_save.Click
+    Private Sub bt_save_Click(ByVal sender As Object, ByVal e As EventArgs) Handles bt_save.Click
 
     End Sub
 
-    Private Sub codeAdd_Load(ByVal a As Object, ByVal b As EventArgs) Handles MyBase.Load
+    Private Sub codeAdd_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
 
     End Sub
 
-    Private Sub Label7_Click(ByVal a As Object, ByVal b As EventArgs) Handles Label7.Click
+    Private Sub Label7_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Label7.Click
 
     End Sub
 

@@ -71,15 +71,15 @@ Public Class uc_property_tab
 
     End Sub
 
-    Private Sub deal_like_combo(ByVal a As Object, ByVal b As EventArgs) Handles _
+    Private Sub deal_like_combo(ByVal sender As Object, ByVal e As EventArgs) Handles _
                                                                is_html_tab_captions_position.SelectedIndexChanged, _
                                                                is_html_tab_caption_last_align.SelectedIndexChanged
 
-        gclass.copy_objct(a.Name, Me.Controls, "combobox")
+        gclass.copy_objct(sender.Name, Me.Controls, "combobox")
     End Sub
 
 
-    Private Sub deal_like_number(ByVal a As Object, ByVal b As EventArgs) Handles _
+    Private Sub deal_like_number(ByVal sender As Object, ByVal e As EventArgs) Handles _
                                                                                  is_html_tab_caption_not_selected_font_size.ValueChanged, _
                                                                                  is_html_tab_caption_pre_width.ValueChanged, _
                                                                                  is_html_tab_caption_pre_height.ValueChanged, _
@@ -110,7 +110,7 @@ Public Class uc_property_tab
                                                                                  is_html_tab_content_bg_color.ValueChanged
 
 
-        gclass.copy_objct(a.Name, Me.Controls, "number")
+        gclass.copy_objct(sender.Name, Me.Controls, "number")
     End Sub
 
 
@@ -187,7 +187,7 @@ Public Class uc_property_tab
     End Sub
 
     '标签样式
-    Private Sub deal_tab(ByVal a As Object, ByVal b As EventArgs) Handles is_html_tab.CheckedChanged
+    Private Sub deal_tab(ByVal sender As Object, ByVal e As EventArgs) Handles is_html_tab.CheckedChanged
 
         If Not Me.is_html_tab.Checked Then
             gclass.setHash("is_html_tab", "否")
@@ -196,7 +196,7 @@ Public Class uc_property_tab
         End If
     End Sub
 
-    Private Sub deal_path(ByVal a As Object, ByVal b As EventArgs) Handles _
+    Private Sub deal_path(ByVal sender As Object, ByVal e As EventArgs) Handles _
                                                               is_html_tab_bg.path_changed, _
                                                                  is_html_tab_caption_bg.path_changed, _
                                                                  is_html_tab_caption_last_bg.path_changed, _
@@ -204,7 +204,7 @@ Public Class uc_property_tab
                                                                  is_html_tab_caption_selected_bg_img.path_changed, _
                                                                  is_html_tab_caption_space_bg.path_changed, _
                                                                  is_html_tab_content_bg.path_changed
-        gclass.copy_objct(a.Name, Me.Controls, "textbox")
+        gclass.copy_objct(sender.Name, Me.Controls, "textbox")
 
     End Sub
 
